@@ -1,0 +1,158 @@
+Module Modul1
+	'################################################################################
+	'Globale Variablen des Programms. Die Benennung der Variablen beginnt immer mit
+	'einem Kleinbuchstaben, bis auf die der Statik (wie im Rest des Programms).
+	'################################################################################
+
+	Public Const Pi As Double = System.Math.PI
+
+	'=====Sprache, Norm, Programm
+	''' <summary>"d", "f" or "e"; gRes and gAppTitle follow it (Form1).</summary>
+	Public vSprache As String = "d"
+	Public gRes As System.Resources.ResourceManager = My.Resources.ResourceDE.ResourceManager
+	Public gAppTitle As String = "Bemessen"
+	''' <summary>"SIA", "EN_D", "EN_UK" or "EN_F".</summary>
+	Public vNorm As String = "SIA"
+	''' <summary>"P" plate product, "S" product with a notch lamella, "" a beam with a series of widths.</summary>
+	Public vProdukt As String = ""
+	Public vFreeware As Boolean
+	Public vZulassung As Integer
+	Public pDecimalSeparator As String = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+
+	'=====Auswahl auf Form1
+	Public Bauteil As String
+	Public BauteilFranz As String
+	Public BauteilEngl As String
+	Public vBauteilPfostenWand As Boolean
+	Public Nachweis As String
+	Public NachweisFranz As String
+	Public NachweisEngl As String
+	Public Lastfall As String
+	Public LastfallFranz As String
+	Public LastfallEngl As String
+
+	'=====System des Trägers (Lastgruppe GB, Felder 1..AnzF, Kragarme 1 links, 2 rechts)
+	Public GB As Short = 1
+	Public AnzF As Short
+	Public L(11) As Double
+	Public LKrag(2) As Double
+	Public S(10) As Double
+	''' <summary>Supports at the ends: 0 hinge, 1 clamp, 2 cantilever.</summary>
+	Public RL As Short
+	Public RR As Short
+	Public Sprung As Double
+	Public Dachneigung As Double
+
+	'=====Lasten
+	Public AnzL(1) As Short
+	Public LFeld(1, 50) As Short
+	Public LTyp(1, 50) As Short
+	Public LArt(1, 50) As Short
+	Public LWert1(1, 50) As Double
+	Public LWert2(1, 50) As Double
+	Public LLage(1, 50) As Double
+	Public LBreite(1, 50) As Double
+	Public LEingWert1(1, 50) As Double
+	Public LEingWert2(1, 50) As Double
+	Public LLastfaktor(1, 50) As Double
+	Public LKled(1, 50) As Double
+	Public LGleichWert(1) As Double
+	Public aLGleichEigen(1) As Double
+	Public aLGleichAufl(1) As Double
+	Public aLGleichNutz(1) As Double
+	Public aLGleichSchnee(1) As Double
+	Public aLGleichAndere(1) As Double
+	Public vLastfaktoraenderungEinzelfelder As String = ""
+	Public vKled As Double
+	''' <summary>Saved entries of Form5, Form32 and Form34.</summary>
+	Public aqLast(2, 2, 32) As Object
+	Public aLastMN(7, 10) As Object
+	Public aLastVN(7, 9) As Object
+
+	'=====Resultate der Statik
+	Public M(1, 11) As Double
+	Public Phi(1, 11) As Double
+	Public VL(1, 11) As Double
+	Public VR(1, 11) As Double
+	Public AV(1, 11) As Double
+	Public MKrag(1, 2) As Double
+	Public Mmax(1, 11) As Double
+	Public Mmin(1, 11) As Double
+	Public Vmax(1, 11) As Double
+	Public Vmin(1, 11) As Double
+	Public xMmax(1, 11) As Double
+	Public xMmin(1, 11) As Double
+	Public xVmax(1, 11) As Double
+	Public xVmin(1, 11) As Double
+	Public MmaxKrag(1, 2) As Double
+	Public MminKrag(1, 2) As Double
+	Public VmaxKrag(1, 2) As Double
+	Public VminKrag(1, 2) As Double
+	Public xMmaxKrag(1, 2) As Double
+	Public xMminKrag(1, 2) As Double
+	Public xVmaxKrag(1, 2) As Double
+	Public xVminKrag(1, 2) As Double
+	Public DEJ(1, 10) As Double
+	Public DEJKrag(1, 2) As Double
+	Public Mmaximal(1) As Double
+	Public Mminimal(1) As Double
+	Public Vmaximal(1) As Double
+	Public Vminimal(1) As Double
+	Public DEJmaximal(1) As Double
+	Public DEJKragmaximal(1) As Double
+
+	'=====Beiwerte (Form4 SIA, Form28 EN) und Kippen (Form16)
+	Public EtaWF As Double
+	Public EtaWS As Double
+	Public Feuchteklasse As Short
+	Public vKmod As Double
+	Public vKriechfaktor As Double
+	''' <summary>1 = lateral buckling excluded, 0.1 = a buckling length Kipphalt is given.</summary>
+	Public Kippen As Double = 1
+	Public Kipphalt As Double
+
+	'=====Bemessung (Form2) und Druck
+	Public vBaustoffGew As String
+	Public ahgew(10) As Double
+	Public ahdrck(10) As String
+	Public aSigmasoll(10) As Double
+	Public aTausoll(10) As Double
+	Public aSeff(10) As Double
+	Public aTeff(10) As Double
+	Public aWeff(10) As Double
+	Public Objekt1 As String
+	Public Objekt2 As String
+	Public Objekt3 As String
+	Public fntNine As New System.Drawing.Font("Arial", 9)
+	Public fntItalic As New System.Drawing.Font("Arial", 9, System.Drawing.FontStyle.Italic)
+
+	'=====Wand (Form33)
+	Public GFPAufbau(8) As Double
+	Public GFPLagen(6) As String
+	Public vGammaFaktor(7) As Double
+	Public Const vFaserverlaufLaengs As String = "L"
+	Public Const vFaserverlaufQuer As String = "Q"
+
+	'=====Materialtabelle (Baustoff 1..13)
+	Public vGwBez(13) As String
+	Public vGwBmin(13) As Double
+	Public vGwBAnz(13) As Short
+	Public vGwBSprung(13) As Double
+	Public vGwLam(13) As Double
+	Public vGwHmin(13) As Double
+	Public VGwHmax(13) As Double
+	Public VGwfmd(13) As Double
+	Public VGwfvd(13) As Double
+	Public VGwfvhkd(13) As Double
+	Public VGwfc0d(13) As Double
+	Public VGwfmk(13) As Double
+	Public VGwfvk(13) As Double
+	Public VGwfvhkk(13) As Double
+	Public VGwfc0k(13) As Double
+	Public VGwE(13) As Double
+	Public VGwE90(13) As Double
+	Public VGwE005(13) As Double
+	Public VGwG005(13) As Double
+	Public VGwG90(13) As Double
+	Public VGwGammaM(13) As Double
+End Module
