@@ -555,4 +555,11 @@ Partial Friend Class Form2
 
     End Sub
 
+    'TODO Issue 7
+    Private Sub Initialisierung_Ausgabe()
+    End Sub
+    Private Sub Pruefe_Dimension_leeren()
+    End Sub
+    Private Sub lichtaus()
+    End Sub
 End Class

@@ -229,6 +229,7 @@ Partial Class Form2
     ''' </summary>
     Dim vBaustoffNr As Integer
     Dim vBreite As Double              'Profilbreite
+    Dim ahWx(10), ahTau(10), ahJx(10) As Double 'Höhen aus Biegung, Schub, Durchbiegung je Breite
     Dim vBeiwertSigma As Double        'Beiwert fr Spannung
     Dim vBeiwertTau As Double          'Beiwert fr Schub
     Dim vkcr As Double                 'Abminderungsfaktor fr Kippbeiwert und Kippschub

@@ -96,4 +96,7 @@ Partial Friend Class Form30
     Public WithEvents _Label10_1 As System.Windows.Forms.Label
     Public WithEvents _Label9_1 As System.Windows.Forms.Label
     Public WithEvents _Label8_1 As System.Windows.Forms.Label
+    'TODO Issue 4
+    Private Sub InitializeComponent()
+    End Sub
 End Class

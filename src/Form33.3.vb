@@ -623,4 +623,7 @@ Partial Friend Class Form33
 
     End Sub
 
+    'TODO Issue 10
+    Private Sub VorDimWand()
+    End Sub
 End Class

@@ -76,6 +76,11 @@ Partial Friend Class Form5
 	Dim vBegleiteinw As Double
 	Dim vLastfaktorAenderung As Boolean
 	Dim vStartupForm As Integer
+	'Wiedereintrittssperre und alter Text der TextChanged-Routinen von Form5.5
+	Dim ew, ey, fa, fc, fe, fg As Boolean
+	Dim ex, ez, fb, fd, ff, fh As String
+	Dim vF, vF0 As Double
+	Dim NachweisVorher As String
 	''' <summary>
 	''' Until code sets them, the Booleans start False and the Integer above starts at 0.
 	''' </summary>

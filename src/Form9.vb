@@ -11,6 +11,19 @@ Partial Friend Class Form9
 	''' </summary>
 	Dim PrintText() As Zeile
 	Dim x As Double
+	'=====Werte und Texte der Druckroutinen
+	Dim i As Integer
+	Dim vPrtSizeKorr, vxeinh, vx, vx2, vy, vy1, vy2, vlang, länge As Double
+	Dim vStartBreite, vBreitensprung, vBreite As Double
+	Dim anzbr, vAnzL, vanzeige As Short
+	Dim aaufl(11) As Single
+	Dim aFeldname(11), aLang(11), aM(11), aAV(11), aVL(11), aVR(11), adej(11) As String
+	Dim amamo(11), amamlag(11), amimo(11), amimlag(11), amaq(11), amaqla(11), amiq(11), amiqla(11) As String
+	Dim aGFPLagenAufbau(6) As String
+	Dim Typ, vArt, vproduct, vLeiteinwirkung, vBegleit1, vBegleit2, vBegleit3 As String
+	Dim vpNorm, vpNachweis, vpLizenznehmerAdresse, vpjx, vpsig, vpem, vptau, vpeta, vpwzu, vpkrie, vpker As String
+	Dim vpmmax, vpmmin, vpvmax, vpvmin, vpdejm, vpdejk As Double
+	Dim vorsbrei, vorshoh, vorswef, vorssef, vorsszu, vorstef, vorstzu, vorski, vorsbh As String
 	
 	Private Sub MyDoc_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 		'Gets called once for every page that will be printed

@@ -101,6 +101,10 @@ Module Modul1
 	Public DEJmaximal(1) As Double
 	Public DEJKragmaximal(1) As Double
 
+	'TODO Issue 5
+	Sub hauptprogramm()
+	End Sub
+
 	'=====Beiwerte (Form4 SIA, Form28 EN) und Kippen (Form16)
 	Public EtaWF As Double
 	Public EtaWS As Double
@@ -120,6 +124,10 @@ Module Modul1
 	Public aSeff(10) As Double
 	Public aTeff(10) As Double
 	Public aWeff(10) As Double
+	''' <summary>Heights per width row 1..7 of GL24h, BaSH C24 and VH C24 from Form2, compared on Form17.</summary>
+	Public ahGL_24h(7) As Double
+	Public ahBaSH_C24(7) As Double
+	Public ahVH_C24(7) As Double
 	Public Objekt1 As String
 	Public Objekt2 As String
 	Public Objekt3 As String

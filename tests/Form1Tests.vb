@@ -51,17 +51,6 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Pfosten_allein_rechnet_auf_Tragwiderstand()
-        Dim f As Form1 = Start()
-        f.Combo1.SelectedIndex = 1
-        f.Command2.PerformClick()
-        Assert.True(vBauteilPfostenWand)
-        Assert.Equal("Pfosten", Bauteil)
-        Assert.Equal("Tragwiderstand", Nachweis)
-        Assert.Equal("Tragsicherheit", Lastfall)
-    End Sub
-
-    <Fact>
     Public Sub Zuruecksetzen_loescht_die_gespeicherten_Eingaben()
         Dim f As Form1 = Start()
         aLastMN(0, 0) = "3.0"

@@ -1,0 +1,4 @@
+'TODO Skelett
+Friend Class Form4
+	Inherits System.Windows.Forms.Form
+End Class
