@@ -81,6 +81,11 @@ Friend Class Form1
 			gAppTitle = "Bemessen - Holzbemessung"
 		End If
 		Me.Text = gAppTitle
+		Option4.Text = gRes.GetString("errSIA265")
+		Option5.Text = gRes.GetString("errEN_D")
+		Option6.Text = gRes.GetString("errBSENUK")
+		Option7.Text = gRes.GetString("errNAF")
+		Frame4.Text = gRes.GetString("errTragfaehigkeitGebrauchstauglichkeit")
 		Option8.Text = aBauteil(0, Spalte())
 		Option9.Text = aBauteil(1, Spalte())
 		Option10.Text = aBauteil(2, Spalte())
@@ -152,6 +157,8 @@ Friend Class Form1
 	'=====Träger, Sparren, Pfette, Platte
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		Auswahl_Click(Nothing, Nothing)
+		Form25.Show()
+		Me.Visible = False
 	End Sub
 
 	'=====Pfosten allein
@@ -159,22 +166,30 @@ Friend Class Form1
 		BauteilSetzen(3)
 		NachweisSetzen(0)
 		vBauteilPfostenWand = True
+		Form19.Show()
+		Me.Visible = False
 	End Sub
 
 	'=====Wandelement M+N
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
 		BauteilSetzen(4)
 		NachweisSetzen(0)
+		Form32.Show()
+		Me.Visible = False
 	End Sub
 
 	'=====Element V+N
 	Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
 		BauteilSetzen(5)
 		NachweisSetzen(0)
+		Form34.Show()
+		Me.Visible = False
 	End Sub
 
 	'=====Materialwerte
 	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
+		Form30.Show()
+		Me.Visible = False
 	End Sub
 
 	'=====Beenden
