@@ -9,7 +9,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Inherits Component
 
         Private nameValue As String
-        Friend Container As ShapeContainer
+        Friend Parent As ShapeContainer
 
         Public Property Name As String
             Get
@@ -22,7 +22,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         ''' <summary>Redraws the container after a change of the shape.</summary>
         Protected Sub Changed()
-            If Container IsNot Nothing Then Container.Invalidate()
+            If Parent IsNot Nothing Then Parent.Invalidate()
         End Sub
 
         Friend MustOverride Sub Draw(ByVal g As Graphics)
@@ -161,7 +161,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Public Sub AddRange(ByVal shapes As Shape())
             For Each item As Shape In shapes
-                item.Container = owner
+                item.Parent = owner
                 Items.Add(item)
             Next
             owner.Invalidate()
