@@ -5,11 +5,13 @@ Imports System.Drawing.Printing
 Partial Friend Class Form9
 	Inherits System.Windows.Forms.Form
 	Friend WithEvents Label3 As System.Windows.Forms.Label
-	Dim fntStandard, fntNarrow, fntBold As System.Drawing.Font
+	Dim fntStandard As New System.Drawing.Font("Arial", 10)
+	Dim fntNarrow As New System.Drawing.Font("Arial Narrow", 8)
+	Dim fntBold As New System.Drawing.Font("Arial", 10, System.Drawing.FontStyle.Bold)
 	''' <summary>
 	''' Cover sheet entries are filled by index 0 to 10; an empty slot ends printing at that point.
 	''' </summary>
-	Dim PrintText() As Zeile
+	Dim PrintText(10) As Zeile
 	Dim x As Double
 	'=====Werte und Texte der Druckroutinen
 	Dim i As Integer
