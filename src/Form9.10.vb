@@ -51,33 +51,33 @@ Partial Friend Class Form9
 
         ' The main action is a code from 1 to 3; any other code keeps vLeiteinwirkung from an
         ' earlier print.
-        If Val(aqLast(1, 2, 0)) = 1 Then
+        If Val(aqLast(2, 2, 0)) = 1 Then
             vLeiteinwirkung = "Live load"
         End If
 
-        If Val(aqLast(1, 2, 0)) = 2 Then
+        If Val(aqLast(2, 2, 0)) = 2 Then
             vLeiteinwirkung = "Snow "
         End If
 
-        If Val(aqLast(1, 2, 0)) = 3 Then
+        If Val(aqLast(2, 2, 0)) = 3 Then
             vLeiteinwirkung = "Others "
         End If
 
         ' Each side action is a flag that is 1 when set. The three texts are joined with no
         ' separator on the "Side influence" row, so their trailing spaces keep the words apart.
-        If Val(aqLast(1, 2, 1)) = 1 Then
+        If Val(aqLast(2, 2, 1)) = 1 Then
             vBegleit1 = "Live load "
         Else
             vBegleit1 = ""
         End If
 
-        If Val(aqLast(1, 2, 2)) = 1 Then
+        If Val(aqLast(2, 2, 2)) = 1 Then
             vBegleit2 = "Snow "
         Else
             vBegleit2 = ""
         End If
 
-        If Val(aqLast(1, 2, 3)) = 1 Then
+        If Val(aqLast(2, 2, 3)) = 1 Then
             vBegleit3 = "Others"
         Else
             vBegleit3 = ""
