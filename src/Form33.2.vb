@@ -308,7 +308,7 @@ Partial Friend Class Form33
         ' WySchlank now holds the length from Text100 in mm divided by the radius of gyration
         ' sqrt(I_eff / SumA). It is no longer a moment of inertia. Example: a solid 60 mm panel
         ' has i ≈ 17.3 mm, so 3 m gives about 173.
-        SchlankBeiwert = Knickbeiwert(RelativeSchlankheit(vSchlankGeomH, False), False)
+        SchlankBeiwert = Knickbeiwert(RelativeSchlankheit(vSchlankGeomH, True), True)
 
         Label140(3).Text = FormatNumber(SchlankBeiwert * Text400.Text, 2, , , TriState.True)
 

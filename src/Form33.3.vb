@@ -623,7 +623,130 @@ Partial Friend Class Form33
 
     End Sub
 
-    'TODO Issue 10
+    Private Sub Form33_Load(ByVal eventSender As System.Object,
+                                ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+
+        ' vLoadForm bleibt bis zum ersten Activated gesetzt, vStartupForm = 1 sperrt die Textfelder.
+        vLoadForm = True
+        vStartupForm = 1
+        Select Case vNorm
+            Case "SIA"
+                Me.Text = gRes.GetString("errMNInteraktSIA")
+            Case "EN_D"
+                Me.Text = gRes.GetString("errMNInteraktD")
+            Case "EN_UK"
+                Me.Text = gRes.GetString("errMNInteraktUK")
+            Case "EN_F"
+                Me.Text = gRes.GetString("errMNInteraktF")
+        End Select
+        'Druckfestigkeit: Bemessungswert nach SIA (Text10), charakteristischer Wert nach EN (Text11)
+        Text10.Visible = (vNorm = "SIA")
+        Text11.Visible = Not Text10.Visible
+        If vNorm <> "SIA" Then Text301.Visible = True
+
+        'Anzahl Lagen in der Reihenfolge von Combo1_SelectedIndexChanged, Start mit Dreilage
+        Combo1.Items.AddRange(New Object() {"Monolage", "Dreilage", "Fünflage", "Siebenlage"})
+        Combo1.SelectedIndex = 1
+        vAnzahlLagen = 3
+        vDecklage = 0
+
+        'Platten der Materialtabelle (Baustoff 10 bis 13), Start mit GFP individuell
+        Dim i As Short
+        For i = 10 To 13
+            Combo2.Items.Add(vGwBez(i))
+        Next i
+        Combo2.SelectedIndex = 3
+    End Sub
+
+    Private Sub Form33_Activated(ByVal eventSender As System.Object,
+                                ByVal eventArgs As System.EventArgs) Handles Me.Activated
+
+        ' Nur beim ersten Aktivieren: Bemessungswerte aus der Lasteingabe (Form32) und
+        ' Festigkeitsbeiwert aus Form4 (SIA) oder Form28 (EN), dann vordimensionieren.
+        If Not vLoadForm Then Exit Sub
+        Text100.Text = aLastMN(0, 1).ToString   'Knicklänge
+        Text103.Text = aLastMN(0, 2).ToString   'Elementbreite
+        Text13.Text = aLastMN(0, 0).ToString    'Stützweite = Elementhöhe
+        Label200(2).Text = aLastMN(7, 7).ToString
+        Label201(2).Text = aLastMN(7, 9).ToString
+        If vNorm = "SIA" Then
+            Text300.Text = EtaWF
+        Else
+            Text300.Text = vKmod
+        End If
+        vLoadForm = False
+        vStartupForm = 0
+        VorDimWand()
+    End Sub
+
+    Private Sub Check13_CheckStateChanged(ByVal eventSender As System.Object,
+                                ByVal eventArgs As System.EventArgs) Handles Check13.CheckStateChanged
+
+        If IsInitializing Then Return
+        Dim i As Short
+        'Mit oder ohne nachgiebigen Verbund ändern sich die Steifigkeiten: Nachweise ausblenden
+        If vIsPrintingNow = False Then
+            Label27.Visible = False
+            Label28.Visible = False
+            Label29.Visible = False
+            For i = 0 To 6
+                Label140(i).Visible = False
+            Next i
+        End If
+        Command4.Enabled = False   'Anzeigebutton deaktivieren
+        Image1(4).Visible = False
+    End Sub
+
+    Private Sub Combo2_SelectedIndexChanged(ByVal eventSender As System.Object,
+                                ByVal eventArgs As System.EventArgs) Handles Combo2.SelectedIndexChanged
+
+        If IsInitializing Then Return
+        'Rückstellung auf "Auswahl Plattenhersteller" wählt keine Platte
+        If Combo2.SelectedIndex < 0 Then Exit Sub
+        vBaustoffNr = Combo2.SelectedIndex + 10
+        vWahlCombo2 = True
+        'Grundwerte des Rohmaterials aus der Materialtabelle
+        Text3.Text = VGwE(vBaustoffNr)
+        Text4.Text = VGwE90(vBaustoffNr)
+        Text10.Text = VGwfc0d(vBaustoffNr)
+        Text11.Text = VGwfc0k(vBaustoffNr)
+        Text12.Text = VGwG90(vBaustoffNr)
+        If vNorm = "SIA" Then
+            Text6.Text = VGwfmd(vBaustoffNr)
+            Text301.Text = 1
+        Else
+            Text6.Text = VGwfmk(vBaustoffNr)
+            Text301.Text = VGwGammaM(vBaustoffNr)
+        End If
+        SDicke()
+        If vStartupForm = 0 Then VorDimWand()
+    End Sub
+
+    Private Sub Command4_Click(ByVal eventSender As System.Object,
+                                ByVal eventArgs As System.EventArgs) Handles Command4.Click
+
+        'Anzeige mit den Widerständen in Text400/Text401, wie sie stehen
+        vWahlCommand4 = True
+        SRechne(True, True)
+        vWahlCommand4 = False
+    End Sub
+
+    ''' <summary>
+    ''' Vordimensionierung Wand: alle Lagen gleich dick, von der Mindestdicke vGwLam an in
+    ''' mm-Schritten bis 50 mm, bis die Schlankheit höchstens 200 und die Ausnutzung unter 100.5 %
+    ''' ist. Passt keine Dicke, bleiben 50 mm stehen. Dann wird wie mit Command3 gerechnet.
+    ''' </summary>
     Private Sub VorDimWand()
+        Dim i As Short
+        Dim Dicke As Double
+        For Dicke = vGwLam(vBaustoffNr) To 50
+            For i = 0 To vAnzahlLagen - 1
+                Text2(i).Text = Dicke
+            Next i
+            SDicke()
+            SRechne(False, False)
+            If vSchlankGeomH <= 200 And Label140(6).Text < 100.5 Then Exit For
+        Next Dicke
+        Command3_Click(Command3, New System.EventArgs())
     End Sub
 End Class
