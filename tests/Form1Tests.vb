@@ -10,6 +10,14 @@ Public Class Form1Tests
         Return f
     End Function
 
+    ''' <summary>
+    ''' Raises Activated as the window manager does when a form gets the focus; under Xvfb
+    ''' without a window manager nothing else raises it.
+    ''' </summary>
+    Friend Shared Sub Aktivieren(ByVal f As Form)
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub Sprache_waehlt_gRes_und_Texte()
         Dim f As Form1 = Start()
