@@ -87,6 +87,7 @@ Partial Friend Class Form2
         Else
             Iwert = 0
         End If
+        Text2.Text = FormatNumber(Iwert, 0, , , TriState.False) 'erforderliches Trägheitsmoment für Form7
 
 
         'Mittelfeld
@@ -403,7 +404,7 @@ Partial Friend Class Form2
                 Select Case vNorm
                     Case "SIA"
                         Kippbeina = 0.07 * Sqrt(1000 * Kipphalt * hoehe) / vBreite
-                    Case "EN_D", "EN_UK", "NA_F"
+                    Case "EN_D", "EN_UK", "EN_F"
                         ' Relative slenderness sqrt(fmk/σcrit) with σcrit = 0.78·b²·E005/(lef·h),
                         ' where lef = 1000·Kipphalt.
                         Kippbeina = Sqrt((vGwfmk(vBaustoffNr)) / (0.78 * vBreite ^ 2 * vGwE005(vBaustoffNr) / (1000 * Kipphalt * hoehe)))
@@ -412,7 +413,7 @@ Partial Friend Class Form2
                 Select Case vNorm
                     Case "SIA"
                         Kippbeina = 0.06 * Sqrt(1000 * Kipphalt * hoehe) / vBreite
-                    Case "EN_D", "EN_UK", "NA_F"
+                    Case "EN_D", "EN_UK", "EN_F"
                         Kippbeina = Sqrt((vGwfmk(vBaustoffNr)) / (0.78 * vBreite ^ 2 * vGwE005(vBaustoffNr) / (1000 * Kipphalt * hoehe)))
                 End Select
             Case 10, 11, 12, 13 'BSH und OSB
@@ -510,7 +511,7 @@ Partial Friend Class Form2
         Licht_72.Visible = False
 
     End Sub
-    Private Sub Text15_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Text15_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text15.TextChanged
         Dim TextAlt As String
         If IsInitializing Then Exit Sub
         'Befehle nur ausführen, wenn Initialisierung vorbei
@@ -544,7 +545,7 @@ Partial Friend Class Form2
         lichtaus()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         MsgBox("Beiwert Eta w Steifigkeit (übergeordnet) = " & EtaWS & ", vEtawS (lokal) = " & vEtawS)
         MsgBox("Beiwert Eta w Festigkeit (übergeordnet) = " & EtaWF & ", vEtawF (lokal) = " & vEtawF)
         MsgBox("Feuchteklasse = " & Feuchteklasse)
@@ -555,11 +556,295 @@ Partial Friend Class Form2
 
     End Sub
 
-    'TODO Issue 7
+    ''' <summary>
+    ''' Liest das System des Trägers und die Beiwerte von Form4 (SIA) bzw. Form28 (EN). Form2 wird
+    ''' für jede Berechnung neu geladen (Form1.Zuruecksetzen schliesst es).
+    ''' </summary>
+    Private Sub Form2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        Dim i As Integer
+
+        ReDim vKerve(10)
+
+        For i = 1 To AnzF
+            If L(i) > vFLmax Then vFLmax = L(i)
+        Next i
+        vKragLmax = LKrag(1)
+        If LKrag(2) > vKragLmax Then vKragLmax = LKrag(2)
+        Winkel = Math.Cos((Dachneigung * Pi) / 180.0#)
+
+        Select Case vNorm
+            Case "SIA"
+                Text7.Text = EtaWF.ToString
+                Label36.Visible = False
+                Label37.Visible = False
+                Label40.Visible = False
+                Text8.Visible = False
+            Case "EN_D", "EN_UK", "EN_F"
+                Label4.Text = "m,k"
+                Label16.Text = "v,k"
+                Label7.Text = "k"
+                Label8.Text = "mod"
+                Text7.Text = vKmod.ToString
+        End Select
+        vEtawF = CDbl(Text7.Text)
+        vEtawS = EtaWS
+        ' Text15_TextChanged übernimmt den Kriechfaktor und setzt die Ausgabe zurück
+        Text15.Text = vKriechfaktor.ToString
+
+    End Sub
+
+    ''' <summary>
+    ''' Gemeinsamer Ablauf der Baustoffknöpfe: Grundwerte und Beiwerte setzen, bemessen, Licht an.
+    ''' </summary>
+    Private Sub Baustoffwahl(ByVal Nr As Integer, ByVal Gew As String, ByVal Licht As PictureBox)
+
+        vBaustoffNr = Nr
+        vBaustoffGew = Gew
+        Baustoff = vGwBez(vBaustoffNr)
+        ' Bei den manuellen Baustoffen gelten die eingegebenen Grundwerte
+        vManuell = (Nr = 3 Or Nr = 7 Or Nr = 11)
+        If Not vManuell Then
+            Text4.Text = VGwE(Nr).ToString
+            If vNorm = "SIA" Then
+                Text3.Text = VGwfmd(Nr).ToString
+                Text5.Text = VGwfvd(Nr).ToString
+            Else
+                Text3.Text = VGwfmk(Nr).ToString
+                Text5.Text = VGwfvk(Nr).ToString
+                Text8.Text = VGwGammaM(Nr).ToString
+            End If
+        End If
+        If Not IsNumeric(Text7.Text) Then
+            Text7.Text = 0
+        End If
+        If Not IsNumeric(Text8.Text) Then
+            Text8.Text = 0
+        End If
+        ' SIA: Bemessungswerte mal Eta w; EN: charakteristische Werte mal kmod / gamma M
+        If vNorm = "SIA" Then
+            vBeiwertSigma = CDbl(Text7.Text)
+            vkcr = 1
+        Else
+            vBeiwertSigma = CDbl(Text7.Text) / CDbl(Text8.Text)
+            vkcr = 0.67
+        End If
+        vBeiwertTau = vBeiwertSigma
+        Kragarm = (LKrag(1) > 0 Or LKrag(2) > 0) And Check1.Checked
+
+        Initialisierung_Ausgabe()
+        Abschluss_Anzeige()
+        ' Startwerte der zulässigen Spannungen für den ersten Durchgang
+        Array.Clear(ahgew, 0, ahgew.Length)
+        Beiwerte()
+        Bemessung()
+        If ahgew(1) > 500 And Not vZulassung = 854 Then Exit Sub
+
+        Licht.Visible = True
+        Command_06.Enabled = True
+        Command_22.Enabled = True
+        Command_13.Enabled = True
+        Command_33.Enabled = True
+        Command_62.Enabled = True
+        Command_72.Enabled = True
+        ' Höhen für den Vergleich in Form17
+        Select Case Nr
+            Case 1
+                Array.Copy(ahgew, ahVH_C24, 8)
+            Case 4
+                Array.Copy(ahgew, ahBaSH_C24, 8)
+            Case 5
+                Array.Copy(ahgew, ahGL_24h, 8)
+        End Select
+
+    End Sub
+
+    Private Sub Vollholz_C24(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_11.Click
+        Baustoffwahl(1, "VH_C24", Licht_11)
+    End Sub
+
+    Private Sub Vollholz_C16(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_12.Click
+        Baustoffwahl(2, "VH_C16", Licht_12)
+    End Sub
+
+    Private Sub Vollholz_manuell(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_13.Click
+        Baustoffwahl(3, "VH_manuell", Licht_13)
+    End Sub
+
+    Private Sub Balkenschichtholz_C24(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_21.Click
+        Baustoffwahl(4, "BaSH_C24", Licht_21)
+    End Sub
+
+    Private Sub Brettschichtholz_GL24h(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_31.Click
+        Baustoffwahl(5, "GL24h", Licht_31)
+    End Sub
+
+    Private Sub Brettschichtholz_GL28h(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_32.Click
+        Baustoffwahl(6, "GL28h", Licht_32)
+    End Sub
+
+    Private Sub Brettschichtholz_manuell(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_33.Click
+        Baustoffwahl(7, "BSH_manuell", Licht_33)
+    End Sub
+
+    Private Sub KVH_C24(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_41.Click
+        Baustoffwahl(8, "KVH_C24", Licht_41)
+    End Sub
+
+    Private Sub Rahmenbaukanteln_GL20h(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_51.Click
+        Baustoffwahl(9, "Rahmenbaukanteln_GL20h", Licht_51)
+    End Sub
+
+    Private Sub MHP(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_61.Click
+        Baustoffwahl(10, "MHP", Licht_61)
+    End Sub
+
+    Private Sub MHP_manuell(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_62.Click
+        Baustoffwahl(11, "MHP Manuell", Licht_62)
+    End Sub
+
+    Private Sub GFP_Standard(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_71.Click
+        Baustoffwahl(12, "GFP Standard", Licht_71)
+    End Sub
+
+    Private Sub GFP_individuell(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_72.Click
+        Baustoffwahl(13, "GFP individuell", Licht_72)
+    End Sub
+
+    ''' <summary>
+    ''' Prüft den eingegebenen Querschnitt Text21 x Text22 mit den Schnittkräften und Beiwerten der
+    ''' letzten Bemessung, wie eine Zeile der Tabelle.
+    ''' </summary>
+    Private Sub Pruefe_Dimension(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_03.Click
+        Dim vHoehe As Double
+
+        If Val(Text21.Text) * Val(Text22.Text) = 0 Then Exit Sub
+        vBreite = CDbl(Text21.Text)
+        vHoehe = CDbl(Text22.Text)
+
+        vkH = Hoehenbeiwert(vHoehe)
+        If Kippen <> 1 Then
+            vkm = Kippbeiwert(vHoehe)
+        Else
+            vkm = 1
+        End If
+
+        Label42.Text = FormatNumber(vFeldlnge * 1000 / (vWeff / (Text4.Text * (vBreite * vHoehe ^ 3) / 12) * 10 ^ 12), 0, , , TriState.True)
+        Label43.Text = FormatNumber(vMmax / ((vBreite * vHoehe ^ 2) / 6), 1, , , TriState.True)
+        Label44.Text = FormatNumber(Text3.Text * vkm * vkH * vBeiwertSigma, 1, , , TriState.True)
+        Label45.Text = FormatNumber(vVmax / (vHoehe * vBreite) * 1.5, 2, , , TriState.True)
+        Label46.Text = FormatNumber(Text5.Text * vBeiwertTau, 2, , , TriState.True)
+        Label47.Text = FormatNumber(vkm, 2, , , TriState.True)
+        Label48.Text = FormatNumber(vkH, 2, , , TriState.True)
+
+        Label42.Visible = True
+        Label43.Visible = True
+        Label44.Visible = True
+        Label45.Visible = True
+        Label46.Visible = True
+        Label47.Visible = True
+        Label48.Visible = True
+        ' Warnung bei Überschreitung
+        Label1.Visible = CDbl(Label43.Text) > CDbl(Label44.Text)
+        Label2.Visible = CDbl(Label45.Text) > CDbl(Label46.Text)
+
+    End Sub
+
+    ''' <summary>
+    ''' Kippen neu eingeben (Form16, weiter über Form13 zurück). Die Resultate gelten dann nicht mehr.
+    ''' </summary>
+    Private Sub Command_01_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_01.Click
+        Initialisierung_Ausgabe()
+        Pruefe_Dimension_leeren()
+        lichtaus()
+        Me.Visible = False
+        Form16.Show()
+    End Sub
+
+    'Zurück zu den Schnittkräften
+    Private Sub Command_02_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_02.Click
+        Me.Visible = False
+        Form13.Show()
+    End Sub
+
+    'T-Querschnitt
+    Private Sub Command_04_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_04.Click
+        Form7.ShowDialog()
+    End Sub
+
+    'Neue Berechnung
+    Private Sub Command_05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_05.Click
+        Form1.Zuruecksetzen()
+        Form1.Visible = True
+        Me.Close()
+    End Sub
+
+    'Drucken
+    Private Sub Command_06_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_06.Click
+        Me.Visible = False
+        Form9.Show()
+    End Sub
+
+    'Vergleich der Baustoffe
+    Private Sub Command_22_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command_22.Click
+        Me.Visible = False
+        Form17.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Blendet die Resultate der Tabelle aus; Gegenstück zu Form19.Initial.
+    ''' </summary>
     Private Sub Initialisierung_Ausgabe()
+        Dim z As Integer
+        For z = 0 To 6
+            Label21(z).Visible = False
+            Label22(z).Visible = False
+            Label23(z).Visible = False
+            Label24(z).Visible = False
+            Label25(z).Visible = False
+            Label26(z).Visible = False
+            Label28(z).Visible = False
+            Label29(z).Visible = False
+            Label30(z).Visible = False
+        Next z
+        Text2.Text = "0"
+        Command_03.Enabled = False
     End Sub
+
+    ''' <summary>
+    ''' Leert den manuell eingegebenen Querschnitt und blendet seine Resultate aus.
+    ''' </summary>
     Private Sub Pruefe_Dimension_leeren()
+        Text21.Text = ""
+        Text22.Text = ""
+        Label42.Visible = False
+        Label43.Visible = False
+        Label44.Visible = False
+        Label45.Visible = False
+        Label46.Visible = False
+        Label47.Visible = False
+        Label48.Visible = False
+        Label1.Visible = False
+        Label2.Visible = False
     End Sub
+
+    ''' <summary>
+    ''' Alle Lichter aus; Drucken und Vergleich erst wieder nach einer Bemessung (wie Form19.lichtaus).
+    ''' </summary>
     Private Sub lichtaus()
+        Licht_11.Visible = False
+        Licht_12.Visible = False
+        Licht_13.Visible = False
+        Licht_21.Visible = False
+        Licht_31.Visible = False
+        Licht_32.Visible = False
+        Licht_33.Visible = False
+        Licht_41.Visible = False
+        Licht_51.Visible = False
+        Licht_61.Visible = False
+        Licht_62.Visible = False
+        Licht_71.Visible = False
+        Licht_72.Visible = False
+        Command_06.Enabled = False
+        Command_22.Enabled = False
     End Sub
 End Class
