@@ -184,9 +184,9 @@ Friend Class Form17
 
 
         ' Checkbox captions come from vGwBez at load time.
-        Check1.Text = vGwBez(1).ToString
+        Check1.Text = vGwBez(5).ToString
         Check3.Text = vGwBez(4).ToString
-        Check4.Text = vGwBez(5).ToString
+        Check4.Text = vGwBez(1).ToString
 
     End Sub
 

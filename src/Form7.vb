@@ -25,6 +25,7 @@ Friend Class Form7
     Private Sub ptau()
 
         Dim dbtau, dUeberstand, dBreiteOben, dFlaecheOben, dMomentFlaecheOben, dZPlast, dtauF, dtauSteg, dMFld, dVzuMFld As Double
+        dbtau = CDbl(Form2.Text5.Text) 'Schubfestigkeit des gewählten Baustoffs
 
         ' Takes the larger magnitude of the two shear values, times 1000. For 12 and -15 it gives
         ' 15000.
@@ -206,6 +207,7 @@ Friend Class Form7
 	Private Sub Form7_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Text7.Text = My.Forms.Form2.Text2.Text 'dbbrex
 		vEtawF = CDbl(My.Forms.Form2.Text7.Text)
+		If vNorm <> "SIA" Then vEtawF = vEtawF / CDbl(My.Forms.Form2.Text8.Text) 'EN: kmod / gamma M
 	End Sub
 	
     Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
@@ -248,6 +250,7 @@ Friend Class Form7
         Dim iMessage As Integer
         Dim ZVorzeichen As Object
         Dim dBeiwertSigma, dMFld, Z3, A, Zfeld, dMStuetz, dWOben, dWUnten, dSigOben, dSigUnten, dHeff, dMomentFlaecheOben, dBreiteOben, dFlaecheOben As Double
+        dBeiwertSigma = CDbl(Form2.Text3.Text) 'Biegefestigkeit des gewählten Baustoffs
 
         dHeff = CDbl(Text4.Text) + CDbl(Text2.Text)
         dMomentFlaecheOben = CDbl(Text1.Text)
@@ -421,6 +424,13 @@ Friend Class Form7
         End If
         Command2.Enabled = True
 	End Sub
+
+    ''' <summary>
+    ''' Die Skizze rechnet wie das VB6-Formular in Twips; gezeichnet wird mit 15 Twips je Pixel.
+    ''' </summary>
+    Private Sub ShapeContainer1_Paint(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.PaintEventArgs) Handles ShapeContainer1.Paint
+        eventArgs.Graphics.ScaleTransform(1 / 15, 1 / 15)
+    End Sub
 
     Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
 
