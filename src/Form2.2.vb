@@ -640,6 +640,7 @@ Partial Friend Class Form2
         If ahgew(1) > 500 And Not vZulassung = 854 Then Exit Sub
 
         Licht.Visible = True
+        Command_04.Enabled = True
         Command_06.Enabled = True
         Command_22.Enabled = True
         Command_13.Enabled = True
@@ -828,7 +829,8 @@ Partial Friend Class Form2
     End Sub
 
     ''' <summary>
-    ''' Alle Lichter aus; Drucken und Vergleich erst wieder nach einer Bemessung (wie Form19.lichtaus).
+    ''' Alle Lichter aus; T-Querschnitt, Drucken und Vergleich erst wieder nach einer Bemessung (wie
+    ''' Form19.lichtaus).
     ''' </summary>
     Private Sub lichtaus()
         Licht_11.Visible = False
@@ -844,6 +846,7 @@ Partial Friend Class Form2
         Licht_62.Visible = False
         Licht_71.Visible = False
         Licht_72.Visible = False
+        Command_04.Enabled = False
         Command_06.Enabled = False
         Command_22.Enabled = False
     End Sub
