@@ -558,7 +558,7 @@ Partial Friend Class Form2
 
     ''' <summary>
     ''' Liest das System des Trägers und die Beiwerte von Form4 (SIA) bzw. Form28 (EN). Form2 wird
-    ''' für jede Berechnung neu geladen (Form1.Zuruecksetzen schliesst es).
+    ''' für jede Berechnung neu geladen (Neue Berechnung schliesst es).
     ''' </summary>
     Private Sub Form2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
