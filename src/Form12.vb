@@ -4,6 +4,8 @@ Partial Friend Class Form12
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		' The form has no control box, so this button is the window's own way to close.
 		Me.Close()
+		' Form9 hid itself before showing this form.
+		If Application.OpenForms.OfType(Of Form9)().Any() Then Form9.Visible = True
 	End Sub
 
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click

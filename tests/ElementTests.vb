@@ -77,4 +77,15 @@ Public Class ElementTests
         e.Command2.PerformClick()
         Assert.True(f.Visible)
     End Sub
+
+    <Fact>
+    Public Sub Produktinfo_Zurueck_zeigt_das_Druckmenue_wieder()
+        Dim d As Form9 = Global.Bemessen.My.MyProject.Forms.Form9
+        d.Show()
+        d.Visible = False
+        Global.Bemessen.My.MyProject.Forms.Form12.Show()
+        Global.Bemessen.My.MyProject.Forms.Form12.Command1.PerformClick()
+        Assert.True(d.Visible)
+        d.Close()
+    End Sub
 End Class
