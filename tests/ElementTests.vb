@@ -2,11 +2,6 @@ Imports System.Reflection
 
 Public Class ElementTests
 
-    ''' <summary>Raises Activated as a window manager would on showing the form; Xvfb has none.</summary>
-    Private Shared Sub Aktivieren(ByVal f As Form)
-        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Clicks the button, accepts every message box it shows and returns their texts.</summary>
     Private Shared Function Meldungen(ByVal vKnopf As Button) As List(Of String)
         Dim vTexte As New List(Of String)
@@ -49,7 +44,7 @@ Public Class ElementTests
         f.Option5.Checked = True
         f.Command4.PerformClick()
         e = Global.Bemessen.My.MyProject.Forms.Form34
-        Aktivieren(e)
+        Form1Tests.Aktivieren(e)
         Assert.Equal("3", e.Text1.Text)
         e.Command1.PerformClick()
         ' EN_D: dead load 0.9, wind leading 1.5, other load accompanying 1.5; wind gives KLED 4.
