@@ -62,6 +62,7 @@ Friend Class Form1
 	End Function
 
 	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		Materialtabelle()
 		Sprache_Click(Nothing, Nothing)
 	End Sub
 

@@ -163,4 +163,37 @@ Module Modul1
 	Public VGwG005(13) As Double
 	Public VGwG90(13) As Double
 	Public VGwGammaM(13) As Double
+
+	'Füllt die Materialtabelle beim Start (Form1_Load), Baustoff 1..13 in der Reihenfolge von Form9:
+	'VH_C24, VH_C16, VH_manuell, BaSH_C24, GL24h, GL28h, BSH_manuell, KVH_C24, Rahmenbaukanteln_GL20h,
+	'MHP, MHP Manuell, GFP Standard, GFP individuell. Breiten und Höhen in mm, alle Werte in N/mm².
+	'SIA 265: Bemessungswerte fd; EN 338 (C), EN 14080 (GL): charakteristische Werte, gamma_M nach
+	'EN 1995-1-1. f v,h,k ist der Rollschub, G 90 der Rollschubmodul. Die manuellen Baustoffe (3, 7, 11)
+	'tragen die Werte ihrer Grundklasse, MHP und GFP die ihrer Lamellen C24.
+	Sub Materialtabelle()
+		Dim i As Short
+		For i = 1 To 13
+			vGwBez(i) = Choose(i, "VH C24", "VH C16", "VH manuell", "BaSH C24", "GL24h", "GL28h", "BSH manuell", "KVH C24", "Rahmenbaukanteln GL20h", "MHP", "MHP manuell", "GFP Standard", "GFP individuell")
+			vGwBmin(i) = Choose(i, 100, 100, 100, 100, 100, 100, 100, 100, 60, 1000, 1000, 1000, 1000)
+			vGwBSprung(i) = Choose(i, 20, 20, 20, 20, 20, 20, 20, 20, 20, 0, 0, 0, 0)
+			vGwBAnz(i) = Choose(i, 7, 7, 7, 7, 7, 7, 7, 4, 4, 1, 1, 1, 1)
+			vGwLam(i) = Choose(i, 20, 20, 20, 20, 40, 40, 40, 20, 20, 1, 1, 20, 20)
+			vGwHmin(i) = Choose(i, 100, 100, 100, 100, 120, 120, 120, 100, 120, 12, 12, 60, 60)
+			VGwHmax(i) = Choose(i, 280, 280, 280, 280, 1200, 1200, 1200, 240, 240, 60, 60, 500, 500)
+			VGwfmd(i) = Choose(i, 14, 9.4, 14, 14, 16, 18.6, 16, 14, 13.3, 14, 14, 14, 14)
+			VGwfvd(i) = Choose(i, 1.5, 1.1, 1.5, 1.5, 1.8, 2.1, 1.8, 1.5, 1.8, 1.5, 1.5, 1.5, 1.5)
+			VGwfvhkd(i) = Choose(i, 0.5, 0.5, 0.5, 0.5, 0.8, 0.8, 0.8, 0.5, 0.8, 0.5, 0.5, 0.5, 0.5)
+			VGwfc0d(i) = Choose(i, 12, 10, 12, 12, 16, 18.6, 16, 12, 13.3, 12, 12, 12, 12)
+			VGwfmk(i) = Choose(i, 24, 16, 24, 24, 24, 28, 24, 24, 20, 24, 24, 24, 24)
+			VGwfvk(i) = Choose(i, 4, 3.2, 4, 4, 3.5, 3.5, 3.5, 4, 3.5, 4, 4, 4, 4)
+			VGwfvhkk(i) = Choose(i, 0.8, 0.8, 0.8, 0.8, 1.2, 1.2, 1.2, 0.8, 1.2, 0.8, 0.8, 0.8, 0.8)
+			VGwfc0k(i) = Choose(i, 21, 17, 21, 21, 24, 28, 24, 21, 20, 21, 21, 21, 21)
+			VGwE(i) = Choose(i, 11000, 8000, 11000, 11000, 11500, 12600, 11500, 11000, 8400, 11000, 11000, 11000, 11000)
+			VGwE90(i) = Choose(i, 370, 270, 370, 370, 300, 300, 300, 370, 300, 370, 370, 370, 370)
+			VGwE005(i) = Choose(i, 7400, 5400, 7400, 7400, 9600, 10500, 9600, 7400, 7000, 7400, 7400, 7400, 7400)
+			VGwG005(i) = Choose(i, 460, 340, 460, 460, 540, 540, 540, 460, 540, 460, 460, 460, 460)
+			VGwG90(i) = Choose(i, 69, 50, 69, 69, 65, 65, 65, 69, 65, 50, 50, 50, 50)
+			VGwGammaM(i) = Choose(i, 1.3, 1.3, 1.3, 1.3, 1.25, 1.25, 1.25, 1.3, 1.25, 1.2, 1.2, 1.25, 1.25)
+		Next i
+	End Sub
 End Module
