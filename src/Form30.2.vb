@@ -161,7 +161,7 @@ Partial Friend Class Form30
 					Label10(0).Text = "G 005"
 					Label11(0).Text = "G 90"
 					Label12(0).ForeColor = System.Drawing.ColorTranslator.FromOle(&H808080)
-					Label12(0).Text = "Largeuer mini"
+					Label12(0).Text = "Largeur mini"
 					Label13(0).Text = "Entraxe"
 					Label14(0).Text = "nbrs largeurs"
 					Label15(0).Text = "Hauteur mini poutre"
