@@ -4,21 +4,9 @@
 ''' </summary>
 Public Class SectionTests
 
-    ''' <summary>Werte der Materialtabelle, solange Modul1.Materialtabelle sie nicht füllt.</summary>
-    Private Shared Sub Tabelle()
-        If vGwBAnz(1) > 0 Then Exit Sub
-        For Each n As Integer In {1, 4, 5}
-            vGwBez(n) = {"", "VH C24", "", "", "BaSH C24", "GL24h"}(n)
-            vGwBmin(n) = 100 : vGwBAnz(n) = 7 : vGwBSprung(n) = 20 : vGwLam(n) = If(n = 1, 20, 40)
-            VGwfmd(n) = If(n = 1, 14, 16) : VGwfvd(n) = 1.5 : VGwE(n) = 11000
-            VGwfmk(n) = 24 : VGwfvk(n) = If(n = 1, 4, 3.5) : VGwE005(n) = If(n = 1, 7400, 9400) : VGwGammaM(n) = If(n = 1, 1.3, 1.25)
-        Next
-    End Sub
-
     ''' <summary>Öffnet Form2 neu, wie Form13s Knopf es tut, mit den Resultaten des Trägers.</summary>
     Private Shared Function Oeffnen(ByVal vN As String, ByVal vNachweis As String) As Form2
         Form1Tests.Start()
-        Tabelle()
         vNorm = vN
         Nachweis = vNachweis
         GB = 1 : AnzF = 1 : L(1) = 5 : LKrag(1) = 0 : LKrag(2) = 0 : Dachneigung = 0 : Kippen = 1
