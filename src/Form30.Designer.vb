@@ -1762,6 +1762,7 @@ Partial Friend Class Form30
         'Form30
         '
         Me.ControlBox = False
+        Me.Text = "SIA 265 / EN 338 / EN 14080"
         Me.ClientSize = New System.Drawing.Size(1240, 352)
         Me.Controls.Add(Me.Command1)
         Me.Controls.Add(Me.Label1)
@@ -1958,7 +1959,6 @@ Partial Friend Class Form30
         Me.MinimizeBox = False
         Me.Name = "Form30"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "SIA 265 / EN 338 / EN 14080"
         CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
