@@ -221,7 +221,7 @@ Friend Class Form1
 				AnzL, LFeld, LTyp, LArt, LWert1, LWert2, LLage, LBreite, LEingWert1, LEingWert2, LLastfaktor, LKled,
 				L, LKrag, S, M, Phi, VL, VR, AV, MKrag, Mmax, Mmin, Vmax, Vmin, xMmax, xMmin, xVmax, xVmin,
 				MmaxKrag, MminKrag, VmaxKrag, VminKrag, xMmaxKrag, xMminKrag, xVmaxKrag, xVminKrag, DEJ, DEJKrag,
-				Mmaximal, Mminimal, Vmaximal, Vminimal, DEJmaximal, DEJKragmaximal, GFPAufbau, GFPLagen}
+				Mmaximal, Mminimal, Vmaximal, Vminimal, DEJmaximal, DEJKragmaximal, GFPAufbau, GFPLagen, ahVH_C24, ahBaSH_C24, ahGL_24h}
 			Array.Clear(vFeld, 0, vFeld.Length)
 		Next vFeld
 		AnzF = 0
