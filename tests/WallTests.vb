@@ -29,34 +29,17 @@ Public Class WallTests
         End Try
     End Sub
 
-    ''' <summary>Material 13 (GFP individuell) of the material table and the SIA / EN factors.</summary>
-    Private Shared Sub Grundwerte()
-        For i As Integer = 10 To 13
-            vGwBez(i) = "Platte " & i
-        Next
-        vGwLam(13) = 10
-        VGwE(13) = 11000
-        VGwE90(13) = 370
-        VGwG90(13) = 50
-        VGwfmd(13) = 14
-        VGwfc0d(13) = 12.5
-        VGwfmk(13) = 24
-        VGwfc0k(13) = 21
-        VGwGammaM(13) = 1.25
+    ''' <summary>The factors as Form4 (SIA) and Form28 (EN) set them.</summary>
+    Private Shared Sub Beiwerte()
         EtaWF = 1
         vKmod = 0.9
-    End Sub
-
-    ''' <summary>Raises Activated, which Xvfb without a window manager never sends.</summary>
-    Friend Shared Sub Aktivieren(ByVal f As Form)
-        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
-        Application.DoEvents()
     End Sub
 
     Private Shared Function Wand() As Form33
         Dim f As Form33 = Global.Bemessen.My.MyProject.Forms.Form33
         f.Show()
-        Aktivieren(f)
+        Form1Tests.Aktivieren(f)
+        Application.DoEvents()
         Return f
     End Function
 
@@ -82,8 +65,8 @@ Public Class WallTests
         Assert.True(Global.Bemessen.My.MyProject.Forms.Form4.Visible)
         Global.Bemessen.My.MyProject.Forms.Form4.Close()
 
-        ' Factors as Form4 sets them, then Form33 as Form4 opens it.
-        Grundwerte()
+        ' Factors as Form4 sets them, then Form33 as Form4 opens it, with material 13 (GFP individuell).
+        Beiwerte()
         Dim f As Form33 = Wand()
         Assert.Equal(gRes.GetString("errMNInteraktSIA"), f.Text)
         Assert.Equal(54.0, CDbl(f.Label200(2).Text))
@@ -93,9 +76,9 @@ Public Class WallTests
         ' By hand, layers 30/20/30 mm with vertical face layers and no composite action:
         ' I = 2·(1000·30³/12 + 1000·30·25²) = 42.0e6 mm⁴, A* = 1000·(30 + 20·370/11000 + 30) = 60673 mm²,
         ' i = 26.31 mm, λ = 3000 / 26.31 = 114.0, λrel = 114.0 / 62.83 = 1.815, kc = 0.285 (βc = 0.1);
-        ' fc,0,d,eff = 12.5·60673/80000 = 9.48, fm,d,eff = 14·42.0/42.67 = 13.78 N/mm²;
+        ' fc,0,d,eff = 12·60673/80000 = 9.10, fm,d,eff = 14·42.0/42.67 = 13.78 N/mm²;
         ' σc = 54000/80000 = 0.675, σm = 6·1.35e6/(1000·80²) = 1.266 N/mm²;
-        ' 0.675/(0.285·9.48) + 1.266/13.78 = 0.250 + 0.092 = 34 %.
+        ' 0.675/(0.285·9.10) + 1.266/13.78 = 0.260 + 0.092 = 35 %.
         f.Check13.CheckState = CheckState.Unchecked
         Assert.False(f.Label140(6).Visible)
         f.Text2(0).Text = "30"
@@ -103,9 +86,9 @@ Public Class WallTests
         f.Text2(2).Text = "30"
         f.Command3.PerformClick()
         Assert.Equal(80.0, CDbl(f.Label140(1).Text))
-        Assert.Equal(9.5, CDbl(f.Text400.Text))
-        Assert.InRange(CDbl(f.Label140(3).Text), 2.69, 2.72)
-        Assert.InRange(CDbl(f.Label140(6).Text), 33, 35)
+        Assert.Equal(9.1, CDbl(f.Text400.Text))
+        Assert.InRange(CDbl(f.Label140(3).Text), 2.58, 2.62)
+        Assert.InRange(CDbl(f.Label140(6).Text), 34, 36)
         Assert.Equal(New Double() {30, 20, 30, 0, 0, 0, 0, 3, 80}, GFPAufbau)
         Assert.True(f.Command11.Enabled)
 
@@ -133,8 +116,8 @@ Public Class WallTests
     Public Sub Lagenzahl_und_Decklage_dimensionieren_neu()
         Dim f1 As Form1 = Form1Tests.Start()
         f1.Option5.Checked = True
-        Grundwerte()
-        Lasten(60, 1.5)
+        Beiwerte()
+        Lasten(500, 8)
         Dim f As Form33 = Wand()
         Assert.Equal(gRes.GetString("errMNInteraktD"), f.Text)
         Assert.True(f.Text301.Visible)
@@ -174,7 +157,7 @@ Public Class WallTests
     Public Sub Vordimensionierung_ohne_passende_Dicke_bleibt_bei_50_mm()
         Dim f1 As Form1 = Form1Tests.Start()
         f1.Option4.Checked = True
-        Grundwerte()
+        Beiwerte()
         Lasten(5000, 0)
         Dim f As Form33 = Nothing
         Meldungen.Clear()
@@ -210,7 +193,7 @@ Public Class WallTests
     Public Sub Druck_auf_den_Drucker_und_zurueck_zu_Form1()
         Dim f1 As Form1 = Form1Tests.Start()
         f1.Option4.Checked = True
-        Grundwerte()
+        Beiwerte()
         Lasten(54, 1.35)
         Dim f As Form33 = Wand()
         ' The freeware refuses to print.
