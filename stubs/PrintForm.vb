@@ -26,10 +26,13 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Sub Print(ByVal printedForm As Form, ByVal printFormOption As PrintOption)
             Dim area As Size = printedForm.ClientSize
             Using image As New Bitmap(area.Width, area.Height)
-                printedForm.DrawToBitmap(image, New Rectangle(Point.Empty, area))
+                DrawWithChildren(printedForm, image, Point.Empty)
                 Using document As New PrintDocument()
                     document.DocumentName = DocumentName
-                    If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
+                    If PrinterSettings IsNot Nothing Then
+                        document.PrinterSettings = PrinterSettings
+                        document.DefaultPageSettings.Landscape = PrinterSettings.DefaultPageSettings.Landscape
+                    End If
                     If PrintAction = PrintAction.PrintToFile AndAlso PrintFileName IsNot Nothing Then
                         document.PrinterSettings.PrintToFile = True
                         document.PrinterSettings.PrintFileName = PrintFileName
@@ -44,6 +47,20 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                     document.Print()
                 End Using
             End Using
+        End Sub
+
+        ''' <summary>Draws the control, then its visible children back to front (Mono's DrawToBitmap paints the control alone).</summary>
+        Private Shared Sub DrawWithChildren(ByVal c As Control, ByVal image As Bitmap, ByVal at As Point)
+            Using part As New Bitmap(Math.Max(1, c.Width), Math.Max(1, c.Height))
+                c.DrawToBitmap(part, New Rectangle(Point.Empty, part.Size))
+                Using g As Graphics = Graphics.FromImage(image)
+                    g.DrawImageUnscaled(part, at)
+                End Using
+            End Using
+            For index As Integer = c.Controls.Count - 1 To 0 Step -1
+                Dim child As Control = c.Controls(index)
+                If child.Visible Then DrawWithChildren(child, image, New Point(at.X + child.Left, at.Y + child.Top))
+            Next
         End Sub
     End Class
 End Namespace
