@@ -101,8 +101,37 @@ Module Modul1
 	Public DEJmaximal(1) As Double
 	Public DEJKragmaximal(1) As Double
 
-	'TODO Issue 5
+	'=====Statik des Trägers der Lastgruppe GB (aufgerufen von Form5)
 	Sub hauptprogramm()
+		Dim i, k As Short
+		'Berechnung macht aus einem Kragarm (2) ein Gelenk (0), daher RL und RR sichern
+		Dim vRL As Short = RL
+		Dim vRR As Short = RR
+		Call Berechnung()
+		RL = vRL
+		RR = vRR
+		Call maxSchnittkraftFeld()
+		For k = 1 To 2
+			If LKrag(k) > 0 Then
+				Call maxSchnittkraftKragarm(k)
+				DEJKrag(GB, k) = DEJKragarm(k)
+			Else
+				'ohne Kragarm die Werte eines früheren Laufs löschen
+				MmaxKrag(GB, k) = 0
+				MminKrag(GB, k) = 0
+				VmaxKrag(GB, k) = 0
+				VminKrag(GB, k) = 0
+				xMmaxKrag(GB, k) = 0
+				xMminKrag(GB, k) = 0
+				xVmaxKrag(GB, k) = 0
+				xVminKrag(GB, k) = 0
+				DEJKrag(GB, k) = 0
+			End If
+		Next k
+		For i = 1 To AnzF
+			DEJ(GB, i) = DEJFeld(i)
+		Next i
+		Call Bemessungswerte()
 	End Sub
 
 	'=====Beiwerte (Form4 SIA, Form28 EN) und Kippen (Form16)
