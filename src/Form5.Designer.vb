@@ -204,7 +204,7 @@ Partial Class Form5
 		'
 		'Label6
 		'
-		Me.Label6.Location = New System.Drawing.Point(640, 84)
+		Me.Label6.Location = New System.Drawing.Point(652, 84)
 		Me.Label6.Name = "Label6"
 		Me.Label6.Size = New System.Drawing.Size(66, 30)
 		Me.Label6.TabIndex = 12
@@ -213,7 +213,7 @@ Partial Class Form5
 		'
 		'Label10
 		'
-		Me.Label10.Location = New System.Drawing.Point(712, 84)
+		Me.Label10.Location = New System.Drawing.Point(724, 84)
 		Me.Label10.Name = "Label10"
 		Me.Label10.Size = New System.Drawing.Size(54, 30)
 		Me.Label10.TabIndex = 13
@@ -221,16 +221,16 @@ Partial Class Form5
 		'
 		'Label11
 		'
-		Me.Label11.Location = New System.Drawing.Point(768, 84)
+		Me.Label11.Location = New System.Drawing.Point(770, 84)
 		Me.Label11.Name = "Label11"
-		Me.Label11.Size = New System.Drawing.Size(64, 30)
+		Me.Label11.Size = New System.Drawing.Size(80, 30)
 		Me.Label11.TabIndex = 14
-		Me.Label11.Text = "Bemessungs-wert [kN/m]"
+		Me.Label11.Text = "Bemessungswert [kN/m]"
 		Me.Label11.TextAlign = System.Drawing.ContentAlignment.TopRight
 		'
 		'Label12
 		'
-		Me.Label12.Location = New System.Drawing.Point(838, 84)
+		Me.Label12.Location = New System.Drawing.Point(862, 84)
 		Me.Label12.Name = "Label12"
 		Me.Label12.Size = New System.Drawing.Size(160, 30)
 		Me.Label12.TabIndex = 15
@@ -267,15 +267,15 @@ Partial Class Form5
 		Me.Frame2.Controls.Add(Me.Option5)
 		Me.Frame2.Location = New System.Drawing.Point(506, 110)
 		Me.Frame2.Name = "Frame2"
-		Me.Frame2.Size = New System.Drawing.Size(130, 38)
+		Me.Frame2.Size = New System.Drawing.Size(140, 38)
 		Me.Frame2.TabIndex = 19
 		Me.Frame2.Enabled = False
 		'
 		'Option4
 		'
-		Me.Option4.Location = New System.Drawing.Point(8, 14)
+		Me.Option4.Location = New System.Drawing.Point(6, 14)
 		Me.Option4.Name = "Option4"
-		Me.Option4.Size = New System.Drawing.Size(58, 20)
+		Me.Option4.Size = New System.Drawing.Size(66, 20)
 		Me.Option4.TabIndex = 20
 		Me.Option4.Text = "kN/m2"
 		Me.Option4.UseVisualStyleBackColor = True
@@ -283,16 +283,16 @@ Partial Class Form5
 		'
 		'Option5
 		'
-		Me.Option5.Location = New System.Drawing.Point(66, 14)
+		Me.Option5.Location = New System.Drawing.Point(72, 14)
 		Me.Option5.Name = "Option5"
-		Me.Option5.Size = New System.Drawing.Size(58, 20)
+		Me.Option5.Size = New System.Drawing.Size(62, 20)
 		Me.Option5.TabIndex = 21
 		Me.Option5.Text = "kN/m"
 		Me.Option5.UseVisualStyleBackColor = True
 		'
 		'Label5
 		'
-		Me.Label5.Location = New System.Drawing.Point(640, 124)
+		Me.Label5.Location = New System.Drawing.Point(652, 124)
 		Me.Label5.Name = "Label5"
 		Me.Label5.Size = New System.Drawing.Size(66, 20)
 		Me.Label5.TabIndex = 22
@@ -301,7 +301,7 @@ Partial Class Form5
 		'
 		'Text11
 		'
-		Me.Text11.Location = New System.Drawing.Point(712, 122)
+		Me.Text11.Location = New System.Drawing.Point(724, 122)
 		Me.Text11.Name = "Text11"
 		Me.Text11.Size = New System.Drawing.Size(50, 20)
 		Me.Text11.TabIndex = 23
@@ -309,9 +309,9 @@ Partial Class Form5
 		'
 		'Label34
 		'
-		Me.Label34.Location = New System.Drawing.Point(768, 124)
+		Me.Label34.Location = New System.Drawing.Point(780, 124)
 		Me.Label34.Name = "Label34"
-		Me.Label34.Size = New System.Drawing.Size(64, 20)
+		Me.Label34.Size = New System.Drawing.Size(70, 20)
 		Me.Label34.TabIndex = 24
 		Me.Label34.Text = "0.00"
 		Me.Label34.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -347,15 +347,15 @@ Partial Class Form5
 		Me.Frame3.Controls.Add(Me.Option7)
 		Me.Frame3.Location = New System.Drawing.Point(506, 156)
 		Me.Frame3.Name = "Frame3"
-		Me.Frame3.Size = New System.Drawing.Size(130, 38)
+		Me.Frame3.Size = New System.Drawing.Size(140, 38)
 		Me.Frame3.TabIndex = 28
 		Me.Frame3.Enabled = False
 		'
 		'Option6
 		'
-		Me.Option6.Location = New System.Drawing.Point(8, 14)
+		Me.Option6.Location = New System.Drawing.Point(6, 14)
 		Me.Option6.Name = "Option6"
-		Me.Option6.Size = New System.Drawing.Size(58, 20)
+		Me.Option6.Size = New System.Drawing.Size(66, 20)
 		Me.Option6.TabIndex = 29
 		Me.Option6.Text = "kN/m2"
 		Me.Option6.UseVisualStyleBackColor = True
@@ -363,16 +363,16 @@ Partial Class Form5
 		'
 		'Option7
 		'
-		Me.Option7.Location = New System.Drawing.Point(66, 14)
+		Me.Option7.Location = New System.Drawing.Point(72, 14)
 		Me.Option7.Name = "Option7"
-		Me.Option7.Size = New System.Drawing.Size(58, 20)
+		Me.Option7.Size = New System.Drawing.Size(62, 20)
 		Me.Option7.TabIndex = 30
 		Me.Option7.Text = "kN/m"
 		Me.Option7.UseVisualStyleBackColor = True
 		'
 		'Label7
 		'
-		Me.Label7.Location = New System.Drawing.Point(640, 170)
+		Me.Label7.Location = New System.Drawing.Point(652, 170)
 		Me.Label7.Name = "Label7"
 		Me.Label7.Size = New System.Drawing.Size(66, 20)
 		Me.Label7.TabIndex = 31
@@ -381,7 +381,7 @@ Partial Class Form5
 		'
 		'Text12
 		'
-		Me.Text12.Location = New System.Drawing.Point(712, 168)
+		Me.Text12.Location = New System.Drawing.Point(724, 168)
 		Me.Text12.Name = "Text12"
 		Me.Text12.Size = New System.Drawing.Size(50, 20)
 		Me.Text12.TabIndex = 32
@@ -389,9 +389,9 @@ Partial Class Form5
 		'
 		'Label35
 		'
-		Me.Label35.Location = New System.Drawing.Point(768, 170)
+		Me.Label35.Location = New System.Drawing.Point(780, 170)
 		Me.Label35.Name = "Label35"
-		Me.Label35.Size = New System.Drawing.Size(64, 20)
+		Me.Label35.Size = New System.Drawing.Size(70, 20)
 		Me.Label35.TabIndex = 33
 		Me.Label35.Text = "0.00"
 		Me.Label35.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -435,15 +435,15 @@ Partial Class Form5
 		Me.Frame4.Controls.Add(Me.Option9)
 		Me.Frame4.Location = New System.Drawing.Point(506, 202)
 		Me.Frame4.Name = "Frame4"
-		Me.Frame4.Size = New System.Drawing.Size(130, 38)
+		Me.Frame4.Size = New System.Drawing.Size(140, 38)
 		Me.Frame4.TabIndex = 38
 		Me.Frame4.Enabled = False
 		'
 		'Option8
 		'
-		Me.Option8.Location = New System.Drawing.Point(8, 14)
+		Me.Option8.Location = New System.Drawing.Point(6, 14)
 		Me.Option8.Name = "Option8"
-		Me.Option8.Size = New System.Drawing.Size(58, 20)
+		Me.Option8.Size = New System.Drawing.Size(66, 20)
 		Me.Option8.TabIndex = 39
 		Me.Option8.Text = "kN/m2"
 		Me.Option8.UseVisualStyleBackColor = True
@@ -451,16 +451,16 @@ Partial Class Form5
 		'
 		'Option9
 		'
-		Me.Option9.Location = New System.Drawing.Point(66, 14)
+		Me.Option9.Location = New System.Drawing.Point(72, 14)
 		Me.Option9.Name = "Option9"
-		Me.Option9.Size = New System.Drawing.Size(58, 20)
+		Me.Option9.Size = New System.Drawing.Size(62, 20)
 		Me.Option9.TabIndex = 40
 		Me.Option9.Text = "kN/m"
 		Me.Option9.UseVisualStyleBackColor = True
 		'
 		'Label9
 		'
-		Me.Label9.Location = New System.Drawing.Point(640, 216)
+		Me.Label9.Location = New System.Drawing.Point(652, 216)
 		Me.Label9.Name = "Label9"
 		Me.Label9.Size = New System.Drawing.Size(66, 20)
 		Me.Label9.TabIndex = 41
@@ -469,7 +469,7 @@ Partial Class Form5
 		'
 		'Text14
 		'
-		Me.Text14.Location = New System.Drawing.Point(712, 214)
+		Me.Text14.Location = New System.Drawing.Point(724, 214)
 		Me.Text14.Name = "Text14"
 		Me.Text14.Size = New System.Drawing.Size(50, 20)
 		Me.Text14.TabIndex = 42
@@ -477,16 +477,16 @@ Partial Class Form5
 		'
 		'Label36
 		'
-		Me.Label36.Location = New System.Drawing.Point(768, 216)
+		Me.Label36.Location = New System.Drawing.Point(780, 216)
 		Me.Label36.Name = "Label36"
-		Me.Label36.Size = New System.Drawing.Size(64, 20)
+		Me.Label36.Size = New System.Drawing.Size(70, 20)
 		Me.Label36.TabIndex = 43
 		Me.Label36.Text = "0.00"
 		Me.Label36.TextAlign = System.Drawing.ContentAlignment.TopRight
 		'
 		'Option1
 		'
-		Me.Option1.Location = New System.Drawing.Point(838, 214)
+		Me.Option1.Location = New System.Drawing.Point(862, 214)
 		Me.Option1.Name = "Option1"
 		Me.Option1.Size = New System.Drawing.Size(74, 20)
 		Me.Option1.TabIndex = 44
@@ -496,7 +496,7 @@ Partial Class Form5
 		'
 		'Check1
 		'
-		Me.Check1.Location = New System.Drawing.Point(914, 214)
+		Me.Check1.Location = New System.Drawing.Point(938, 214)
 		Me.Check1.Name = "Check1"
 		Me.Check1.Size = New System.Drawing.Size(90, 20)
 		Me.Check1.TabIndex = 45
@@ -584,15 +584,15 @@ Partial Class Form5
 		Me.Frame5.Controls.Add(Me.Option11)
 		Me.Frame5.Location = New System.Drawing.Point(506, 248)
 		Me.Frame5.Name = "Frame5"
-		Me.Frame5.Size = New System.Drawing.Size(130, 38)
+		Me.Frame5.Size = New System.Drawing.Size(140, 38)
 		Me.Frame5.TabIndex = 55
 		Me.Frame5.Enabled = False
 		'
 		'Option10
 		'
-		Me.Option10.Location = New System.Drawing.Point(8, 14)
+		Me.Option10.Location = New System.Drawing.Point(6, 14)
 		Me.Option10.Name = "Option10"
-		Me.Option10.Size = New System.Drawing.Size(58, 20)
+		Me.Option10.Size = New System.Drawing.Size(66, 20)
 		Me.Option10.TabIndex = 56
 		Me.Option10.Text = "kN/m2"
 		Me.Option10.UseVisualStyleBackColor = True
@@ -600,16 +600,16 @@ Partial Class Form5
 		'
 		'Option11
 		'
-		Me.Option11.Location = New System.Drawing.Point(66, 14)
+		Me.Option11.Location = New System.Drawing.Point(72, 14)
 		Me.Option11.Name = "Option11"
-		Me.Option11.Size = New System.Drawing.Size(58, 20)
+		Me.Option11.Size = New System.Drawing.Size(62, 20)
 		Me.Option11.TabIndex = 57
 		Me.Option11.Text = "kN/m"
 		Me.Option11.UseVisualStyleBackColor = True
 		'
 		'Label32
 		'
-		Me.Label32.Location = New System.Drawing.Point(640, 262)
+		Me.Label32.Location = New System.Drawing.Point(652, 262)
 		Me.Label32.Name = "Label32"
 		Me.Label32.Size = New System.Drawing.Size(66, 20)
 		Me.Label32.TabIndex = 58
@@ -618,7 +618,7 @@ Partial Class Form5
 		'
 		'Text15
 		'
-		Me.Text15.Location = New System.Drawing.Point(712, 260)
+		Me.Text15.Location = New System.Drawing.Point(724, 260)
 		Me.Text15.Name = "Text15"
 		Me.Text15.Size = New System.Drawing.Size(50, 20)
 		Me.Text15.TabIndex = 59
@@ -626,16 +626,16 @@ Partial Class Form5
 		'
 		'Label37
 		'
-		Me.Label37.Location = New System.Drawing.Point(768, 262)
+		Me.Label37.Location = New System.Drawing.Point(780, 262)
 		Me.Label37.Name = "Label37"
-		Me.Label37.Size = New System.Drawing.Size(64, 20)
+		Me.Label37.Size = New System.Drawing.Size(70, 20)
 		Me.Label37.TabIndex = 60
 		Me.Label37.Text = "0.00"
 		Me.Label37.TextAlign = System.Drawing.ContentAlignment.TopRight
 		'
 		'Option2
 		'
-		Me.Option2.Location = New System.Drawing.Point(838, 260)
+		Me.Option2.Location = New System.Drawing.Point(862, 260)
 		Me.Option2.Name = "Option2"
 		Me.Option2.Size = New System.Drawing.Size(74, 20)
 		Me.Option2.TabIndex = 61
@@ -645,7 +645,7 @@ Partial Class Form5
 		'
 		'Check2
 		'
-		Me.Check2.Location = New System.Drawing.Point(914, 260)
+		Me.Check2.Location = New System.Drawing.Point(938, 260)
 		Me.Check2.Name = "Check2"
 		Me.Check2.Size = New System.Drawing.Size(90, 20)
 		Me.Check2.TabIndex = 62
@@ -684,15 +684,15 @@ Partial Class Form5
 		Me.Frame6.Controls.Add(Me.Option13)
 		Me.Frame6.Location = New System.Drawing.Point(506, 294)
 		Me.Frame6.Name = "Frame6"
-		Me.Frame6.Size = New System.Drawing.Size(130, 38)
+		Me.Frame6.Size = New System.Drawing.Size(140, 38)
 		Me.Frame6.TabIndex = 66
 		Me.Frame6.Enabled = False
 		'
 		'Option12
 		'
-		Me.Option12.Location = New System.Drawing.Point(8, 14)
+		Me.Option12.Location = New System.Drawing.Point(6, 14)
 		Me.Option12.Name = "Option12"
-		Me.Option12.Size = New System.Drawing.Size(58, 20)
+		Me.Option12.Size = New System.Drawing.Size(66, 20)
 		Me.Option12.TabIndex = 67
 		Me.Option12.Text = "kN/m2"
 		Me.Option12.UseVisualStyleBackColor = True
@@ -700,16 +700,16 @@ Partial Class Form5
 		'
 		'Option13
 		'
-		Me.Option13.Location = New System.Drawing.Point(66, 14)
+		Me.Option13.Location = New System.Drawing.Point(72, 14)
 		Me.Option13.Name = "Option13"
-		Me.Option13.Size = New System.Drawing.Size(58, 20)
+		Me.Option13.Size = New System.Drawing.Size(62, 20)
 		Me.Option13.TabIndex = 68
 		Me.Option13.Text = "kN/m"
 		Me.Option13.UseVisualStyleBackColor = True
 		'
 		'Label33
 		'
-		Me.Label33.Location = New System.Drawing.Point(640, 308)
+		Me.Label33.Location = New System.Drawing.Point(652, 308)
 		Me.Label33.Name = "Label33"
 		Me.Label33.Size = New System.Drawing.Size(66, 20)
 		Me.Label33.TabIndex = 69
@@ -718,7 +718,7 @@ Partial Class Form5
 		'
 		'Text16
 		'
-		Me.Text16.Location = New System.Drawing.Point(712, 306)
+		Me.Text16.Location = New System.Drawing.Point(724, 306)
 		Me.Text16.Name = "Text16"
 		Me.Text16.Size = New System.Drawing.Size(50, 20)
 		Me.Text16.TabIndex = 70
@@ -726,16 +726,16 @@ Partial Class Form5
 		'
 		'Label38
 		'
-		Me.Label38.Location = New System.Drawing.Point(768, 308)
+		Me.Label38.Location = New System.Drawing.Point(780, 308)
 		Me.Label38.Name = "Label38"
-		Me.Label38.Size = New System.Drawing.Size(64, 20)
+		Me.Label38.Size = New System.Drawing.Size(70, 20)
 		Me.Label38.TabIndex = 71
 		Me.Label38.Text = "0.00"
 		Me.Label38.TextAlign = System.Drawing.ContentAlignment.TopRight
 		'
 		'Option3
 		'
-		Me.Option3.Location = New System.Drawing.Point(838, 306)
+		Me.Option3.Location = New System.Drawing.Point(862, 306)
 		Me.Option3.Name = "Option3"
 		Me.Option3.Size = New System.Drawing.Size(74, 20)
 		Me.Option3.TabIndex = 72
@@ -745,7 +745,7 @@ Partial Class Form5
 		'
 		'Check3
 		'
-		Me.Check3.Location = New System.Drawing.Point(914, 306)
+		Me.Check3.Location = New System.Drawing.Point(938, 306)
 		Me.Check3.Name = "Check3"
 		Me.Check3.Size = New System.Drawing.Size(90, 20)
 		Me.Check3.TabIndex = 73
@@ -755,7 +755,7 @@ Partial Class Form5
 		'
 		'Label40
 		'
-		Me.Label40.Location = New System.Drawing.Point(690, 354)
+		Me.Label40.Location = New System.Drawing.Point(700, 354)
 		Me.Label40.Name = "Label40"
 		Me.Label40.Size = New System.Drawing.Size(72, 20)
 		Me.Label40.TabIndex = 74
@@ -764,9 +764,9 @@ Partial Class Form5
 		'
 		'Label39
 		'
-		Me.Label39.Location = New System.Drawing.Point(768, 354)
+		Me.Label39.Location = New System.Drawing.Point(780, 354)
 		Me.Label39.Name = "Label39"
-		Me.Label39.Size = New System.Drawing.Size(64, 20)
+		Me.Label39.Size = New System.Drawing.Size(70, 20)
 		Me.Label39.TabIndex = 75
 		Me.Label39.Text = "0.00"
 		Me.Label39.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -791,7 +791,7 @@ Partial Class Form5
 		'
 		'Command1
 		'
-		Me.Command1.Location = New System.Drawing.Point(880, 392)
+		Me.Command1.Location = New System.Drawing.Point(910, 392)
 		Me.Command1.Name = "Command1"
 		Me.Command1.Size = New System.Drawing.Size(118, 32)
 		Me.Command1.TabIndex = 78
@@ -801,7 +801,7 @@ Partial Class Form5
 		'Form5
 		'
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.ClientSize = New System.Drawing.Size(1010, 436)
+		Me.ClientSize = New System.Drawing.Size(1040, 436)
 		Me.Controls.Add(Me.Command1)
 		Me.Controls.Add(Me.Command4)
 		Me.Controls.Add(Me.Command2)

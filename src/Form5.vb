@@ -79,7 +79,8 @@ Partial Friend Class Form5
 	'Wiedereintrittssperre und alter Text der TextChanged-Routinen von Form5.5
 	Dim ew, ey, fa, fc, fe, fg As Boolean
 	Dim ex, ez, fb, fd, ff, fh As String
-	Dim vF, vF0 As Double
+	'Last des Nachweises und ihr quasi-ständiger Anteil, für das Kriechen in Form4/Form28
+	Friend vF, vF0 As Double
 	Dim NachweisVorher As String
 	''' <summary>
 	''' Until code sets them, the Booleans start False and the Integer above starts at 0.
