@@ -273,6 +273,15 @@ Public Class BeamTests
         Assert.True(f.Visible)
         Assert.Equal("3", aLastVN(0, 0))
 
+        ' Wall panel M+N: on to its check, back to its load input.
+        Bauteil = "Wandelement M+N"
+        Global.Bemessen.My.MyProject.Forms.Form4.Show()
+        Global.Bemessen.My.MyProject.Forms.Form4.Command1.PerformClick()
+        Assert.True(Global.Bemessen.My.MyProject.Forms.Form33.Visible)
+        Global.Bemessen.My.MyProject.Forms.Form4.Show()
+        Global.Bemessen.My.MyProject.Forms.Form4.Command2.PerformClick()
+        Assert.True(Global.Bemessen.My.MyProject.Forms.Form32.Visible)
+
         ' Back returns to the load input of the beam.
         Bauteil = "Sparrenlage"
         Global.Bemessen.My.MyProject.Forms.Form4.Show()
@@ -297,5 +306,6 @@ Public Class BeamTests
         b.Option6.Checked = True
         b.Command1.PerformClick()
         Assert.Equal(New Object() {3.0, 1S, 0.8, 1.8}, {vKled, Feuchteklasse, vKmod, vKriechfaktor})
+        vProdukt = ""
     End Sub
 End Class
