@@ -222,14 +222,14 @@ Partial Friend Class Form19
 					Exit Sub
 				End If
 				
-				If Baustoff = "GL24h" Then
-					vSchlankRelH = RelativeSchlankheit(vSchlankGeomH, True)
-					vSchlankRelB = RelativeSchlankheit(vSchlankGeomB, True)
+				If vBaustoffNr = 5 Or vBaustoffNr = 6 Then
+					vSchlankRelH = RelativeSchlankheit(vSchlankGeomHeff, True)
+					vSchlankRelB = RelativeSchlankheit(vSchlankGeomBeff, True)
 					vkcHeff = Knickbeiwert(vSchlankRelH, True)
 					vkcBeff = Knickbeiwert(vSchlankRelB, True)
 				Else
-					vSchlankRelH = RelativeSchlankheit(vSchlankGeomH, False)
-					vSchlankRelB = RelativeSchlankheit(vSchlankGeomB, False)
+					vSchlankRelH = RelativeSchlankheit(vSchlankGeomHeff, False)
+					vSchlankRelB = RelativeSchlankheit(vSchlankGeomBeff, False)
 					vkcHeff = Knickbeiwert(vSchlankRelH, False)
 					vkcBeff = Knickbeiwert(vSchlankRelB, False)
 				End If

@@ -251,7 +251,6 @@ Partial Friend Class Form19
         Label32.Text = FormatNumber((vkceff * vSigdruck), 2, , , TriState.True)
         ''''''''''''       setzen der Tragwerksparameter für Ausdruck '''''''''''''
 
-        Label33.Text = " "
         If CRITb = 1 Then Label33.Text = "Schlankheit > 150 (B)!" : Melden = 1
         If CRITb = 2 Then Label33.Text = "Schlankheit > 150 (H)!" : Melden = 1
 
@@ -343,6 +342,9 @@ Partial Friend Class Form19
         If AnzF > 7 Then
             Option9.Enabled = True
         End If
+
+        ' Der Pfosten allein (Form1) hat keine Auflagerkräfte eines Trägers.
+        Frame1.Visible = Not vBauteilPfostenWand
 
         ' The caption indices must match the vBaustoffNr set in each button's handler.
         ' Otherwise a button would show one material and compute another.
