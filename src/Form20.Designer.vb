@@ -83,7 +83,6 @@ Partial Class Form20
 		'
 		'Form20
 		'
-		Me.ClientSize = New System.Drawing.Size(412, 144)
 		Me.Controls.Add(Me.Label1)
 		Me.Controls.Add(Me.Text1)
 		Me.Controls.Add(Me.Text2)
@@ -95,8 +94,9 @@ Partial Class Form20
 		Me.MaximizeBox = False
 		Me.MinimizeBox = False
 		Me.Name = "Form20"
-		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
 		Me.Text = "Pfosten drucken"
+		Me.ClientSize = New System.Drawing.Size(412, 144)
 		Me.ResumeLayout(False)
 		Me.PerformLayout()
 	End Sub
