@@ -56,7 +56,7 @@ Friend Class Form20
 
 		Dim aZeilen As New List(Of Zeile)
 		Dim i, y As Integer
-		Dim aSpalte() As Integer = {0, 55, 125, 195, 265, 330, 400}
+		Dim aSpalte() As Integer = {0, 80, 180, 280, 380, 470, 560}
 
 		aZeilen.Add(New Zeile(Form19.Text, New System.Drawing.Font("Arial", 16, System.Drawing.FontStyle.Bold), False, True, 0, 0))
 		aZeilen.Add(New Zeile(T(0), fntStandard, False, True, 0, 3))
@@ -138,7 +138,7 @@ Friend Class Form20
 		Dim lineheight As Single = fntStandard.GetHeight(e.Graphics)
 		For Each vZeile As Zeile In MyDoc.Zeile
 			If vZeile.Text IsNot Nothing Then
-				e.Graphics.DrawString(vZeile.Text, vZeile.Font, System.Drawing.Brushes.Black, e.MarginBounds.Left + vZeile.x, e.MarginBounds.Top + vZeile.y * lineheight)
+				e.Graphics.DrawString(vZeile.Text, vZeile.Font, System.Drawing.Brushes.Black, (e.MarginBounds.Left + vZeile.x) * vDruckTextFaktor, (e.MarginBounds.Top + vZeile.y * lineheight) * vDruckTextFaktor)
 			End If
 		Next vZeile
 	End Sub

@@ -77,7 +77,7 @@ Partial Friend Class Form9
 						Else
 							'else if starting position is absolute (i.e. NOT relative to current position) do nothing
 						End If
-						e.Graphics.DrawString(MyDoc.Zeile(MyDoc.Offset).Text, MyDoc.Zeile(MyDoc.Offset).Font, System.Drawing.Brushes.Black, left, top)
+						e.Graphics.DrawString(MyDoc.Zeile(MyDoc.Offset).Text, MyDoc.Zeile(MyDoc.Offset).Font, System.Drawing.Brushes.Black, left * vDruckTextFaktor, top * vDruckTextFaktor)
 						
 						
 					Case MyDoc.Zeile(MyDoc.Offset).Pen IsNot Nothing

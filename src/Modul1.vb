@@ -162,6 +162,11 @@ Module Modul1
 	Public Objekt3 As String
 	Public fntNine As New System.Drawing.Font("Arial", 9)
 	Public fntItalic As New System.Drawing.Font("Arial", 9, System.Drawing.FontStyle.Italic)
+	''' <summary>
+	''' Mono prints text at its position in points whatever the page unit, lines in the page unit
+	''' (1/100 inch): the print routines scale text positions by this so that text meets the lines.
+	''' </summary>
+	Public ReadOnly vDruckTextFaktor As Single = If(Type.GetType("Mono.Runtime") Is Nothing, 1, 0.72)
 
 	'=====Wand (Form33)
 	Public GFPAufbau(8) As Double
