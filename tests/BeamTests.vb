@@ -1,26 +1,4 @@
-Imports System.Reflection
-
 Public Class BeamTests
-
-    ''' <summary>Runs the action, answers every message box it shows with Yes (OK boxes ignore the answer) and returns their texts.</summary>
-    Private Shared Function Meldungen(ByVal vAktion As Action) As List(Of String)
-        Dim vTexte As New List(Of String)
-        Dim vTimer As New Timer With {.Interval = 50}
-        AddHandler vTimer.Tick, Sub()
-                                    For Each vForm As Form In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                        vTexte.Add(CStr(vForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(vForm)))
-                                        vForm.DialogResult = DialogResult.Yes
-                                    Next
-                                End Sub
-        vTimer.Start()
-        vAktion()
-        vTimer.Dispose()
-        Return vTexte
-    End Function
-
-    Private Shared Function Meldungen(ByVal vKnopf As Button) As List(Of String)
-        Return Meldungen(Sub() vKnopf.PerformClick())
-    End Function
 
     ''' <summary>The start window after a reset, with every other form of an earlier test closed.</summary>
     Private Shared Function Neu() As Form1

@@ -1,22 +1,4 @@
-Imports System.Reflection
-
 Public Class ElementTests
-
-    ''' <summary>Clicks the button, accepts every message box it shows and returns their texts.</summary>
-    Private Shared Function Meldungen(ByVal vKnopf As Button) As List(Of String)
-        Dim vTexte As New List(Of String)
-        Dim vTimer As New Timer With {.Interval = 50}
-        AddHandler vTimer.Tick, Sub()
-                                    For Each vForm As Form In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                        vTexte.Add(CStr(vForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(vForm)))
-                                        vForm.Close()
-                                    Next
-                                End Sub
-        vTimer.Start()
-        vKnopf.PerformClick()
-        vTimer.Dispose()
-        Return vTexte
-    End Function
 
     <Fact>
     Public Sub Element_VN_speichert_Lasten_und_stellt_sie_beim_naechsten_Besuch_wieder_her()

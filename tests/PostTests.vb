@@ -1,41 +1,4 @@
-Imports System.Reflection
-
 Public Class PostTests
-
-    ''' <summary>Texts of the message boxes that Quittieren accepted, and the types of the dialogs.</summary>
-    Private ReadOnly Meldungen As New List(Of String)
-
-    ''' <summary>
-    ''' Runs Aktion with a Timer that accepts every message box and dialog of the framework
-    ''' (MessageBox, PrintDialog) and, while none is open, runs the next of Schritte on the shown
-    ''' modal Form20.
-    ''' </summary>
-    Private Sub Quittieren(ByVal Aktion As Action, ByVal ParamArray Schritte() As Action)
-        Dim Rest As New Queue(Of Action)(Schritte)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                Dim Offen As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                For Each f As Form In Offen
-                    If f.GetType().Assembly IsNot GetType(Form1).Assembly Then
-                        Dim feld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                        Meldungen.Add(If(feld Is Nothing, f.GetType().Name, CStr(feld.GetValue(f))))
-                        f.DialogResult = DialogResult.OK
-                        Return
-                    End If
-                Next
-                If Rest.Count > 0 AndAlso Offen.OfType(Of Form20)().Any() Then
-                    Dim Schritt As Action = Rest.Dequeue()
-                    Offen.OfType(Of Form20)().First().BeginInvoke(New MethodInvoker(Sub() Schritt()))
-                End If
-            End Sub
-        t.Start()
-        Try
-            Aktion()
-        Finally
-            t.Stop()
-        End Try
-    End Sub
 
     ''' <summary>kc of SIA 265 / EN 1995-1-1 for the relative slenderness; beta c 0.1 glued, 0.2 solid.</summary>
     Private Shared Function Kc(ByVal LamRel As Double, ByVal BetaC As Double) As Double
@@ -142,9 +105,7 @@ Public Class PostTests
         ' 40 x 40 is more slender than 200: only sigma is shown.
         f.Text8.Text = "40"
         f.Text9.Text = "40"
-        Meldungen.Clear()
-        Quittieren(Sub() f.Command7.PerformClick())
-        Assert.Equal({gRes.GetString("errSchlankheit2")}, Meldungen)
+        Assert.Equal({gRes.GetString("errSchlankheit2")}, Meldungen(f.Command7))
         Assert.True(f.Label31.Visible)
         Assert.False(f.Label32.Visible)
         f.Command1.PerformClick()
@@ -154,12 +115,10 @@ Public Class PostTests
     Public Sub Form20_druckt_Last_und_Querschnitte_als_PDF()
         Dim f As Form19 = Pfosten("2.5", "37.5")
         f.Command_31.PerformClick()
-        Dim Ordner As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim Vorher As String() = IO.Directory.GetFiles(Ordner, "*.pdf")
+        Dim Vorher As String() = PdfDateien()
         Dim d As Form20 = Global.Bemessen.My.MyProject.Forms.Form20
-        Meldungen.Clear()
         ' The freeware refuses, then the print goes through the PrintDialog, then Back.
-        Quittieren(Sub() f.Command6.PerformClick(),
+        Dim vMeldungen As List(Of String) = Meldungen(Sub() f.Command6.PerformClick(),
                    Sub()
                        d.Text1.Text = "Pfosten Halle 7"
                        vFreeware = True
@@ -168,19 +127,11 @@ Public Class PostTests
                    End Sub,
                    Sub() d.Command1.PerformClick(),
                    Sub() d.Command2.PerformClick())
-        Assert.Equal({gRes.GetString("errIstFreeware"), "DialogForm"}, Meldungen)
+        Assert.Equal({gRes.GetString("errIstFreeware"), "DialogForm"}, vMeldungen)
         Assert.Equal("Pfosten Halle 7", Objekt1)
 
-        Dim Text As String = ""
-        Dim Ende As Date = Now.AddSeconds(30)
-        Do While Not Text.Contains("Halle 7") And Now < Ende
-            Threading.Thread.Sleep(200)
-            For Each Datei As String In IO.Directory.GetFiles(Ordner, "*.pdf").Except(Vorher)
-                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & Datei & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                Text &= p.StandardOutput.ReadToEnd()
-                p.WaitForExit()
-            Next
-        Loop
+        Dim Text As String = PdfText(Vorher)
+        Assert.Contains("Halle 7", Text)
         Assert.Contains("37.5", Text)
         ' b = 100: bearing 37500 / 1.8 / 100 = 208, chosen 240 mm.
         Assert.Matches("100 +\d+ +208 +240 +1\.56", Text)

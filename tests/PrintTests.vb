@@ -1,14 +1,9 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Druckmenü (Form9), von Form2 aus geöffnet, für einen Zweifeldträger 2 × 4 m mit q = 10 kN/m:
 ''' Stützmoment -20 kNm, Auflagerkräfte 15 / 50 / 15 kN, Mmax 11.25 kNm bei 1.50 m. Jeder Druck geht
 ''' über seinen Druckdialog auf den PDF-Drucker (~/PDF) und wird mit pdftotext zurückgelesen.
 ''' </summary>
 Public Class PrintTests
-
-    ''' <summary>Texte der Meldungen, die Drucken bestätigt hat.</summary>
-    Private ReadOnly Meldungen As New List(Of String)
 
     ''' <summary>
     ''' Rechnet den Träger mit hauptprogramm, bemisst ihn in Form2 mit Vollholz C24 (geöffnet wie von
@@ -46,47 +41,13 @@ Public Class PrintTests
     ''' Führt die Aktion aus, bestätigt Meldungen und Druckdialog, die sie öffnet, und gibt den Text
     ''' des neuen PDF zurück; Nothing, wenn kein Druckdialog kam (ausser vOhneDialog).
     ''' </summary>
-    Private Function Drucken(ByVal vAktion As Action, Optional ByVal vOhneDialog As Boolean = False) As String
-        Dim vDialog As Boolean = vOhneDialog
-        Dim vOrdner As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim vVorher As String() = IO.Directory.GetFiles(vOrdner, "*.pdf")
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal And x.GetType().Assembly IsNot GetType(Form1).Assembly).ToList()
-                    Dim feld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    If feld Is Nothing Then vDialog = True Else Meldungen.Add(CStr(feld.GetValue(f)))
-                    f.DialogResult = DialogResult.OK
-                Next
-            End Sub
-        t.Start()
-        Try
-            vAktion()
-        Finally
-            t.Stop()
-        End Try
-        If Not vDialog Then Return Nothing
-        ' cups-pdf schreibt die Datei kurz nach dem Druck; warten, bis ihre Grösse stillsteht.
-        Dim vDatei As String = Nothing, vGroesse As Long = -1
-        Dim vEnde As Date = Now.AddSeconds(30)
-        Do While Now < vEnde
-            Threading.Thread.Sleep(300)
-            vDatei = IO.Directory.GetFiles(vOrdner, "*.pdf").Except(vVorher).FirstOrDefault()
-            If vDatei IsNot Nothing Then
-                Dim vNeu As Long = New IO.FileInfo(vDatei).Length
-                If vNeu > 0 And vNeu = vGroesse Then Exit Do
-                vGroesse = vNeu
-            End If
-        Loop
-        Assert.NotNull(vDatei)
-        Dim p As New Process With {.StartInfo = New ProcessStartInfo("pdftotext", "-layout """ & vDatei & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}}
-        p.Start()
-        Dim vText As String = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Return vText
+    Private Shared Function Drucken(ByVal vAktion As Action, Optional ByVal vOhneDialog As Boolean = False) As String
+        Dim vVorher As String() = PdfDateien()
+        If Not Meldungen(vAktion).Contains("DialogForm") And Not vOhneDialog Then Return Nothing
+        Return PdfText(vVorher)
     End Function
 
-    Private Function Drucken(ByVal b As Button) As String
+    Private Shared Function Drucken(ByVal b As Button) As String
         Return Drucken(Sub() b.PerformClick())
     End Function
 
@@ -103,11 +64,11 @@ Public Class PrintTests
             Dim vText As String = Drucken(vKnopf).Replace("ﬂ", "fl")
             Assert.Contains(vFall(2), vText)
             Assert.Contains(vFall(3), vText)
-            ' Skizze mit den Auflagerkräften, Tabelle der Höhen je Breite; die Bemessungswerte ab Zeile
-            ' 55 setzt Mono ausserhalb der Seite (Text in Punkt statt in 1/100 Zoll).
+            ' Skizze mit den Auflagerkräften, Tabelle der Höhen je Breite, Bemessungswerte unten
             Assert.Matches("15.00 +50.00", vText)
             Assert.Matches("(?m)^100 +" & ahdrck(1) & " ", vText)
             Assert.Matches("(?m)^180 +" & ahdrck(5) & " ", vText)
+            Assert.Matches("Mmax: +11.25 kNm", vText)
         Next
         Dim f2 As Form2 = Global.Bemessen.My.MyProject.Forms.Form2
         Global.Bemessen.My.MyProject.Forms.Form9.Command1.PerformClick()
@@ -161,12 +122,11 @@ Public Class PrintTests
         vFreeware = True
         Try
             For Each b As Button In {f9.Command10, f9.Command2, f9.Command3, f9.Command4}
-                Assert.Null(Drucken(b))
+                Assert.Equal({gRes.GetString("errIstFreeware")}, Meldungen(b))
             Next
         Finally
             vFreeware = False
         End Try
-        Assert.Equal(Enumerable.Repeat(gRes.GetString("errIstFreeware"), 4), Meldungen)
     End Sub
 
     <Fact>

@@ -2,33 +2,6 @@ Imports System.Reflection
 
 Public Class WallTests
 
-    ''' <summary>Texts of the message boxes and dialogs that Quittieren accepted.</summary>
-    Private ReadOnly Meldungen As New List(Of String)
-
-    ''' <summary>
-    ''' Accepts every message box or dialog that opens while Aktion runs (a Timer started before
-    ''' it) and keeps the message texts.
-    ''' </summary>
-    Private Sub Quittieren(ByVal Aktion As Action)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.Modal AndAlso f.GetType().Assembly IsNot GetType(Form1).Assembly Then
-                        Dim feld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                        Meldungen.Add(If(feld Is Nothing, f.Text, CStr(feld.GetValue(f))))
-                        f.DialogResult = DialogResult.OK
-                    End If
-                Next
-            End Sub
-        t.Start()
-        Try
-            Aktion()
-        Finally
-            t.Stop()
-        End Try
-    End Sub
-
     ''' <summary>The factors as Form4 (SIA) and Form28 (EN) set them.</summary>
     Private Shared Sub Beiwerte()
         EtaWF = 1
@@ -160,9 +133,7 @@ Public Class WallTests
         Beiwerte()
         Lasten(5000, 0)
         Dim f As Form33 = Nothing
-        Meldungen.Clear()
-        Quittieren(Sub() f = Wand())
-        Assert.Empty(Meldungen)
+        Assert.Empty(Meldungen(Sub() f = Wand()))
         Assert.Equal(50.0, CDbl(f.Text2(2).Text))
         Assert.True(CDbl(f.Label140(6).Text) > 100)
         Assert.False(f.Image1(4).Visible)
@@ -180,9 +151,7 @@ Public Class WallTests
         f32.Text4.Text = "1"
         f32.Text51(0).Text = "40"
         f32.Check61.CheckState = CheckState.Unchecked
-        Meldungen.Clear()
-        Quittieren(Sub() f32.Command1.PerformClick())
-        Assert.Equal({gRes.GetString("errVNElementhoehe")}, Meldungen)
+        Assert.Equal({gRes.GetString("errVNElementhoehe")}, Meldungen(f32.Command1))
         Assert.Null(aLastMN(0, 0))
         Assert.True(f32.Visible)
         f32.Command2.PerformClick()
@@ -198,20 +167,13 @@ Public Class WallTests
         Dim f As Form33 = Wand()
         ' The freeware refuses to print.
         vFreeware = True
-        Meldungen.Clear()
-        Quittieren(Sub() f.Command11.PerformClick())
+        Assert.Equal({gRes.GetString("errIstFreeware")}, Meldungen(f.Command11))
         vFreeware = False
-        Assert.Equal({gRes.GetString("errIstFreeware")}, Meldungen)
         Assert.True(f.Visible)
 
-        Dim Ordner As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim Vorher As Integer = IO.Directory.GetFiles(Ordner, "*.pdf").Length
-        Quittieren(Sub() f.Command11.PerformClick())
-        Dim Ende As Date = Now.AddSeconds(30)
-        Do While IO.Directory.GetFiles(Ordner, "*.pdf").Length = Vorher And Now < Ende
-            Threading.Thread.Sleep(200)
-        Loop
-        Assert.Equal(Vorher + 1, IO.Directory.GetFiles(Ordner, "*.pdf").Length)
+        Dim Vorher As String() = PdfDateien()
+        Meldungen(f.Command11)
+        Assert.NotNull(PdfText(Vorher))
         Assert.True(f.IsDisposed)
         Assert.True(f1.Visible)
         Assert.Null(aLastMN(7, 7))
