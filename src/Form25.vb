@@ -10,11 +10,6 @@ Friend Class Form25
 
 	Dim IsInitializing As Boolean
 
-	'Zahl aus einem Textfeld, leer oder ungültig gibt 0
-	Private Function Wert(ByVal vText As String) As Double
-		If IsNumeric(vText) Then Wert = CDbl(vText) Else Wert = 0
-	End Function
-
 	Private Sub Form25_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Dim i As Short
 		Text1.Text = AnzF.ToString

@@ -10,11 +10,6 @@ Friend Class Form3
 
 	Dim IsInitializing As Boolean
 
-	'Zahl aus einem Textfeld, leer oder ungültig gibt 0
-	Private Function Wert(ByVal vText As String) As Double
-		If IsNumeric(vText) Then Wert = CDbl(vText) Else Wert = 0
-	End Function
-
 	'Lastfeld: 0 Kragarm links, 1 bis AnzF Felder, AnzF + 1 Kragarm rechts
 	Private Function Feldname(ByVal vFeld As Short) As String
 		If vFeld = 0 Then Return "Kragarm links"

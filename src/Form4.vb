@@ -23,10 +23,7 @@ Friend Class Form4
 	End Function
 
 	Private Sub Form4_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		'Form5 schliesst sich erst, wenn dieses Fenster geladen ist
-		If Bauteil <> "Wandelement M+N" And Bauteil <> "Element V+N" Then
-			If Form5.vF > 0 Then vAnteil = Form5.vF0 / Form5.vF
-		End If
+		vAnteil = KriechAnteil()
 		Select Case Feuchteklasse
 			Case 2 : Option2.Checked = True
 			Case 3 : Option3.Checked = True
@@ -49,28 +46,13 @@ Friend Class Form4
 		EtaWF = aEtaWF(Feuchteklasse - 1)
 		EtaWS = aEtaWS(Feuchteklasse - 1)
 		vKriechfaktor = 1 + aPhi(Feuchteklasse - 1) * vAnteil
-		Select Case Bauteil
-			Case "Wandelement M+N"
-				Form33.Show()
-			Case "Element V+N"
-				'ohne Zuruecksetzen: Form34 holt seine Eingaben beim nächsten Mal aus aLastVN
-				Form1.Visible = True
-			Case Else
-				Form16.Show()
-		End Select
+		WeiterNachBeiwerten()
 		Me.Close()
 	End Sub
 
 	'=====Zurück zur Lasteingabe
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
-		Select Case Bauteil
-			Case "Wandelement M+N"
-				Form32.Show()
-			Case "Element V+N"
-				Form34.Show()
-			Case Else
-				Form5.Show()
-		End Select
+		ZurueckZurLasteingabe()
 		Me.Close()
 	End Sub
 End Class

@@ -198,6 +198,48 @@ Module Modul1
 	Public VGwG90(13) As Double
 	Public VGwGammaM(13) As Double
 
+	'Zahl aus einem Textfeld, leer oder ungültig gibt 0
+	Function Wert(ByVal vText As String) As Double
+		If IsNumeric(vText) Then Wert = CDbl(vText) Else Wert = 0
+	End Function
+
+	'=====Nach den Beiwerten von Form4 (SIA) und Form28 (EN)
+	''' <summary>
+	''' Share of the check's load that creeps: the quasi-permanent share vF0 / vF of the beam's
+	''' loads (Form5 closes only after Form4/Form28 have loaded), else 1.
+	''' </summary>
+	Function KriechAnteil() As Double
+		KriechAnteil = 1
+		If Bauteil <> "Wandelement M+N" And Bauteil <> "Element V+N" Then
+			If Form5.vF > 0 Then KriechAnteil = Form5.vF0 / Form5.vF
+		End If
+	End Function
+
+	'Weiter: Träger zum Kippen, Wand zum Nachweis M+N, Element V+N zurück zum Start
+	Sub WeiterNachBeiwerten()
+		Select Case Bauteil
+			Case "Wandelement M+N"
+				Form33.Show()
+			Case "Element V+N"
+				'ohne Zuruecksetzen: Form34 holt seine Eingaben beim nächsten Mal aus aLastVN
+				Form1.Visible = True
+			Case Else
+				Form16.Show()
+		End Select
+	End Sub
+
+	'Zurück zur Lasteingabe, die ihre Eingaben wieder herstellt
+	Sub ZurueckZurLasteingabe()
+		Select Case Bauteil
+			Case "Wandelement M+N"
+				Form32.Show()
+			Case "Element V+N"
+				Form34.Show()
+			Case Else
+				Form5.Show()
+		End Select
+	End Sub
+
 	'Füllt die Materialtabelle beim Start (Form1_Load), Baustoff 1..13 in der Reihenfolge von Form9:
 	'VH_C24, VH_C16, VH_manuell, BaSH_C24, GL24h, GL28h, BSH_manuell, KVH_C24, Rahmenbaukanteln_GL20h,
 	'MHP, MHP Manuell, GFP Standard, GFP individuell. Breiten und Höhen in mm, alle Werte in N/mm².
