@@ -55,6 +55,8 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                 c.DrawToBitmap(part, New Rectangle(Point.Empty, part.Size))
                 Using g As Graphics = Graphics.FromImage(image)
                     g.DrawImageUnscaled(part, at)
+                    ' Mono paints a ComboBox's frame without its text.
+                    If TypeOf c Is ComboBox Then TextRenderer.DrawText(g, c.Text, c.Font, New Rectangle(at.X + 2, at.Y, c.Width - SystemInformation.VerticalScrollBarWidth - 2, c.Height), If(c.Enabled, c.ForeColor, SystemColors.GrayText), TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
                 End Using
             End Using
             For index As Integer = c.Controls.Count - 1 To 0 Step -1

@@ -30,6 +30,14 @@ Public Class WallTests
         f32.Text4.Text = "1"
         f32.Text51(0).Text = "40"
         f32.Text61(0).Text = "0.8"
+        ' The imposed load (0 kN/m) as leading action, then the wind again, on the first visit.
+        Assert.Equal({gRes.GetString("errNutzlastKategorie")}, Meldungen(Sub() f32.Check53.CheckState = CheckState.Checked))
+        f32.Combo53.SelectedIndex = 3
+        f32.Option53.Checked = True
+        Assert.True(f32.Check611.Visible)
+        f32.Option61.Checked = True
+        Assert.True(f32.Check531.Visible)
+        f32.Check53.CheckState = CheckState.Unchecked
         ' Eigenlast 40 kN · 1.35 = 54 kN; Wind 0.8 kN/m · 1.5 · 3² / 8 = 1.35 kNm.
         f32.Command1.PerformClick()
         Assert.Equal(54.0, CDbl(aLastMN(7, 7)))
