@@ -231,6 +231,8 @@ Friend Class Form1
 		Dachneigung = 0
 		Kippen = 1
 		Kipphalt = 0
+		EtaWF = 0
+		vKmod = 0
 		vLastfaktoraenderungEinzelfelder = ""
 
 		Nachweis = Nothing

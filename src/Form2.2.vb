@@ -589,7 +589,7 @@ Partial Friend Class Form2
         vEtawF = CDbl(Text7.Text)
         vEtawS = EtaWS
         ' Text15_TextChanged übernimmt den Kriechfaktor und setzt die Ausgabe zurück
-        Text15.Text = vKriechfaktor.ToString
+        Text15.Text = FormatNumber(vKriechfaktor, 2, , , TriState.True)
 
     End Sub
 

@@ -110,7 +110,7 @@ Friend Class Form20
 		'=====Eigener Querschnitt
 		If Form19.Label31.Visible Then
 			aZeilen.Add(New Zeile(T(11), fntStandard, False, True, 0, y + 2))
-			aZeilen.Add(New Zeile(Form19.Text8.Text & " x " & Form19.Text9.Text, fntStandard, False, True, 200, y + 2))
+			aZeilen.Add(New Zeile(Form19.Text8.Text & " x " & Form19.Text9.Text, fntStandard, False, True, aSpalte(3), y + 2))
 			aZeilen.Add(New Zeile(Form19.Label31.Text, fntStandard, False, True, aSpalte(4), y + 2))
 			If Form19.Label32.Visible Then aZeilen.Add(New Zeile(Form19.Label32.Text, fntStandard, False, True, aSpalte(5), y + 2))
 			If Form19.Label33.Visible Then aZeilen.Add(New Zeile(Form19.Label33.Text, fntStandard, False, True, aSpalte(6), y + 2))

@@ -70,6 +70,8 @@ Public Class Form1Tests
         LWert1(1, 1) = 10
         AnzF = 2
         Kippen = 0.1
+        EtaWF = 0.8
+        vKmod = 0.9
         vLastfaktoraenderungEinzelfelder = "Aenderung"
         Bauteil = Nothing
         f.Zuruecksetzen()
@@ -81,6 +83,8 @@ Public Class Form1Tests
         Assert.Equal(0.0, LWert1(1, 1))
         Assert.Equal(0S, AnzF)
         Assert.Equal(1.0, Kippen)
+        Assert.Equal(0.0, EtaWF)
+        Assert.Equal(0.0, vKmod)
         Assert.Equal("", vLastfaktoraenderungEinzelfelder)
         Assert.Equal("Sparrenlage", Bauteil)
         Assert.Equal("Tragwiderstand", Nachweis)
