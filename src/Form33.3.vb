@@ -510,6 +510,14 @@ Partial Friend Class Form33
 
     End Sub
 
+    Private Sub Text2_KeyPress(ByVal eventSender As System.Object,
+                               ByVal eventArgs As KeyPressEventArgs) Handles _Text2_0.KeyPress, _Text2_1.KeyPress, _Text2_2.KeyPress, _Text2_3.KeyPress, _Text2_4.KeyPress, _Text2_5.KeyPress, _Text2_6.KeyPress, Text400.KeyPress, Text401.KeyPress
+
+        ' A key that reaches the box marks the next change as the user's own, so that it is
+        ' checked, mirrored and totalled.
+        If Not eventArgs.Handled Then vManuellWerte = True
+    End Sub
+
     Private Sub text6_TextChanged(ByVal eventSender As System.Object,
                                     ByVal eventArgs As System.EventArgs) Handles Text6.TextChanged
 

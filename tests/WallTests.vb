@@ -8,6 +8,12 @@ Public Class WallTests
         vKmod = 0.9
     End Sub
 
+    ''' <summary>A key typed into the box, then the text that it leaves there.</summary>
+    Private Shared Sub Tippen(ByVal vBox As TextBox, ByVal vTaste As Char, ByVal vText As String)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vBox, {New KeyPressEventArgs(vTaste)})
+        vBox.Text = vText
+    End Sub
+
     Private Shared Function Wand() As Form33
         Dim f As Form33 = Global.Bemessen.My.MyProject.Forms.Form33
         f.Show()
@@ -54,6 +60,15 @@ Public Class WallTests
         Assert.Equal(3.0, CDbl(f.Text100.Text))
         Assert.True(f.Image1(4).Visible)
 
+        ' Layer 1 emptied with BackSpace shows 0 and its partner, layer 3, follows; "Berechnen" warns.
+        Tippen(f.Text2(0), ChrW(8), "")
+        Assert.Equal("0", f.Text2(0).Text)
+        Assert.Equal("0", f.Text2(2).Text)
+        Assert.Equal(CDbl(f.Text2(1).Text), CDbl(f.Label8(0).Text))
+        Dim Warnungen As List(Of String) = Meldungen(f.Command3)
+        Assert.StartsWith(gRes.GetString("errVNLage") & " 1" & gRes.GetString("errVNMindestdicke"), Warnungen(0))
+        Assert.True(f.Visible)
+
         ' By hand, layers 30/20/30 mm with vertical face layers and no composite action:
         ' I = 2·(1000·30³/12 + 1000·30·25²) = 42.0e6 mm⁴, A* = 1000·(30 + 20·370/11000 + 30) = 60673 mm²,
         ' i = 26.31 mm, λ = 3000 / 26.31 = 114.0, λrel = 114.0 / 62.83 = 1.815, kc = 0.285 (βc = 0.1);
@@ -74,7 +89,8 @@ Public Class WallTests
         Assert.True(f.Command11.Enabled)
 
         ' Anzeige with a resistance changed by hand: kc · 4.75 = 1.36, 0.68 / 1.36 + 1.3 / 13.8 = 59 %.
-        f.Text400.Text = "4.75"
+        Tippen(f.Text400, "5"c, "4.75")
+        Assert.False(f.Text300.Visible)
         f.Command4.PerformClick()
         Assert.Equal(1.36, CDbl(f.Label140(3).Text))
         Assert.Equal(59.0, CDbl(f.Label140(6).Text))
