@@ -73,6 +73,9 @@ Friend Class Form17
         For i = 1 To 7
 
             vL(i) = 100000
+            Label3(i).Text = "0"
+            Label3(i).Visible = False
+            Label4(i).Visible = False
 
         Next i
 
@@ -157,8 +160,8 @@ Friend Class Form17
 
             For i = 1 To 7
 
-                ' Labels still reading "0" or "100000" stay hidden. Labels shown by an earlier
-                ' click are never hidden here.
+                ' Labels still reading "0" or "100000" stay hidden. The loop at the top hides the
+                ' labels of an earlier click.
                 If Label3(i).Text <> "0" And Label3(i).Text <> "100000" Then
 
                     Label3(i).Visible = True
