@@ -482,8 +482,8 @@ Partial Friend Class Form32
 		Static bc As Boolean
 		If bc Then Exit Sub
 		bc = True
-		' This holds the last numeric text so a non-numeric entry can be reverted. It is cleared
-		' at the end of each pass, so a reverted entry becomes empty and then "0".
+		' This holds the last numeric text so a non-numeric entry can be reverted. It keeps the
+		' box's text at the end of each pass, so a reverted entry gets back the previous number.
 		Static bd As String
 		If Len(Text1.Text) = 0 Or IsNumeric(Text1.Text) Then
 			bd = Text1.Text
@@ -498,7 +498,7 @@ Partial Friend Class Form32
 			Text1.SelectionLength = 1
 		End If
 		bc = False
-		bd = ""
+		bd = Text1.Text
 		' Line loads and results are recomputed only when vStartupForm is 0.
 		If vStartupForm = 0 Then
 			Linienlast()
@@ -523,7 +523,7 @@ Partial Friend Class Form32
 			Text2.SelectionLength = 1
 		End If
 		be = False
-		bf = ""
+		bf = Text2.Text
 	End Sub
 	
 	Private Sub Text3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text3.TextChanged
@@ -543,7 +543,7 @@ Partial Friend Class Form32
 			Text3.SelectionLength = 1
 		End If
 		bg = False
-		bh = ""
+		bh = Text3.Text
 	End Sub
 	
 	Private Sub Text4_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text4.TextChanged
@@ -563,7 +563,7 @@ Partial Friend Class Form32
 			Text4.SelectionLength = 1
 		End If
 		bi = False
-		bj = ""
+		bj = Text4.Text
 		If vStartupForm = 0 Then
 			Linienlast()
 			Lastrechnung()
@@ -573,15 +573,15 @@ Partial Friend Class Form32
 	Private Sub Text51_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text51.TextChanged
 		If IsInitializing Then Exit Sub
 		Dim Index As Short = Text51.GetIndex(eventSender)
-		' The guard flag and the saved text are shared by every box in the Text51 array.
+		' The guard flag is shared by every box in the Text51 array; the saved text is kept per box.
 		Static bk As Boolean
 		If bk Then Exit Sub
 		bk = True
-		Static bl As String
+		Static bl(2) As String
 		If Len(Text51(Index).Text) = 0 Or IsNumeric(Text51(Index).Text) Then
-			bl = Text51(Index).Text
+			bl(Index) = Text51(Index).Text
 		Else
-			Text51(Index).Text = bl
+			Text51(Index).Text = bl(Index)
 		End If
 		If Len(Text51(Index).Text) = 0 Then
 			Text51(Index).Text = "0"
@@ -589,7 +589,7 @@ Partial Friend Class Form32
 			Text51(Index).SelectionLength = 1
 		End If
 		bk = False
-		bl = ""
+		bl(Index) = Text51(Index).Text
 		If vStartupForm = 0 Then
 			Linienlast()
 			' An edit in box 2 recomputes line loads and results but not Lastfaktor(1).
@@ -606,11 +606,11 @@ Partial Friend Class Form32
 		Static bm As Boolean
 		If bm Then Exit Sub
 		bm = True
-		Static bn As String
+		Static bn(2) As String
 		If Len(Text52(Index).Text) = 0 Or IsNumeric(Text52(Index).Text) Then
-			bn = Text52(Index).Text
+			bn(Index) = Text52(Index).Text
 		Else
-			Text52(Index).Text = bn
+			Text52(Index).Text = bn(Index)
 		End If
 		If Len(Text52(Index).Text) = 0 Then
 			Text52(Index).Text = "0"
@@ -618,7 +618,7 @@ Partial Friend Class Form32
 			Text52(Index).SelectionLength = 1
 		End If
 		bm = False
-		bn = ""
+		bn(Index) = Text52(Index).Text
 		If vStartupForm = 0 Then
 			Linienlast()
 			If Index <> 2 Then
@@ -641,11 +641,11 @@ Partial Friend Class Form32
 		Static bo As Boolean
 		If bo Then Exit Sub
 		bo = True
-		Static bp As String
+		Static bp(2) As String
 		If Len(Text53(Index).Text) = 0 Or IsNumeric(Text53(Index).Text) Then
-			bp = Text53(Index).Text
+			bp(Index) = Text53(Index).Text
 		Else
-			Text53(Index).Text = bp
+			Text53(Index).Text = bp(Index)
 		End If
 		If Len(Text53(Index).Text) = 0 Then
 			Text53(Index).Text = "0"
@@ -653,7 +653,7 @@ Partial Friend Class Form32
 			Text53(Index).SelectionLength = 1
 		End If
 		bo = False
-		bp = ""
+		bp(Index) = Text53(Index).Text
 		If vStartupForm = 0 Then
 			Linienlast()
 			If Index <> 2 Then
