@@ -7,16 +7,16 @@ Partial Friend Class Form32
         If IsInitializing Then Exit Sub
         Dim Index As Short = Text54.GetIndex(eventSender)
         Static lastTextChangedFlag As Boolean
-        Static lastValidText As String
+        Static lastValidText(3) As String
         ' Assigning Text below raises TextChanged again. This flag makes that nested call return
         ' at once.
         If lastTextChangedFlag = True Then Exit Sub
         lastTextChangedFlag = True
         ' Empty or numeric text is kept. Anything else is put back to lastValidText.
         If Len(Text54(Index).Text) = 0 Or IsNumeric(Text54(Index).Text) Then
-            lastValidText = Text54(Index).Text
+            lastValidText(Index) = Text54(Index).Text
         Else
-            Text54(Index).Text = lastValidText
+            Text54(Index).Text = lastValidText(Index)
         End If
         ' Empty text becomes "0", selected so the next keystroke replaces it.
         If Len(Text54(Index).Text) = 0 Then
@@ -24,7 +24,7 @@ Partial Friend Class Form32
             Text54(Index).SelectionStart = 0 : Text54(Index).SelectionLength = 1
         End If
         lastTextChangedFlag = False
-        lastValidText = ""
+        lastValidText(Index) = Text54(Index).Text
 
         ' Recalculation runs only when vStartupForm is 0.
         If vStartupForm = 0 Then
@@ -65,20 +65,20 @@ Partial Friend Class Form32
         If IsInitializing Then Exit Sub
         Dim Index As Short = Text55.GetIndex(eventSender)
         Static lastTextChangedFlag As Boolean
-        Static lastValidText As String
+        Static lastValidText(2) As String
         If lastTextChangedFlag = True Then Exit Sub
         lastTextChangedFlag = True
         If Len(Text55(Index).Text) = 0 Or IsNumeric(Text55(Index).Text) Then
-            lastValidText = Text55(Index).Text
+            lastValidText(Index) = Text55(Index).Text
         Else
-            Text55(Index).Text = lastValidText
+            Text55(Index).Text = lastValidText(Index)
         End If
         If Len(Text55(Index).Text) = 0 Then
             Text55(Index).Text = "0"
             Text55(Index).SelectionStart = 0 : Text55(Index).SelectionLength = 1
         End If
         lastTextChangedFlag = False
-        lastValidText = ""
+        lastValidText(Index) = Text55(Index).Text
 
         If vStartupForm = 0 Then
             Linienlast()
@@ -91,20 +91,20 @@ Partial Friend Class Form32
         If IsInitializing Then Exit Sub
         Dim Index As Short = Text61.GetIndex(eventSender)
         Static lastTextChangedFlag As Boolean
-        Static lastValidText As String
+        Static lastValidText(2) As String
         If lastTextChangedFlag = True Then Exit Sub
         lastTextChangedFlag = True
         If Len(Text61(Index).Text) = 0 Or IsNumeric(Text61(Index).Text) Then
-            lastValidText = Text61(Index).Text
+            lastValidText(Index) = Text61(Index).Text
         Else
-            Text61(Index).Text = lastValidText
+            Text61(Index).Text = lastValidText(Index)
         End If
         If Len(Text61(Index).Text) = 0 Then
             Text61(Index).Text = "0"
             Text61(Index).SelectionStart = 0 : Text61(Index).SelectionLength = 1
         End If
         lastTextChangedFlag = False
-        lastValidText = ""
+        lastValidText(Index) = Text61(Index).Text
 
         If vStartupForm = 0 Then
             Linienlast()
