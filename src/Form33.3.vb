@@ -105,9 +105,8 @@ Partial Friend Class Form33
 
             Text400.Visible = True
             Text401.Visible = True
+            Command11.Enabled = True
         End If
-
-        Command11.Enabled = True
     End Sub
 
     Private Sub Picture1_Click(ByVal eventSender As System.Object,
@@ -265,8 +264,8 @@ Partial Friend Class Form33
             Return
         End If
         sInReset = True
-        ' Non-numeric input is reverted to PreviousData. PreviousData is cleared at the end of
-        ' each pass, so a reverted entry becomes empty and is then replaced by "0".
+        ' Non-numeric input is reverted to PreviousData, which keeps the text left by the last
+        ' pass.
         If (Len(Text3.Text) = 0) Or IsNumeric(Text3.Text) Then
             PreviousData = Text3.Text
         Else
@@ -297,7 +296,7 @@ Partial Friend Class Form33
         ' Any edit hides Image1(4). Command1 will not move on to Form32 while it is hidden.
         Image1(4).Visible = False
         sInReset = False
-        PreviousData = ""
+        PreviousData = Text3.Text
 
     End Sub
 
@@ -338,7 +337,7 @@ Partial Friend Class Form33
         Command4.Enabled = True
         Image1(4).Visible = False
         sInReset = False
-        PreviousData = ""
+        PreviousData = Text300.Text
 
     End Sub
 
@@ -375,7 +374,7 @@ Partial Friend Class Form33
         Command4.Enabled = True
         Image1(4).Visible = False
         sInReset = False
-        PreviousData = ""
+        PreviousData = Text301.Text
 
     End Sub
 
@@ -418,7 +417,7 @@ Partial Friend Class Form33
         End If
         Image1(4).Visible = False
         sInReset = False
-        PreviousData = ""
+        PreviousData = Text4.Text
 
     End Sub
 
@@ -463,7 +462,7 @@ Partial Friend Class Form33
         Command4.Enabled = True
         Image1(4).Visible = False
         sInReset = False
-        PreviousData = ""
+        PreviousData = Text400.Text
 
     End Sub
 
@@ -506,7 +505,7 @@ Partial Friend Class Form33
         Command4.Enabled = True
         Image1(4).Visible = False
         sInReset = False
-        PreviousData = ""
+        PreviousData = Text401.Text
 
     End Sub
 
@@ -558,7 +557,7 @@ Partial Friend Class Form33
         End If
         Image1(4).Visible = False
         sInReset = False
-        PreviousData = ""
+        PreviousData = Text6.Text
 
     End Sub
 
