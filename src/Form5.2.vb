@@ -52,10 +52,10 @@ Partial Friend Class Form5
 
     Public Sub LastfaktorUpdateEinzellasten()
 
-        ' Factors the single loads of group GB, slots 1 to 50. Slots with both factored values at
+        ' Factors the single loads of group GB, slots 1 to 50. Slots with both entered values at
         ' zero are skipped.
         For i As Integer = 1 To 50
-            If LWert1(GB, i) <> 0 Or LWert2(GB, i) <> 0 Then
+            If LEingWert1(GB, i) <> 0 Or LEingWert2(GB, i) <> 0 Then
                 ' Kinds 1 and 2 share the same factor and differ only in which box switches them
                 ' on.
                 If LArt(GB, i) = 1 Then
