@@ -18,8 +18,8 @@ Partial Friend Class Form5
         If Len(Text16.Text) = 0 Or IsNumeric(Text16.Text) Then
             vLastSelected = Text16.Text
         Else
-            ' vLastSelected is cleared at the end of every call, so a non-numeric entry is
-            ' restored to empty and then set to 0 below.
+            ' vLastSelected keeps the last valid text between calls, so a non-numeric entry is
+            ' restored to that value.
             Text16.Text = vLastSelected
         End If
         If Len(Text16.Text) = 0 Then
@@ -36,7 +36,7 @@ Partial Friend Class Form5
             Modul1.vLastfaktoraenderungEinzelfelder = "Aenderung"
         End If
         vSeries = False
-        vLastSelected = ""
+        vLastSelected = Text16.Text
     End Sub
     Private Sub Text23_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text23.TextChanged
         If IsInitializing Then Return
@@ -62,7 +62,7 @@ Partial Friend Class Form5
             Lastfaktor(4)
         End If
         vSeries = False
-        vLastSelected = ""
+        vLastSelected = Text23.Text
     End Sub
     Private Sub Text3_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text3.TextChanged
         If IsInitializing Then Return
@@ -85,7 +85,7 @@ Partial Friend Class Form5
             Lastrechnung()
         End If
         vSeries = False
-        vLastSelected = ""
+        vLastSelected = Text3.Text
     End Sub
     Private Sub Text5_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text5.TextChanged
         If IsInitializing Then Return
@@ -117,7 +117,7 @@ Partial Friend Class Form5
             Lastrechnung()
         End If
         vSeries = False
-        vLastSelected = ""
+        vLastSelected = Text5.Text
     End Sub
     Private Sub Text7_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text7.TextChanged
         If IsInitializing Then Return
@@ -140,7 +140,7 @@ Partial Friend Class Form5
             Lastrechnung()
         End If
         vSeries = False
-        vLastSelected = ""
+        vLastSelected = Text7.Text
     End Sub
     Private Sub Text9_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text9.TextChanged
         If IsInitializing Then Return
@@ -163,7 +163,7 @@ Partial Friend Class Form5
             Lastrechnung()
         End If
         vSeries = False
-        vLastSelected = ""
+        vLastSelected = Text9.Text
     End Sub
     ''' <summary>
     ''' Deletes every load of kind Lastart (1 to 5) in beam GB after the user confirms. It does
