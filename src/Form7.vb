@@ -18,6 +18,10 @@ Friend Class Form7
     ''' assigns.
     ''' </summary>
     Dim IsInitializing As Boolean
+    ''' <summary>
+    ''' Set once Activated has computed the starting height in Text4.
+    ''' </summary>
+    Dim bHoeheGesetzt As Boolean
 
     ''' <summary>
     ''' Shear check, using the same centroid and second-moment formulas as psigma.
@@ -147,7 +151,7 @@ Friend Class Form7
 		Frame1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
 	End Sub
 	''' <summary>
-	''' Runs on every activation, so Text4 is recomputed from Text7 each time. It is the same loop
+	''' Text4 is computed from Text7 on the first activation after Load only. It is the same loop
 	''' as phohe but rounds up to a multiple of 70: 347 gives 350 minus Text2.
 	''' </summary>
 	Private Sub Form7_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
@@ -155,6 +159,7 @@ Friend Class Form7
 		If IsInitializing Then
 			Exit Sub
 		End If
+		If Not bHoeheGesetzt Then
 		dFlansch = 1
 		dZquer = CDbl(Text1.Text)
 		dHeff = CDbl(Text5.Text)
@@ -169,6 +174,8 @@ Friend Class Form7
 		Loop 
 		Label17.Text = Int(dFlansch) + 1
         Text4.Text = (Int(dFlansch / 70) + 1) * 70 - CDbl(Text2.Text)
+		bHoeheGesetzt = True
+		End If
 		
 
         If CDbl(Text2.Text) >= 20 Then
@@ -206,6 +213,7 @@ Friend Class Form7
 	''' </summary>
 	Private Sub Form7_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Text7.Text = My.Forms.Form2.Text2.Text 'dbbrex
+		bHoeheGesetzt = False
 		vEtawF = CDbl(My.Forms.Form2.Text7.Text)
 		If vNorm <> "SIA" Then vEtawF = vEtawF / CDbl(My.Forms.Form2.Text8.Text) 'EN: kmod / gamma M
 	End Sub
