@@ -23,6 +23,11 @@ Partial Friend Class Form9
         ' diagrams; e.g. 2 turns the 9080-unit axis into 4540. Val gives 0 for empty or
         ' non-numeric text, and the value must be non-zero.
         vPrtSizeKorr = Val(TextBox1.Text)
+        If vPrtSizeKorr = 0 Then
+            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            TextBox1.Focus()
+            Exit Sub
+        End If
 
         ' Only these four keys set vpNorm; any other key leaves the text from an earlier print.
         If vNorm = "SIA" Then
@@ -333,6 +338,9 @@ Partial Friend Class Form9
                              True, False, vx, 8420 / vPrtSizeKorr, False, vx, 8500 / vPrtSizeKorr)
             vx = vx + (L(i) * vxeinh)
         Next
+        ' After the loop, vx sits on the last support, which gets its tick here.
+        IncrementPrintArray(AZeilen, New Pen(Color.Black, 2),
+                         True, False, vx, 8420 / vPrtSizeKorr, False, vx, 8500 / vPrtSizeKorr)
 
         ' From here on, vxeinh is the width of one 0.1 m step, a tenth of the value above, e.g.
         ' 90.8 for a 10 m beam. It must be set after the tick loop, which needs the per-metre
@@ -376,14 +384,16 @@ Partial Friend Class Form9
 
         ' Each span is sampled every 0.1 m from x = 0 and drawn as straight segments, continuing
         ' from the x where the previous part ended.
+        ' The bound lies half a step before the span end, so the last segment ends on the support
+        ' however the sums of 0.1 round.
         For feld = 1 To AnzF
-            For x = 0 To L(feld) Step 0.1
+            For x = 0 To L(feld) - 0.05 Step 0.1
                 vy1 = 8400 / vPrtSizeKorr + Modul2.VxFeld(feld, x) * vy
                 vy2 = 8400 / vPrtSizeKorr + Modul2.VxFeld(feld, x + 0.1) * vy
 
                 vx2 = vx + vxeinh
 
-                IncrementPrintArray(AZeilen, New Pen(Color.Blue, 1),
+                IncrementPrintArray(AZeilen, Pens.Blue,
                                 True, False, vx, vy1, False, vx2, vy2)
                 vx = vx + vxeinh
             Next
@@ -401,7 +411,7 @@ Partial Friend Class Form9
         If LKrag(2) > 0 Then
             ' This joins the last plotted point to the start value of the right cantilever.
             IncrementPrintArray(AZeilen, New Pen(Color.Blue, 1),
-                            True, False, vx, vy1, False, vx, 8400 / vPrtSizeKorr + Modul2.VxKrag(2, 0) * vy)
+                            True, False, vx, vy2, False, vx, 8400 / vPrtSizeKorr + Modul2.VxKrag(2, 0) * vy)
 
             ' The upper limit is LKrag(2) - 0.1, so x + 0.1 does not pass the cantilever end.
             For x = 0 To LKrag(2) - 0.1 Step 0.1 'Länge eines Abschnittes für x Verlauf
@@ -461,7 +471,7 @@ Partial Friend Class Form9
         End If
 
         For feld = 1 To AnzF
-            For x = 0 To L(feld) Step 0.1
+            For x = 0 To L(feld) - 0.05 Step 0.1
                 vy1 = 8400 / vPrtSizeKorr + Modul2.MxFeld(feld, x) * vy
                 vy2 = 8400 / vPrtSizeKorr + Modul2.MxFeld(feld, x + 0.1) * vy
 
@@ -566,8 +576,8 @@ Partial Friend Class Form9
         IncrementPrintArray(AZeilen, vpLizenznehmerAdresse, fntNine, False, True, 0, 60)
 
         IncrementPrintArray(AZeilen, "The software developer disclaim all liabilities in relation to the application of the software. Copyr: Zenroza Holz AG, Ver 6.0/B2", fntNarrow, False, True, 0, 61)
-        ' "hh" prints the hour on a 12-hour clock with no AM/PM marker.
-        IncrementPrintArray(AZeilen, "Further informationen: Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterdorf or www.zenroza.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 62)
+        ' "HH" prints the hour on a 24-hour clock.
+        IncrementPrintArray(AZeilen, "Further informationen: Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterdorf or www.zenroza.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 62)
 
         'Zeilen ausgeben
         Dim myDoc As TextDocument = New TextDocument(AZeilen)
