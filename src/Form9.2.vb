@@ -14,6 +14,11 @@ Partial Class Form9
 
         GB = 1
         vPrtSizeKorr = Val(TextBox1.Text)
+        If vPrtSizeKorr = 0 Then
+            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            TextBox1.Focus()
+            Exit Sub
+        End If
         If vNorm = "SIA" Then vpNorm = "nach SIA 265:2021"
         If vNorm = "EN_D" Then vpNorm = "nach Eurocode DIN EN 1995-1-1:2010-12+A2:2014-07 mit NA D"
         If vNorm = "EN_F" Then vpNorm = "nach Eurocode NF EN 1995-1-1 mit NF EN 1995-1-1/NA:2010-05"
@@ -263,7 +268,7 @@ Partial Class Form9
                     If LFeld(GB, i) > AnzF Then
                         länge = LKrag(2)
                     End If
-                    If LWert1(GB, i) <> LWert2(GB, i - 1) Then
+                    If LTyp(GB, i - 1) <> 4 Or LWert1(GB, i) <> LWert2(GB, i - 1) Then
                         vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2)
                     End If
 
@@ -667,7 +672,7 @@ Partial Class Form9
 
             Dim vdrucktext As String
             vdrucktext = "Weitere Informationen: Beispiel GmbH, Musterweg 1, CH-0000 Musterort oder www.beispiel.example     "
-            IncrementPrintArray(vpPaAll, vdrucktext & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 62)
+            IncrementPrintArray(vpPaAll, vdrucktext & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 62)
 
             Dim MyDoc As New TextDocument(vpPaAll)
             AddHandler MyDoc.PrintPage, AddressOf MyDoc_PrintPage
@@ -927,7 +932,7 @@ Partial Class Form9
                     If LFeld(GB, i) > AnzF Then
                         länge = LKrag(2)
                     End If
-                    If LWert1(GB, i) <> LWert2(GB, i - 1) Then
+                    If LTyp(GB, i - 1) <> 4 Or LWert1(GB, i) <> LWert2(GB, i - 1) Then
                         vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2)
                     End If
 
@@ -1331,7 +1336,7 @@ Partial Class Form9
 
             Dim vdrucktext As String
             vdrucktext = "Weitere Informationen: Beispiel GmbH, Musterweg 1, CH-0000 Musterort oder www.beispiel.example     "
-            IncrementPrintArray(vpPaAll, vdrucktext & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 62)
+            IncrementPrintArray(vpPaAll, vdrucktext & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 62)
 
             Dim MyDoc As New TextDocument(vpPaAll)
             AddHandler MyDoc.PrintPage, AddressOf MyDoc_PrintPage
