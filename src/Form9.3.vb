@@ -77,7 +77,7 @@ Partial Friend Class Form9
                 uquerre = "Tranchant dr"
                 umom = "Moment de flexion"
                 umommin = "Mmin/point"
-                umommax = "Mmax/Lage"
+                umommax = "Mmax/point"
                 udurchb = "Déformation"
                 udej1 = "DEJ"    'Deplacement At Join
                 unorm = "Norm: "
@@ -130,6 +130,11 @@ Partial Friend Class Form9
         ' Every print coordinate below is divided by this value, so TextBox1 must hold a nonzero
         ' number. A value of 2 halves the whole layout.
         vPrtSizeKorr = Val(TextBox1.Text)
+        If vPrtSizeKorr = 0 Then
+            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            TextBox1.Focus()
+            Exit Sub
+        End If
 
         ' If vNorm matches none of the four codes, vpNorm keeps its previous value.
         Select Case vNorm
@@ -474,7 +479,9 @@ Partial Friend Class Form9
         For feld = 1 To CShort(AnzF)
             ' Each 0.1 m step advances vx by one step width. A span of L metres therefore covers L
             ' * 908 units in the 10 m example, which matches the supports drawn above.
-            For x = 0 To L(feld) Step 0.1
+            ' The bound lies half a step before the span end, so the last segment ends on the support
+            ' however the sums of 0.1 round.
+            For x = 0 To L(feld) - 0.05 Step 0.1
                 vy1 = 7390 / vPrtSizeKorr + VxFeld(feld, x) * vy
                 vy2 = 7390 / vPrtSizeKorr + VxFeld(feld, x + 0.1) * vy
                 vx2 = vx + vxeinh
@@ -488,7 +495,7 @@ Partial Friend Class Form9
             End If
         Next feld
         If LKrag(2) > 0 Then
-            IncrementPrintArray(NewLZeile, New Pen(Color.Blue, 1), True, False, vx, vy1, False, vx, CSng(7390 / vPrtSizeKorr + VxKrag(2, 0) * vy))
+            IncrementPrintArray(NewLZeile, New Pen(Color.Blue, 1), True, False, vx, vy2, False, vx, CSng(7390 / vPrtSizeKorr + VxKrag(2, 0) * vy))
             ' The upper bound stops one step early, so the last segment ends at the cantilever tip
             ' and not beyond it.
             For x = 0 To LKrag(2) - 0.1 Step 0.1
@@ -578,7 +585,7 @@ Partial Friend Class Form9
         End If
 
         For feld = 1 To CShort(AnzF)
-            For x = 0 To L(feld) Step 0.1
+            For x = 0 To L(feld) - 0.05 Step 0.1
                 vy1 = 10390 / vPrtSizeKorr + MxFeld(feld, x) * vy
                 vy2 = 10390 / vPrtSizeKorr + MxFeld(feld, x + 0.1) * vy
                 vx2 = vx + vxeinh
@@ -608,9 +615,9 @@ Partial Friend Class Form9
             vx = 680 / vPrtSizeKorr + LKrag(1) * vxeinh
             ' Each column prints three values: the minimum moment with its position at 10130, the
             ' maximum at 10550 and the deflection at 13000.
-            IncrementPrintArray(NewLZeile, amimo(0) & "  " & amimlag(0), fntNine, True, False, CSng(vx / 2 - 320 / vPrtSizeKorr), 10130 / vPrtSizeKorr)
-            IncrementPrintArray(NewLZeile, amamo(0) & "  " & amamlag(0), fntNine, True, False, CSng(vx / 2 - 320 / vPrtSizeKorr), 10550 / vPrtSizeKorr)
-            IncrementPrintArray(NewLZeile, adej(0), fntNine, True, False, CSng(vx / 2 - 320 / vPrtSizeKorr), 13000 / vPrtSizeKorr)
+            IncrementPrintArray(NewLZeile, amimo(0) & "  " & amimlag(0), fntNine, True, False, CSng(vx - LKrag(1) * vxeinh / 2 - 320 / vPrtSizeKorr), 10130 / vPrtSizeKorr)
+            IncrementPrintArray(NewLZeile, amamo(0) & "  " & amamlag(0), fntNine, True, False, CSng(vx - LKrag(1) * vxeinh / 2 - 320 / vPrtSizeKorr), 10550 / vPrtSizeKorr)
+            IncrementPrintArray(NewLZeile, adej(0), fntNine, True, False, CSng(vx - LKrag(1) * vxeinh / 2 - 320 / vPrtSizeKorr), 13000 / vPrtSizeKorr)
 
         Else
             vx = 680 / vPrtSizeKorr
