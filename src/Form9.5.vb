@@ -21,6 +21,11 @@ Partial Friend Class Form9
         ' diagrams. With 2, the beam runs from 340 to 4880 instead of 680 to 9760. Text placed by
         ' column offset and row index is not divided by it.
         vPrtSizeKorr = Val(TextBox1.Text)
+        If vPrtSizeKorr = 0 Then
+            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            TextBox1.Focus()
+            Exit Sub
+        End If
         ' If vNorm matches none of the four codes, vpNorm keeps whatever it held before, and that
         ' text appears in the heading of the section table.
         If vNorm = "SIA" Then vpNorm = "selon SIA 265:2021"
@@ -300,8 +305,9 @@ Partial Friend Class Form9
                     ' is drawn 300 units tall. Example with vPrtSizeKorr = 1: ordinates 2 and 4
                     ' give a mean of 3 and vy = 100, so the left side is 200 units high and the
                     ' right side 400. When LWert1 of this load equals LWert2 of the load numbered
-                    ' one lower, vy is not recomputed and the scale already in vy is used.
-                    If LWert1(GB, i) <> LWert2(GB, i - 1) Then vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2)
+                    ' one lower and that load is also a trapezoid, vy is not recomputed and the
+                    ' scale already in vy is used.
+                    If LTyp(GB, i - 1) <> 4 Or LWert1(GB, i) <> LWert2(GB, i - 1) Then vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2)
 
                     'Linke Linie
                     Call IncrementPrintArray(APrintArr, New Pen(Color.Blue, 2), True, False, aaufl(vx), 4120 / vPrtSizeKorr, False, aaufl(vx), 4120 / vPrtSizeKorr - LWert1(GB, i) * vy)
@@ -582,7 +588,7 @@ Partial Friend Class Form9
                 Call IncrementPrintArray(APrintArr, "eff", fntStandard, False, True, 210, 41)
                 Call IncrementPrintArray(APrintArr, "adm", fntStandard, False, True, 280, 41)
                 Call IncrementPrintArray(APrintArr, "eff", fntStandard, False, True, 350, 41)
-                Call IncrementPrintArray(APrintArr, "zul", fntStandard, False, True, 420, 41)
+                Call IncrementPrintArray(APrintArr, "adm", fntStandard, False, True, 420, 41)
             Else
                 Call IncrementPrintArray(APrintArr, "Largeur", fntStandard, False, True, 0, 40)
                 Call IncrementPrintArray(APrintArr, "Hauteur", fntStandard, False, True, 70, 40)
@@ -828,13 +834,13 @@ Partial Friend Class Form9
                 End If
             End If
 
-            ' The footer takes rows 60 to 62. The timestamp on its last row uses hh, the 12-hour
-            ' hour, so 14:05 prints as 02:05 with no AM or PM mark.
+            ' The footer takes rows 60 to 62. The timestamp on its last row uses HH, the 24-hour
+            ' hour, so 14:05 prints as 14:05.
             Call IncrementPrintArray(APrintArr, vpLizenznehmerAdresse, fntItalic, False, True, 0, 60)
             Call IncrementPrintArray(APrintArr, "Les développeurs déclinent toutes responsabilité en relation avec l'utilisation de ce logiciel. Copyr: Exemple Bois SA, Ver 6.0/C6a", fntNarrow, False, True, 0, 61)
 
             '2. Zeile:
-            Call IncrementPrintArray(APrintArr, "Autres informations: Exemple Bois SA, Rue Exemple 1, CH-9999 Exempleville, www.exemple-bois.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 62)
+            Call IncrementPrintArray(APrintArr, "Autres informations: Exemple Bois SA, Rue Exemple 1, CH-9999 Exempleville, www.exemple-bois.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 62)
 
 
             ' The whole page is built before the dialog opens. It is printed only when the user
@@ -1077,7 +1083,7 @@ Partial Friend Class Form9
                     If LFeld(GB, i) = 0 Then länge = LKrag(1) Else länge = L(vx)
                     If LFeld(GB, i) > AnzF Then länge = LKrag(2)
 
-                    If LWert1(GB, i) <> LWert2(GB, i - 1) Then vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2)
+                    If LTyp(GB, i - 1) <> 4 Or LWert1(GB, i) <> LWert2(GB, i - 1) Then vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2)
 
                     'Linke Linie
                     Call IncrementPrintArray(BPrintArr, New Pen(Color.Blue, 2), True, False, aaufl(vx), 4120 / vPrtSizeKorr, False, aaufl(vx), 4120 / vPrtSizeKorr - LWert1(GB, i) * vy)
@@ -1539,7 +1545,7 @@ Partial Friend Class Form9
             Call IncrementPrintArray(BPrintArr, "Les développeurs déclinent toutes responsabilité en relation avec l'utilisation de ce logiciel. Copyr: Exemple Bois SA, Ver 6.0/C6b", fntNarrow, False, True, 0, 61)
 
             '2. Zeile:
-            Call IncrementPrintArray(BPrintArr, "Autres informations: Exemple Bois SA, Rue Exemple 1, CH-9999 Exempleville, www.exemple-bois.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 62)
+            Call IncrementPrintArray(BPrintArr, "Autres informations: Exemple Bois SA, Rue Exemple 1, CH-9999 Exempleville, www.exemple-bois.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 62)
 
             Dim vDocument As New TextDocument(BPrintArr)
             AddHandler vDocument.PrintPage, AddressOf MyDoc_PrintPage
