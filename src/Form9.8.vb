@@ -58,12 +58,13 @@ Partial Friend Class Form9
                 ' Adds seven combinations with Jh = 100, 120, ..., 220, paired with ahgew(1) to
                 ' ahgew(7). Str puts a leading space before positive numbers, so the first entry
                 ' reads " 100 x ...".
+                List1.Items.Clear()
                 For GewID = 1 To 7
                     List1.Items.Add(Str(Jh) & " x " & Str(ahgew(GewID)))
                     Jh = Jh + 20
                 Next GewID
 
-                If Not IsNothing(Form2.Text21.Text) Then
+                If Form2.Text21.Text <> "" OrElse Form2.Text22.Text <> "" Then
                     List1.Items.Add(Form2.Text21.Text & " x " & Form2.Text22.Text)
                 End If
                 ' Safe to select the first entry here, because the loop above always adds seven
