@@ -34,6 +34,11 @@ Partial Friend Class Form9
         ' Val reads only the leading numeric part of the text and gives 0 for text that does not
         ' start with a number. The factor must be non-zero for the sketch to have a size.
         vPrtSizeKorr = Val(TextBox1.Text)
+        If vPrtSizeKorr = 0 Then
+            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            TextBox1.Focus()
+            Exit Sub
+        End If
 
         ' Only these four codes set a title. Any other vNorm leaves vpNorm as it was, and vpNorm
         ' is printed in the dimensions heading.
@@ -407,8 +412,9 @@ Partial Friend Class Form9
                         ' vy scales load values to drawing height so that the average of the two
                         ' ordinates is drawn 300 units tall. Example: LWert1 = 2 and LWert2 = 4
                         ' with a factor of 1 give vy = 300 / 3 = 100, so the two ends are 200 and
-                        ' 400 units high. When the test does not hold, vy keeps its earlier value.
-                        If LWert1(GB, i) <> LWert2(GB, i - 1) Then
+                        ' 400 units high. vy keeps its earlier value only when the previous load is
+                        ' a trapezoid whose second value equals this load's first value.
+                        If LTyp(GB, i - 1) <> 4 Or LWert1(GB, i) <> LWert2(GB, i - 1) Then
                             vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2)
                         End If
                         ' These four lines draw the trapezoid: the left end upright, the right end
@@ -900,7 +906,7 @@ Partial Friend Class Form9
 
                 IncrementPrintArray(myArray, vpLizenznehmerAdresse, fntItalic, False, True, 0, 60)
                 IncrementPrintArray(myArray, "The software developers disclaim all liabilities relating to the application of this software. Copyr: Zenroza Holz AG, Ver 6.0/B1a", fntNarrow, False, True, 0, 61)
-                IncrementPrintArray(myArray, "Further information: Zenroza Holz AG, Sample Street 1, CH-0000 Sampletown or www.zenroza.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 62)
+                IncrementPrintArray(myArray, "Further information: Zenroza Holz AG, Sample Street 1, CH-0000 Sampletown or www.zenroza.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 62)
 
                 ' TextDocument holds the collected entries, and MyDoc_PrintPage draws them when
                 ' printing starts.
@@ -1230,7 +1236,7 @@ Partial Friend Class Form9
                         ' The trapezoid scale is the same as in the SIA branch: the mean ordinate
                         ' is drawn 300 units high, and vy keeps its earlier value when the test
                         ' fails.
-                        If LWert1(GB, i) <> LWert2(GB, i - 1) Then
+                        If LTyp(GB, i - 1) <> 4 Or LWert1(GB, i) <> LWert2(GB, i - 1) Then
                             vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2)
                         End If
                         IncrementPrintArray(myArray, New Pen(Color.Blue, 2), True, False, aaufl(vx), 4120 / vPrtSizeKorr, False, aaufl(vx), 4120 / vPrtSizeKorr - LWert1(GB, i) * vy)
@@ -1667,7 +1673,7 @@ Partial Friend Class Form9
 
                 IncrementPrintArray(myArray, vpLizenznehmerAdresse, fntItalic, False, True, 0, 60)
                 IncrementPrintArray(myArray, "The software developer disclaim all liabilities relating to the application of this software. Copyr: Zenroza Holz AG, Ver 6.0/B1b", fntNarrow, False, True, 0, 61)
-                IncrementPrintArray(myArray, "Further informationen: Zenroza Holz AG, Sample Street 1, CH-0000 Sampletown or www.zenroza.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 62)
+                IncrementPrintArray(myArray, "Further informationen: Zenroza Holz AG, Sample Street 1, CH-0000 Sampletown or www.zenroza.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 62)
 
                 Dim pd As New TextDocument(myArray)
 
