@@ -40,6 +40,7 @@ Partial Friend Class Form9
 		' Offset lives on the document, so each page call resumes where the previous one stopped.
 		MyDoc = CType(sender, TextDocument)
 		lineheight = fntStandard.GetHeight(e.Graphics)
+		fntStandard.Dispose()
 		
 		MyDoc.PageNumber += 1
 		
@@ -123,7 +124,7 @@ Partial Friend Class Form9
 		Loop
 		
 		'If more lines exist, print another page.
-		If MyDoc.Offset < MyDoc.Zeile.GetUpperBound(0) AndAlso MyDoc.Zeile(MyDoc.Offset) IsNot Nothing Then
+		If MyDoc.Offset <= MyDoc.Zeile.GetUpperBound(0) AndAlso MyDoc.Zeile(MyDoc.Offset) IsNot Nothing Then
 			e.HasMorePages = True
 		Else
 			' Offset is reset once printing ends so the same document can be printed again from
@@ -178,7 +179,7 @@ Partial Friend Class Form9
 				PrintText(8) = New Zeile(vpLizenznehmerAdresse, New System.Drawing.Font("Arial", 10, System.Drawing.FontStyle.Italic), False, True, 0, 57)
 				PrintText(9) = New Zeile("Die Entwickler lehnen jede Haftung im Zusammenhang mit der Anwendung dieser Software ab. Copyr: Zenroza Holz AG, Ver 6.0", fntNarrow, False, True, 0, 59)
 				' The time of printing is appended to the last line.
-				PrintText(10) = New Zeile("Weitere Informationen: Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterort oder www.zenroza.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 60)
+				PrintText(10) = New Zeile("Weitere Informationen: Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterort oder www.zenroza.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 60)
 				
 			Case "f"
 				PrintText(0) = New Zeile("Calculs Statiques", New System.Drawing.Font("Arial", 16, System.Drawing.FontStyle.Bold), False, True, 0, 0)
@@ -205,7 +206,7 @@ Partial Friend Class Form9
 				
 				PrintText(8) = New Zeile(vpLizenznehmerAdresse, New System.Drawing.Font("Arial", 10, System.Drawing.FontStyle.Italic), False, True, 0, 57)
 				PrintText(9) = New Zeile("Les développeurs déclinent toutes responsabilité en relation avec l'utilisation de ce logiciel. Copyr: Zenroza Holz AG, Ver 6.0/C10b", fntNarrow, False, True, 0, 59)
-				PrintText(10) = New Zeile("Autres informations: Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterort, www.zenroza.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 60)
+				PrintText(10) = New Zeile("Autres informations: Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterort, www.zenroza.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 60)
 				
 			Case Else
 				PrintText(0) = New Zeile("Timber Design by Zenroza Holz", New System.Drawing.Font("Arial", 16, System.Drawing.FontStyle.Bold), False, True, 0, 0)
@@ -232,7 +233,7 @@ Partial Friend Class Form9
 				
 				PrintText(8) = New Zeile(vpLizenznehmerAdresse, New System.Drawing.Font("Arial", 10, System.Drawing.FontStyle.Italic), False, True, 0, 57)
 				PrintText(9) = New Zeile("The software developer disclaim all liabilities relating to the application of this software. Copyr: Zenroza Holz AG, Ver 6.0/C10", fntNarrow, False, True, 0, 59)
-				PrintText(10) = New Zeile("Further informationen: Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterort or www.zenroza.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 60)
+				PrintText(10) = New Zeile("Further informationen: Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterort or www.zenroza.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 60)
 				
 		End Select
 		
