@@ -271,8 +271,16 @@ Module Modul3
                         ' l1 and l2 are the unloaded fractions at each end. With both 0 the
                         ' bracket is 5, equal to the full uniform load of type 2.
                         l2 = (L(feld) - LLage(GB, j) - LBreite(GB, j)) / L(feld)
-                        n = LWert1(GB, j) * L(feld) ^ 4 / 384 * (5 - 12 * l1 ^ 2 + 8 * l1 ^ 4 - _
-                         12 * l2 ^ 2 + 8 * l2 ^ 4)
+                        If l1 > 0.5 Then
+                            n = LWert1(GB, j) * L(feld) ^ 4 / 384 * (12 * (1 - l1) ^ 2 - 8 * (1 - l1) ^ 4 - _
+                             12 * l2 ^ 2 + 8 * l2 ^ 4)
+                        ElseIf l2 > 0.5 Then
+                            n = LWert1(GB, j) * L(feld) ^ 4 / 384 * (12 * (1 - l2) ^ 2 - 8 * (1 - l2) ^ 4 - _
+                             12 * l1 ^ 2 + 8 * l1 ^ 4)
+                        Else
+                            n = LWert1(GB, j) * L(feld) ^ 4 / 384 * (5 - 12 * l1 ^ 2 + 8 * l1 ^ 4 - _
+                             12 * l2 ^ 2 + 8 * l2 ^ 4)
+                        End If
                     Case 4
                         ' Type 4 uses the mean of the two end values with the uniform factor
                         ' 5/384.
