@@ -22,14 +22,14 @@ Module Modul4
                         Case 1
                             ' On the left, LLage runs from the free end toward support 1, so a
                             ' load at LLage = LKrag(1) sits on the support and adds nothing.
-                            n = LWert1(GB, l) * (LKrag(1) - LLage(GB, l)) * (LLage(GB, l) + 2 * LKrag(1)) * LKrag(1) / 6
+                            n = LWert1(GB, l) * (LKrag(1) - LLage(GB, l)) ^ 2 * (LLage(GB, l) + 2 * LKrag(1)) / 6
                         Case 2
                             n = LWert1(GB, l) * LKrag(1) ^ 4 / 8
                         Case 3
-                            n = LWert1(GB, l) * LBreite(GB, l) ^ 2 * LKrag(1) / 24 * (4 * LLage(GB, l) + 3 * LBreite(GB, l))
-                            n = n + LWert1(GB, l) * LBreite(GB, l) * LKrag(1) / 6 * ((LKrag(1) - LLage(GB, _
+                            n = LWert1(GB, l) * LBreite(GB, l) ^ 3 / 24 * (4 * LLage(GB, l) + 3 * LBreite(GB, l))
+                            n = n + LWert1(GB, l) * LBreite(GB, l) * (LKrag(1) - LLage(GB, l) - LBreite(GB, l)) / 6 * ((LKrag(1) - LLage(GB, _
                                 l) - LBreite(GB, l) / 2) * (2 * LKrag(1) + LLage(GB, l) + LBreite(GB, l)))
-                            n = n + LWert1(GB, l) * LBreite(GB, l) ^ 2 * LKrag(1) / 12 * _
+                            n = n + LWert1(GB, l) * LBreite(GB, l) ^ 2 * (LKrag(1) - LLage(GB, l) - LBreite(GB, l)) / 12 * _
                                (LKrag(1) + 2 * LLage(GB, l) + 2 * LBreite(GB, l))
                         Case 4
                             ' The two sides swap the LWert1 and LWert2 factors 11/120 and 1/30,
@@ -58,7 +58,7 @@ Module Modul4
                         Case 1
                             ' On the right, LLage is measured from support AnzF + 1, so a load at
                             ' 0 adds nothing.
-                            n = LWert1(GB, l) * LLage(GB, l) * (3 * LKrag(2) - LLage(GB, l)) * LKrag(2) / 6
+                            n = LWert1(GB, l) * LLage(GB, l) ^ 2 * (3 * LKrag(2) - LLage(GB, l)) / 6
                         Case 2
                             n = LWert1(GB, l) * LKrag(2) ^ 4 / 8
                         Case 3
