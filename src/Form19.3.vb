@@ -442,10 +442,8 @@ Partial Friend Class Form19
 
     Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
         If IsInitializing Then Return
-        ' The saved "previous text" is a local that is reset to "" on every call. Non-numeric
-        ' input therefore reverts to empty, which the next block turns into "0".
-        Dim _Text1_PREVIOUSTEXT As String
-        _Text1_PREVIOUSTEXT = ""
+        ' The saved "previous text" is kept between calls, so non-numeric input reverts to it.
+        Static _Text1_PREVIOUSTEXT As String
         Initial()
         If Len(Text1.Text) = 0 Or IsNumeric(Text1.Text) Then
             _Text1_PREVIOUSTEXT = Text1.Text
@@ -489,8 +487,7 @@ Partial Friend Class Form19
 
     Private Sub Text2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text2.TextChanged
         If IsInitializing Then Return
-        Dim _Text2_PREVIOUSTEXT As String
-        _Text2_PREVIOUSTEXT = ""
+        Static _Text2_PREVIOUSTEXT As String
 
         If Len(Text2.Text) = 0 Or IsNumeric(Text2.Text) Then
             _Text2_PREVIOUSTEXT = Text2.Text
@@ -508,8 +505,7 @@ Partial Friend Class Form19
 
     Private Sub Text3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text3.TextChanged
         If IsInitializing Then Return
-        Dim _Text3_PREVIOUSTEXT As String
-        _Text3_PREVIOUSTEXT = ""
+        Static _Text3_PREVIOUSTEXT As String
 
         Initial()
 
@@ -551,8 +547,7 @@ Partial Friend Class Form19
 
     Private Sub Text4_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text4.TextChanged
         If IsInitializing Then Return
-        Dim _Text5_PREVIOUSTEXT As String
-        _Text5_PREVIOUSTEXT = ""
+        Static _Text5_PREVIOUSTEXT As String
         If Len(Text5.Text) = 0 Or IsNumeric(Text5.Text) Then
             _Text5_PREVIOUSTEXT = Text5.Text
         Else
@@ -570,8 +565,7 @@ Partial Friend Class Form19
     Private Sub Text5_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text5.TextChanged
 
         If IsInitializing Then Return
-        Dim _Text5_PREVIOUSTEXT As String
-        _Text5_PREVIOUSTEXT = ""
+        Static _Text5_PREVIOUSTEXT As String
         Initial()
         If Len(Text5.Text) = 0 Or IsNumeric(Text5.Text) Then
             _Text5_PREVIOUSTEXT = Text5.Text
@@ -611,8 +605,7 @@ Partial Friend Class Form19
 
     Private Sub text6_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text6.TextChanged
         If IsInitializing Then Return
-        Dim _Text6_PREVIOUSTEXT As String
-        _Text6_PREVIOUSTEXT = ""
+        Static _Text6_PREVIOUSTEXT As String
         Initial()
 
         If Len(Text6.Text) = 0 Or IsNumeric(Text6.Text) Then
@@ -632,8 +625,7 @@ Partial Friend Class Form19
 
     Private Sub Text8_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text8.TextChanged
         If IsInitializing Then Return
-        Dim _Text8_PREVIOUSTEXT As String
-        _Text8_PREVIOUSTEXT = ""
+        Static _Text8_PREVIOUSTEXT As String
 
         If Len(Text8.Text) = 0 Or IsNumeric(Text8.Text) Then
             _Text8_PREVIOUSTEXT = Text8.Text
@@ -658,8 +650,7 @@ Partial Friend Class Form19
 
     Private Sub Text9_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text9.TextChanged
         If IsInitializing Then Return
-        Dim _Text9_PREVIOUSTEXT As String
-        _Text9_PREVIOUSTEXT = ""
+        Static _Text9_PREVIOUSTEXT As String
 
         If Len(Text9.Text) = 0 Or IsNumeric(Text9.Text) Then
             _Text9_PREVIOUSTEXT = Text9.Text

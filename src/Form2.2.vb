@@ -512,13 +512,12 @@ Partial Friend Class Form2
 
     End Sub
     Private Sub Text15_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text15.TextChanged
-        Dim TextAlt As String
+        Static TextAlt As String
         If IsInitializing Then Exit Sub
         'Befehle nur ausführen, wenn Initialisierung vorbei
 
         'Nur Zahl
         '********
-        TextAlt = ""
 
         If Len(Text15.Text) = 0 Or IsNumeric(Text15.Text) Then
             TextAlt = Text15.Text

@@ -457,9 +457,8 @@ Partial Friend Class Form33
         'Nachweise ausblenden
         Image1(4).Visible = False
         TextEntryIsReentered = False
-        ' The saved text is cleared at the end of every call, so a rejected entry falls back to ""
-        ' and then to "0".
-        TextEntryPreviousText = ""
+        ' The saved text keeps the box's text, so a rejected entry falls back to it.
+        TextEntryPreviousText = Text10.Text
     End Sub
 
     Private Sub Text100_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text100.TextChanged
@@ -496,7 +495,7 @@ Partial Friend Class Form33
         'Nachweise ausblenden
         Image1(4).Visible = False
         TextEntryIsReentered = False
-        TextEntryPreviousText = ""
+        TextEntryPreviousText = Text100.Text
 
     End Sub
 
@@ -537,7 +536,7 @@ Partial Friend Class Form33
         'Nachweise ausblenden
         Image1(4).Visible = False
         TextEntryIsReentered = False
-        TextEntryPreviousText = ""
+        TextEntryPreviousText = Text103.Text
     End Sub
 
     Private Sub Text11_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text11.TextChanged
@@ -582,7 +581,7 @@ Partial Friend Class Form33
         'Nachweise ausblenden
         Image1(4).Visible = False
         TextEntryIsReentered = False
-        TextEntryPreviousText = ""
+        TextEntryPreviousText = Text11.Text
     End Sub
 
     Private Sub Text12_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text12.TextChanged
@@ -619,7 +618,7 @@ Partial Friend Class Form33
 
         Image1(4).Visible = False
         TextEntryIsReentered = False
-        TextEntryPreviousText = ""
+        TextEntryPreviousText = Text12.Text
     End Sub
 
     Private Sub Text13_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Text13.TextChanged
@@ -641,7 +640,7 @@ Partial Friend Class Form33
         End If
 
         TextEntryIsReentered = False
-        TextEntryPreviousText = ""
+        TextEntryPreviousText = Text13.Text
         'Teste, ob aus dem Drucklayout für die Druckvorschau eine Änderung erfolgt ist
         If Not vIsPrintingNow Then
             Label27.Visible = False
@@ -666,7 +665,7 @@ Partial Friend Class Form33
         ' The static guard is shared by all Text2 elements because they have one handler, so the
         ' mirrored writes below raise TextChanged again but return at once instead of cascading.
         Static TextEntryIsReentered As Boolean
-        Static TextEntryPreviousText As String
+        Static TextEntryPreviousText(6) As String
         '  Neuberechnung, wenn ein Wert geändert wurde. Spiegelverkehrt sind die Dicken
         '    ebenfalls zu ändern.
         If IsInitializing Then Return
@@ -695,9 +694,9 @@ Partial Friend Class Form33
         Image1(4).Visible = False
         If vManuellWerte Then
             If Len(Text2(Index).Text) = 0 Or IsNumeric(Text2(Index).Text) Then
-                TextEntryPreviousText = Text2(Index).Text
+                TextEntryPreviousText(Index) = Text2(Index).Text
             Else
-                Text2(Index).Text = TextEntryPreviousText
+                Text2(Index).Text = TextEntryPreviousText(Index)
             End If
             If Len(Text2(Index).Text) = 0 Then
                 Text2(Index).Text = "0"
@@ -754,7 +753,7 @@ Partial Friend Class Form33
             vWahlCombo2 = False 'Kein Text angeklickt (Merker)
         End If
         TextEntryIsReentered = False
-        TextEntryPreviousText = ""
+        TextEntryPreviousText(Index) = Text2(Index).Text
         ' Mirroring and validation only happen while vManuellWerte is set, and it is cleared after
         ' every change, so it must be set again before each edit that should be mirrored.
         vManuellWerte = False

@@ -743,9 +743,8 @@ Friend Class Form34
             Text1.SelectionLength = 1
         End If
         eiText1 = False
-        ' Emptied on every call, so a later non-numeric entry is reset to "" and then turned into
-        ' "0" rather than the earlier text.
-        sText1 = ""
+        ' Kept for the next call, so a later non-numeric entry is reset to this text.
+        sText1 = Text1.Text
         If vStartupForm = 0 Then Call Lastrechnung()
 	End Sub
 	
@@ -767,7 +766,7 @@ Friend Class Form34
 			Text3.SelectionLength = 1
 		End If
 		eiText3 = False
-		sText3 = ""
+		sText3 = Text3.Text
 	End Sub
 	
 	''' <summary>
@@ -775,16 +774,16 @@ Friend Class Form34
 	''' </summary>
 	Private Sub Text51_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text51.TextChanged
 		Static eiText51 As Boolean
-		Static sText51 As String
+		Static sText51(2) As String
 		'Prüft, ob der eingegebene Text Numeric ist
 		If IsInitializing Then Exit Sub
 		Dim Index As Short = Text51.GetIndex(eventSender)
         If eiText51 Then Exit Sub
         eiText51 = True
         If Len(Text51(Index).Text) = 0 Or IsNumeric(Text51(Index).Text) Then
-            sText51 = Text51(Index).Text
+            sText51(Index) = Text51(Index).Text
         Else
-            Text51(Index).Text = sText51
+            Text51(Index).Text = sText51(Index)
         End If
         If Len(Text51(Index).Text) = 0 Then
             Text51(Index).Text = "0"
@@ -792,7 +791,7 @@ Friend Class Form34
             Text51(Index).SelectionLength = 1
         End If
         eiText51 = False
-        sText51 = ""
+        sText51(Index) = Text51(Index).Text
         If vStartupForm = 0 Then
             ' A new value (index 0) reloads the norm factor and overwrites a hand-edited one. A
             ' new factor (index 2) only recalculates, so a typed factor stays until the value
@@ -807,16 +806,16 @@ Friend Class Form34
 	''' </summary>
 	Private Sub Text52_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text52.TextChanged
 		Static eiText52 As Boolean
-		Static sText52 As String
+		Static sText52(2) As String
 		'Prüft, ob der eingegebene Text Numeric ist
 		If IsInitializing Then Exit Sub
 		Dim Index As Short = Text52.GetIndex(eventSender)
 		If eiText52 Then Exit Sub
 		eiText52 = True
 		If Len(Text52(Index).Text) = 0 Or IsNumeric(Text52(Index).Text) Then
-            sText52 = Text52(Index).Text
+            sText52(Index) = Text52(Index).Text
         Else
-            Text52(Index).Text = sText52
+            Text52(Index).Text = sText52(Index)
         End If
 		If Len(Text52(Index).Text) = 0 Then
 			Text52(Index).Text = "0"
@@ -824,7 +823,7 @@ Friend Class Form34
 			Text52(Index).SelectionLength = 1
 		End If
 		eiText52 = False
-		sText52 = ""
+		sText52(Index) = Text52(Index).Text
 		If vStartupForm = 0 Then
 			If Not Index = 2 Then Call Lastfaktor(2)
 			Call Lastrechnung()
@@ -836,16 +835,16 @@ Friend Class Form34
 	''' </summary>
 	Private Sub Text61_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text61.TextChanged
 		Static eiText61 As Boolean
-		Static sText61 As String
+		Static sText61(2) As String
 		'Prüft, ob der eingegebene Text Numeric ist
 		If IsInitializing Then Exit Sub
 		Dim Index As Short = Text61.GetIndex(eventSender)
         If eiText61 Then Exit Sub
         eiText61 = True
         If Len(Text61(Index).Text) = 0 Or IsNumeric(Text61(Index).Text) Then
-            sText61 = Text61(Index).Text
+            sText61(Index) = Text61(Index).Text
         Else
-            Text61(Index).Text = sText61
+            Text61(Index).Text = sText61(Index)
         End If
         If Len(Text61(Index).Text) = 0 Then
             Text61(Index).Text = "0"
@@ -853,7 +852,7 @@ Friend Class Form34
             Text61(Index).SelectionLength = 1
         End If
         eiText61 = False
-        sText61 = ""
+        sText61(Index) = Text61(Index).Text
         If vStartupForm = 0 Then
             If Not Index = 2 Then Call Lastfaktor(6)
             Call Lastrechnung()
@@ -865,16 +864,16 @@ Friend Class Form34
 	''' </summary>
 	Private Sub Text62_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text62.TextChanged
 		Static eiText62 As Boolean
-		Static sText62 As String
+		Static sText62(2) As String
 		'Prüft, ob der eingegebene Text Numeric ist
 		If IsInitializing Then Exit Sub
 		Dim Index As Short = Text62.GetIndex(eventSender)
 		If eiText62 Then Exit Sub
 		eiText62 = True
 		If Len(Text62(Index).Text) = 0 Or IsNumeric(Text62(Index).Text) Then
-            sText62 = Text62(Index).Text
+            sText62(Index) = Text62(Index).Text
         Else
-            Text62(Index).Text = sText62
+            Text62(Index).Text = sText62(Index)
         End If
 		If Len(Text62(Index).Text) = 0 Then
 			Text62(Index).Text = "0"
@@ -882,7 +881,7 @@ Friend Class Form34
 			Text62(Index).SelectionLength = 1
 		End If
 		eiText62 = False
-		sText62 = ""
+		sText62(Index) = Text62(Index).Text
 		If vStartupForm = 0 Then
 			If Not Index = 2 Then Call Lastfaktor(5)
 			Call Lastrechnung()

@@ -751,8 +751,8 @@ Partial Friend Class Form5
         If ew Then Exit Sub
         ew = True
         If Len(Text1.Text) = 0 Or IsNumeric(Text1.Text) Then
-            ' The saved text is cleared to "" at the end of every call. A non-numeric entry
-            ' therefore falls back to "", and the block below turns that into "0".
+            ' The saved text keeps the box's text from the end of the last call, and a
+            ' non-numeric entry falls back to it.
             ex = Text1.Text
         Else
             Text1.Text = ex
@@ -772,7 +772,7 @@ Partial Friend Class Form5
             Lastrechnung()
         End If
         ew = False
-        ex = ""
+        ex = Text1.Text
     End Sub
 
     Private Sub Text11_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text11.TextChanged
@@ -794,7 +794,7 @@ Partial Friend Class Form5
         ' set it.
         If vStartupForm = 0 Then vLastfaktoraenderungEinzelfelder = "Aenderung"
         ey = False
-        ez = ""
+        ez = Text11.Text
     End Sub
 
     Private Sub Text12_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text12.TextChanged
@@ -814,7 +814,7 @@ Partial Friend Class Form5
         Call Lastrechnung()
         If vStartupForm = 0 Then vLastfaktoraenderungEinzelfelder = "Aenderung"
         fa = False
-        fb = ""
+        fb = Text12.Text
     End Sub
 
     Private Sub Text13_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text13.TextChanged
@@ -838,7 +838,7 @@ Partial Friend Class Form5
             If vStartupForm = 0 Then Schneelast()
         End If
         fc = False
-        fd = ""
+        fd = Text13.Text
     End Sub
 
     Private Sub Text14_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text14.TextChanged
@@ -858,7 +858,7 @@ Partial Friend Class Form5
         Call Lastrechnung()
         If vStartupForm = 0 Then vLastfaktoraenderungEinzelfelder = "Aenderung"
         fe = False
-        ff = ""
+        ff = Text14.Text
     End Sub
 
     Private Sub Text15_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text15.TextChanged
@@ -878,7 +878,7 @@ Partial Friend Class Form5
         Call Lastrechnung()
         If vStartupForm = 0 Then vLastfaktoraenderungEinzelfelder = "Aenderung"
         fg = False
-        fh = ""
+        fh = Text15.Text
     End Sub
 
 End Class

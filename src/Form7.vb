@@ -222,9 +222,9 @@ Friend Class Form7
         If IsInitializing Then
             Exit Sub
         End If
-        Dim sTemp As String = ""
-		' sTemp is always empty here, so non-numeric input clears the box. The nested TextChanged
-		' then writes a selected "0" that the next keystroke replaces.
+        Static sTemp As String
+		' sTemp keeps the last numeric text, so non-numeric input reverts to it. An emptied box
+		' gets a selected "0" that the next keystroke replaces.
 		If Len(Text1.Text) = 0 Or IsNumeric(Text1.Text) Then
 			sTemp = Text1.Text
 		Else
@@ -324,7 +324,7 @@ Friend Class Form7
         If IsInitializing Then
             Exit Sub
         End If
-        Dim sTemp As String = ""
+        Static sTemp As String
         If Len(Text2.Text) = 0 Or IsNumeric(Text2.Text) Then
             sTemp = Text2.Text
         Else
@@ -357,7 +357,7 @@ Friend Class Form7
         If IsInitializing Then
             Exit Sub
         End If
-        Dim sTemp As String = ""
+        Static sTemp As String
         If Len(Text3.Text) = 0 Or IsNumeric(Text3.Text) Then
             sTemp = Text3.Text
         Else
@@ -388,7 +388,7 @@ Friend Class Form7
         If IsInitializing Then
             Exit Sub
         End If
-        Dim sTemp As String = ""
+        Static sTemp As String
         If Len(Text4.Text) = 0 Or IsNumeric(Text4.Text) Then
             sTemp = Text4.Text
         Else
