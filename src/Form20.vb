@@ -117,7 +117,7 @@ Friend Class Form20
 		End If
 
 		aZeilen.Add(New Zeile(T(12), fntNarrow, False, True, 0, y + 5))
-		aZeilen.Add(New Zeile("Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterort, www.zenroza.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, y + 6))
+		aZeilen.Add(New Zeile("Zenroza Holz AG, Musterstrasse 1, CH-0000 Musterort, www.zenroza.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, y + 6))
 
 		Dim MyDoc As New TextDocument(aZeilen.ToArray())
 		AddHandler MyDoc.PrintPage, AddressOf MyDoc_PrintPage

@@ -18,6 +18,11 @@ Partial Friend Class Form9
         ' Every page coordinate below is divided by this value, so it scales the whole drawing.
         ' Val returns 0 for blank or non-numeric text, and the value must be non-zero.
         vPrtSizeKorr = Val(TextBox1.Text)
+        If vPrtSizeKorr = 0 Then
+            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            TextBox1.Focus()
+            Exit Sub
+        End If
 
         ' An unrecognised vNorm leaves vpNorm with whatever value it already had.
         If vNorm = "SIA" Then
@@ -340,6 +345,9 @@ Partial Friend Class Form9
 
         Next
 
+        ' After the loop, vx sits on the last support, which gets its tick here.
+        IncrementPrintArray(MyDoc2, New System.Drawing.Pen(Color.Black, 2), True, False, CInt(vx), CInt(8420 / vPrtSizeKorr), False, CInt(vx), CInt(8500 / vPrtSizeKorr))
+
         ' *********************************************************************************************************
         '              Querkraftverlauf mit blauen Linien
         ' *********************************************************************************************************
@@ -398,9 +406,11 @@ Partial Friend Class Form9
         End If
 
 
+        ' The bound lies half a step before the span end, so the last segment ends on the support
+        ' however the sums of 0.1 round.
         For feld = 1 To AnzF
 
-            For x = 0 To L(feld) Step 0.1
+            For x = 0 To L(feld) - 0.05 Step 0.1
 
                 vy1 = 8400 / vPrtSizeKorr + VxFeld(feld, x) * vy
                 vy2 = 8400 / vPrtSizeKorr + VxFeld(feld, x + 0.1) * vy
@@ -423,7 +433,7 @@ Partial Friend Class Form9
 
             ' This joins the end of the last span to the start of the right cantilever at the last
             ' support.
-            IncrementPrintArray(MyDoc2, New System.Drawing.Pen(Color.Blue, 1), True, False, CInt(vx), CInt(vy1), False, CInt(vx), CInt(8400 / vPrtSizeKorr + VxKrag(2, 0) * vy))
+            IncrementPrintArray(MyDoc2, New System.Drawing.Pen(Color.Blue, 1), True, False, CInt(vx), CInt(vy2), False, CInt(vx), CInt(8400 / vPrtSizeKorr + VxKrag(2, 0) * vy))
             ' The loop stops 0.1 m early, so x + 0.1 never goes beyond the cantilever end.
             For x = 0 To LKrag(2) - 0.1 Step 0.1
 
@@ -503,7 +513,7 @@ Partial Friend Class Form9
 
         For feld = 1 To AnzF
 
-            For x = 0 To L(feld) Step 0.1
+            For x = 0 To L(feld) - 0.05 Step 0.1
 
                 vy1 = 8400 / vPrtSizeKorr + MxFeld(feld, x) * vy
                 vy2 = 8400 / vPrtSizeKorr + MxFeld(feld, x + 0.1) * vy
@@ -607,7 +617,7 @@ Partial Friend Class Form9
 
         IncrementPrintArray(MyDoc2, vpLizenznehmerAdresse, fntItalic, False, True, 0, 60)
         IncrementPrintArray(MyDoc2, "Die Entwickler lehnen jede Haftung im Zusammenhang mit der Anwendung dieser Software ab. Copyr: Beispielbau GmbH, Ver 6.0/C4", fntNarrow, False, True, 0, 61)
-        IncrementPrintArray(MyDoc2, "Weitere Informationen: Beispielbau GmbH, Musterweg 1, CH-0000 Musterort oder www.beispielbau.example     " & Now.ToString("dd.MM.yy hh:mm"), fntNarrow, False, True, 0, 62)
+        IncrementPrintArray(MyDoc2, "Weitere Informationen: Beispielbau GmbH, Musterweg 1, CH-0000 Musterort oder www.beispielbau.example     " & Now.ToString("dd.MM.yy HH:mm"), fntNarrow, False, True, 0, 62)
 
 
         ' ------------- Wo anfangen mit drucken? ------------------------
