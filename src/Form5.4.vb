@@ -26,7 +26,7 @@ Partial Friend Class Form5
         NachweisVorher = Nachweis
         ' vSumme only tells whether any single load value is entered; its size is not used.
         For I = 0 To 50
-            vSumme = vSumme + LWert1(GB, I)
+            vSumme = vSumme + LEingWert1(GB, I)
         Next I
         ' Ask only if single loads exist (vSumme > 0) and their factors were last set for a
         ' different Nachweis. Both answers record the current Nachweis so the question is not
