@@ -77,6 +77,30 @@ Public Class BeamTests
     End Sub
 
     <Fact>
+    Public Sub Einzellast_einer_erst_danach_angekreuzten_Lastart_zaehlt_beim_Angleichen()
+        Sparren(False)
+        ' Back from the factors to the loads. A live point load of 4 kN, entered while the live
+        ' load is off, is stored with factor 0.
+        Global.Bemessen.My.MyProject.Forms.Form4.Command2.PerformClick()
+        Dim g As Form5 = Global.Bemessen.My.MyProject.Forms.Form5
+        Form1Tests.Aktivieren(g)
+        g.Command4.PerformClick()
+        Dim d As Form3 = Global.Bemessen.My.MyProject.Forms.Form3
+        d.Combo3.SelectedIndex = 2
+        d.Text1.Text = "4"
+        d.Text3.Text = "1"
+        d.Command1.PerformClick()
+        d.Command4.PerformClick()
+        Assert.Equal({4.0, 0.0}, {LEingWert1(1, 2), LWert1(1, 2)})
+        ' Ticking the live load changes its factor box, so the calculation asks to follow it: Yes
+        ' gives the point load the accompanying factor 0.7.
+        g.Check6.CheckState = CheckState.Checked
+        g.Combo1.SelectedIndex = 0
+        Assert.Equal({gRes.GetString("errLastfaktoren")}, Meldungen(g.Command1))
+        Assert.Equal({13.5, 2.8}, {LWert1(1, 1), Math.Round(LWert1(1, 2), 6)})
+    End Sub
+
+    <Fact>
     Public Sub Sparren_EN_nimmt_KLED_der_Lasten_und_kmod_der_Nutzungsklasse()
         Sparren(True)
         ' Snow up to 1000 m is short-term, so Form28 starts on KLED 4.
@@ -150,12 +174,48 @@ Public Class BeamTests
         hauptprogramm()
         Assert.Equal(vErgebnis, {M(1, 2), AV(1, 1), AV(1, 2), MminKrag(1, 2), Mminimal(1), DEJKrag(1, 2)})
 
+        ' At mid-arm: P·c²·(3a - c)/6 for c = 1 m, plus the support's rotation P·c·L/3 times a.
+        LLage(1, 1) = 1
+        hauptprogramm()
+        Assert.Equal(10 * 5 / 6 + 10 * 4 / 3 * 2, DEJKrag(1, 2), 6)
+        ' 1 kN/m over the whole left arm of 2 m instead: q·a⁴/8 plus q·a²/2·L/3 times a.
+        RL = 2
+        RR = 0
+        LKrag(1) = 2
+        LKrag(2) = 0
+        LFeld(1, 1) = 0
+        LTyp(1, 1) = 3
+        LLage(1, 1) = 0
+        LBreite(1, 1) = 2
+        LWert1(1, 1) = 1
+        hauptprogramm()
+        Assert.Equal(2 + 2 * 4 / 3 * 2, DEJKrag(1, 1), 6)
+        LKrag(1) = 0
+        RL = 0
+
         ' Clamped instead of the cantilever: nothing of the cantilever stays.
         RR = 1
         LKrag(2) = 0
         AnzL(1) = 0
         hauptprogramm()
         Assert.Equal({0.0, 0.0, 0.0}, {MminKrag(1, 2), DEJKrag(1, 2), Mminimal(1)})
+    End Sub
+
+    <Fact>
+    Public Sub Teillast_in_einer_Feldhaelfte_biegt_wie_ihr_Spiegelbild()
+        Neu()
+        AnzF = 1
+        L(1) = 4
+        S(1) = 1
+        ' 1 kN/m over the last metre bends the middle as over the first: q·L⁴/384·(12·0.25² - 8·0.25⁴).
+        AnzL(1) = 1
+        LFeld(1, 1) = 1
+        LTyp(1, 1) = 3
+        LLage(1, 1) = 3
+        LBreite(1, 1) = 1
+        LWert1(1, 1) = 1
+        hauptprogramm()
+        Assert.Equal(23 / 48, DEJ(1, 1), 6)
     End Sub
 
     <Fact>

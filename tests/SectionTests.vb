@@ -90,6 +90,11 @@ Public Class SectionTests
             Assert.Equal(If(vVH, vGwBez(1), vGwBez(5)), v.Label4(i).Text)
             Assert.Equal(If(vVH, ahVH_C24(i), ahGL_24h(i)).ToString, v.Label3(i).Text)
         Next
+        ' Without a material ticked, a new click shows no result of the first one.
+        v.Check1.CheckState = CheckState.Unchecked
+        v.Check4.CheckState = CheckState.Unchecked
+        v.Command1.PerformClick()
+        Assert.False(v.Label3(1).Visible Or v.Label4(7).Visible)
         v.Command2.PerformClick()
         Assert.True(f.Visible)
     End Sub
