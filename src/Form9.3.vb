@@ -335,10 +335,11 @@ Partial Friend Class Form9
                 vx = LFeld(GB, i)
                 If LFeld(GB, i) = 0 Then länge = LKrag(1) Else länge = L(vx)
                 If LFeld(GB, i) > AnzF Then länge = LKrag(2)
-                ' The mean of the two end values is drawn 300 units tall. For example, end values
-                ' of 2 and 4 give a mean of 3 and vy = 100, so the ends stand 200 and 400 units
-                ' above the line.
-                If LWert1(GB, i) <> LWert2(GB, i - 1) Then vy = 300 / ((LWert1(GB, i) + LWert2(GB, i)) / 2) '30% der Höhe
+                ' The mean of the two end values is drawn 300 units tall at scale 1. For example, end
+                ' values of 2 and 4 give a mean of 3 and vy = 100, so the ends stand 200 and 400
+                ' units above the line. A trapezoid that goes on from the end value of the trapezoid
+                ' before keeps its scale.
+                If LTyp(GB, i - 1) <> 4 Or LWert1(GB, i) <> LWert2(GB, i - 1) Then vy = 300 / vPrtSizeKorr / ((LWert1(GB, i) + LWert2(GB, i)) / 2) '30% der Höhe
                 IncrementPrintArray(NewLZeile, New Pen(Color.Blue, 2), True, False, aaufl(vx), 4120 / vPrtSizeKorr, False, aaufl(vx), CSng(4120 / vPrtSizeKorr - LWert1(GB, i) * vy))
                 IncrementPrintArray(NewLZeile, New Pen(Color.Blue, 2), True, False, CSng(aaufl(vx) + länge * vxeinh), 4120 / vPrtSizeKorr, False, CSng(aaufl(vx) + länge * vxeinh), CSng(4120 / vPrtSizeKorr - LWert2(GB, i) * vy))
                 IncrementPrintArray(NewLZeile, New Pen(Color.Blue, 2), True, False, aaufl(vx), CSng(4120 / vPrtSizeKorr - LWert1(GB, i) * vy), False, CSng(aaufl(vx) + länge * vxeinh), CSng(4120 / vPrtSizeKorr - LWert2(GB, i) * vy))
