@@ -54,7 +54,7 @@ Partial Friend Class Form2
         Dim sigsoll As Double = Text3.Text * vBeiwertSigma
         tausoll = Text5.Text * vBeiwertTau
 
-        vFeldlnge = 0
+        vFeldlaenge = 0
         ' A load-capacity check has no deflection limit, so 1 only keeps the division below
         ' defined. Iwert is then 0 and deflection never governs the height.
         If Nachweis <> "Tragwiderstand" Then
@@ -74,11 +74,11 @@ Partial Friend Class Form2
             Else
                 Gren = vFLmax / vWgrenz * 1000
             End If
-            vFeldlnge = vFLmax
+            vFeldlaenge = vFLmax
         Else
             vWeff = DEJKragmaximal(GB) / Winkel * vKriechfaktor / vEtawS
             Gren = vKragLmax / vWgrenz * 1000
-            vFeldlnge = vKragLmax
+            vFeldlaenge = vKragLmax
         End If
 
         Dim Iwert As Double
@@ -280,7 +280,7 @@ Partial Friend Class Form2
             End If
             '************************************************************************
             '**************  Effektivbreite ******************
-            aWeff(z) = vFeldlnge * 1000 / (vWeff / (Text4.Text * (vBreite * ahgew(z) ^ 3) / 12) * 10 ^ 12)
+            aWeff(z) = vFeldlaenge * 1000 / (vWeff / (Text4.Text * (vBreite * ahgew(z) ^ 3) / 12) * 10 ^ 12)
             Label23(z - 1).Text = FormatNumber(aWeff(z), 0, , , TriState.True)
             vBreite += vGwBSprung(vBaustoffNr)
 
@@ -728,7 +728,7 @@ Partial Friend Class Form2
             vkm = 1
         End If
 
-        Label42.Text = FormatNumber(vFeldlnge * 1000 / (vWeff / (Text4.Text * (vBreite * vHoehe ^ 3) / 12) * 10 ^ 12), 0, , , TriState.True)
+        Label42.Text = FormatNumber(vFeldlaenge * 1000 / (vWeff / (Text4.Text * (vBreite * vHoehe ^ 3) / 12) * 10 ^ 12), 0, , , TriState.True)
         Label43.Text = FormatNumber(vMmax / ((vBreite * vHoehe ^ 2) / 6), 1, , , TriState.True)
         Label44.Text = FormatNumber(Text3.Text * vkm * vkH * vBeiwertSigma, 1, , , TriState.True)
         Label45.Text = FormatNumber(vVmax / (vHoehe * vBreite) * 1.5, 2, , , TriState.True)

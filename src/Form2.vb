@@ -230,10 +230,10 @@ Partial Class Form2
     Dim vBaustoffNr As Integer
     Dim vBreite As Double              'Profilbreite
     Dim ahWx(10), ahTau(10), ahJx(10) As Double 'Höhen aus Biegung, Schub, Durchbiegung je Breite
-    Dim vBeiwertSigma As Double        'Beiwert fr Spannung
-    Dim vBeiwertTau As Double          'Beiwert fr Schub
-    Dim vkcr As Double                 'Abminderungsfaktor fr Kippbeiwert und Kippschub
-    Dim vkH As Double                  'Abminderungsfaktor kH fr Knitterspannung
+    Dim vBeiwertSigma As Double        'Beiwert für Spannung
+    Dim vBeiwertTau As Double          'Beiwert für Schub
+    Dim vkcr As Double                 'Abminderungsfaktor für Kippbeiwert und Kippschub
+    Dim vkH As Double                  'Abminderungsfaktor kH für Knitterspannung
     Dim vkm As Double                  'Abminderungsfaktor kM
     ''' <summary>
     ''' Declared without a type, vGammaM is an Object, so it accepts any value and every operation
@@ -245,8 +245,8 @@ Partial Class Form2
     Dim vKriechfaktorBasis As Double   'Kriechfaktor
     Dim vWgrenz As Double              'Grenzdurchbiegung
     Dim vLicht As Boolean
-    Dim vFLmax As Double               'maximale freie Lnge
-    Dim vKragLmax As Double            'maximale Kragarmlnge
+    Dim vFLmax As Double               'maximale freie Länge
+    Dim vKragLmax As Double            'maximale Kragarmlänge
     Dim Kervenlamelle As Double
     ''' <summary>
     ''' vKerve is an unsized Object array. It stays Nothing until ReDim gives it bounds, and
@@ -265,7 +265,7 @@ Partial Class Form2
     Dim vMmax As Double                'max Feldmoment
     Dim vVmax As Double                'max Quer
     Dim vWeff As Double                'wirks.Widerstandsmoment
-    Dim vFeldlnge As Double            'Feldlnge der Holzlaminatrger
+    Dim vFeldlaenge As Double          'Feldlänge der Holzlaminatträger
     ''' <summary>
     ''' Baustoff and vBaustoffNr hold the material in two forms, and their declarations do not tie
     ''' them together. Code that changes one has to update the other itself.
