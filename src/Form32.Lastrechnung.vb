@@ -81,8 +81,6 @@ Partial Friend Class Form32
     Private Sub Combo53_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo53.SelectedIndexChanged
         If IsInitializing Then Exit Sub
 
-        Dim Ort As Object = 0
-
         ' Each EN standard resets the value to 3 before checking the index, so a factor from an
         ' earlier pick never carries over. Under "SIA", or any other standard name, the previous
         ' value is kept as it was.

@@ -304,10 +304,10 @@ Partial Friend Class Form5
     ''' </summary>
     Private Sub Combo1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.SelectedIndexChanged
 		If IsInitializing Then Return
-		Dim Text1ohneness As Object
+		Dim vNutzlastwert As Object
 		' Starts at 0, so an index without a Case, including -1 when nothing is selected, gives
 		' 0.00.
-		Text1ohneness = 0
+		vNutzlastwert = 0
 		
 		'Nutzlasten
 
@@ -317,25 +317,25 @@ Partial Friend Class Form5
 
                 Select Case Combo1.SelectedIndex
                     Case 0 'A1
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 1 'A2
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 2 'A3
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 3 'B
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 4 'C1
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 5 'C2
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 6 'C3
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 7 'D
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 8 'E
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                     Case 9 'H
-                        Text1ohneness = 0.4
+                        vNutzlastwert = 0.4
 
                 End Select
 			Case "EN_D"
@@ -345,66 +345,66 @@ Partial Friend Class Form5
 
                 Select Case Combo1.SelectedIndex
                     Case 0 'A1
-                        Text1ohneness = 1
+                        vNutzlastwert = 1
                     Case 1 'A2
-                        Text1ohneness = 1.5
+                        vNutzlastwert = 1.5
                     Case 2 'A3
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 3 'B1
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 4 'B2
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 5 'B3
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 6 'C1
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                         vKledNutzlast = 4
                     Case 7 'C2
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                         vKledNutzlast = 4
                     Case 8 'C3
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                         vKledNutzlast = 4
                     Case 9 'C4
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                         vKledNutzlast = 4
                     Case 10 'C5
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                         vKledNutzlast = 4
                     Case 11 'C6
-                        Text1ohneness = 7.5
+                        vNutzlastwert = 7.5
                         vKledNutzlast = 4
                     Case 12 'D1
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 13 'D2
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 14 'D3
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 15 'E1.1
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                         vKledNutzlast = 2
                     Case 16 'E1.2
-                        Text1ohneness = 6
+                        vNutzlastwert = 6
                         vKledNutzlast = 2
                     Case 17 'E2.1
-                        Text1ohneness = 7.5
+                        vNutzlastwert = 7.5
                         vKledNutzlast = 2
                     Case 18 'H
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                         vKledNutzlast = 4
                     Case 19 'T1
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                         vKledNutzlast = 4
                     Case 20 'T2
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                         vKledNutzlast = 4
                     Case 21 'T3
-                        Text1ohneness = 7.5
+                        vNutzlastwert = 7.5
                         vKledNutzlast = 4
                         ' Choosing T3 also checks Option4 on Form28, a change outside this form.
                         Form28.Option4.Checked = True
                     Case 22 'Z
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                         vKledNutzlast = 4
                 End Select
 
@@ -414,97 +414,97 @@ Partial Friend Class Form5
                 ' counts.
                 Select Case Combo1.SelectedIndex
                     Case 0 ' 1
-                        Text1ohneness = 1.5
+                        vNutzlastwert = 1.5
                     Case 1 ' 2
-                        Text1ohneness = 1.5
+                        vNutzlastwert = 1.5
                     Case 2 ' 3
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 3 ' 4
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 4 ' 5
-                        Text1ohneness = 2.5
+                        vNutzlastwert = 2.5
                     Case 5 ' 6
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 6 ' 7
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 7 ' 8
-                        Text1ohneness = 2.5
+                        vNutzlastwert = 2.5
                     Case 8 ' 9
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 9 ' 11
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 10 ' 12
-                        Text1ohneness = 2.5
+                        vNutzlastwert = 2.5
                     Case 11 ' 13
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 12 ' 14
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 13 ' 15
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 14 ' 16
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 15 '17
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 16 '18
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 17 '19
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 18 '21
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 19 '22
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 20 '23
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 21 '24
-                        Text1ohneness = 7.5
+                        vNutzlastwert = 7.5
                     Case 22 '25
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 23 '26
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 24 '27
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 25 '28
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 26 '29
-                        Text1ohneness = 7.5
+                        vNutzlastwert = 7.5
                     Case 27 '31
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 28 '32
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 29 'E1
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                         vKledNutzlast = 2
                     Case 30 'E2
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                         vKledNutzlast = 2
                     Case 31 'E3
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                         vKledNutzlast = 2
                     Case 32 'E4
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                         vKledNutzlast = 2
                     Case 33 'E5
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                         vKledNutzlast = 2
                     Case 34 'E6
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                         vKledNutzlast = 2
                     Case 35 'E7
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                         vKledNutzlast = 2
                     Case 36 'E8
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                         vKledNutzlast = 2
                     Case 37 'E9
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                         vKledNutzlast = 2
                     Case 38
                         ' The roof load is 0.6 below 30° and falls linearly to 0 at 60°. For
                         ' example, 45° gives 0.6 * 15 / 30 = 0.30. A negative pitch matches no
                         ' line and keeps 0.
-                        If Dachneigung >= 0 And Dachneigung < 30 Then Text1ohneness = 0.6
-                        If Dachneigung >= 30 And Dachneigung < 60 Then Text1ohneness = 0.6 * (60 - Dachneigung) / 30
-                        If Dachneigung >= 60 Then Text1ohneness = 0
+                        If Dachneigung >= 0 And Dachneigung < 30 Then vNutzlastwert = 0.6
+                        If Dachneigung >= 30 And Dachneigung < 60 Then vNutzlastwert = 0.6 * (60 - Dachneigung) / 30
+                        If Dachneigung >= 60 Then vNutzlastwert = 0
 
                         vKledNutzlast = 4
                 End Select
@@ -513,44 +513,44 @@ Partial Friend Class Form5
                 vKledNutzlast = 3
                 Select Case Combo1.SelectedIndex
                     Case 0 'A (Plancher)
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 1 'A (Escalier)
-                        Text1ohneness = 2
+                        vNutzlastwert = 2
                     Case 2 'A (Balcon)
-                        Text1ohneness = 2.5
+                        vNutzlastwert = 2.5
                     Case 3 'B
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 4 'C1
-                        Text1ohneness = 3
+                        vNutzlastwert = 3
                     Case 5 'C2
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 6 'C3
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 7 'C4
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 8 'C5
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 9 'D1
-                        Text1ohneness = 4
+                        vNutzlastwert = 4
                     Case 10 'D2
-                        Text1ohneness = 5
+                        vNutzlastwert = 5
                     Case 11 'E1
-                        Text1ohneness = 7.5
+                        vNutzlastwert = 7.5
                         vKledNutzlast = 2
                     Case 12 'E2
-                        Text1ohneness = 0
+                        vNutzlastwert = 0
                         vKledNutzlast = 2
                     Case 13 'H
-                        Text1ohneness = 0.6
+                        vNutzlastwert = 0.6
                         vKledNutzlast = 4
                 End Select
 
 		End Select
 
 		' Always shown with two decimals and a leading zero; for example, 0.4 becomes "0.40".
-		Text5.Text = FormatNumber(Text1ohneness, 2, , , TriState.True)
+		Text5.Text = FormatNumber(vNutzlastwert, 2, , , TriState.True)
 
-        Text1ohneness = Nothing
+        vNutzlastwert = Nothing
 
         Lastfaktor(3)
 
