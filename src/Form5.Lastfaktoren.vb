@@ -198,9 +198,9 @@ Partial Friend Class Form5
                         Case 5
                             AntwortMeldung = MessageBox.Show(gRes.GetString("errAnderelastloeschen"), gAppTitle, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
                     End Select
-                    ' 6 is the value of DialogResult.Yes. A Lastart outside 1 to 5 shows no
-                    ' message and leaves AntwortMeldung at 0, so nothing is deleted.
-                    If AntwortMeldung = 6 Then '= Oui
+                    ' A Lastart outside 1 to 5 shows no message and leaves AntwortMeldung at 0,
+                    ' so nothing is deleted.
+                    If AntwortMeldung = vbYes Then
                         '---Alle Lasten dieser Art löschen---
                         For vZaehler = 0 To 50
                             ' The slot keeps its position and all ten arrays are zeroed. Once LArt
