@@ -98,6 +98,20 @@ Partial Friend Class Form9
         Objekt3 = Text3.Text
     End Sub
 
+    ''' <summary>
+    ''' Reads the print scale from TextBox1 into vPrtSizeKorr. Val gives 0 for empty or
+    ''' non-numeric text; then the user is asked for a number and False is returned.
+    ''' </summary>
+    Private Function DruckmassstabLesen() As Boolean
+        vPrtSizeKorr = Val(TextBox1.Text)
+        If vPrtSizeKorr = 0 Then
+            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            TextBox1.Focus()
+            Return False
+        End If
+        Return True
+    End Function
+
     Private Sub IncrementPrintArray(ByRef rPrintArray() As Zeile, ByVal vText As String, ByVal vFont As System.Drawing.Font, ByVal vTwips As Boolean, ByVal vRelativeStart As Boolean, ByVal vX As Integer, ByVal vY As Integer)
         Dim Index As Integer = _Count(False)
         ' rPrintArray must already be allocated, because its Length is read. When the next index

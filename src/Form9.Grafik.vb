@@ -129,12 +129,7 @@ Partial Friend Class Form9
 
         ' Every print coordinate below is divided by this value, so TextBox1 must hold a nonzero
         ' number. A value of 2 halves the whole layout.
-        vPrtSizeKorr = Val(TextBox1.Text)
-        If vPrtSizeKorr = 0 Then
-            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            TextBox1.Focus()
-            Exit Sub
-        End If
+        If Not DruckmassstabLesen() Then Exit Sub
 
         ' If vNorm matches none of the four codes, vpNorm keeps its previous value.
         Select Case vNorm

@@ -13,12 +13,7 @@ Partial Class Form9
         End If
 
         GB = 1
-        vPrtSizeKorr = Val(TextBox1.Text)
-        If vPrtSizeKorr = 0 Then
-            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            TextBox1.Focus()
-            Exit Sub
-        End If
+        If Not DruckmassstabLesen() Then Exit Sub
         If vNorm = "SIA" Then vpNorm = "nach SIA 265:2021"
         If vNorm = "EN_D" Then vpNorm = "nach Eurocode DIN EN 1995-1-1:2010-12+A2:2014-07 mit NA D"
         If vNorm = "EN_F" Then vpNorm = "nach Eurocode NF EN 1995-1-1 mit NF EN 1995-1-1/NA:2010-05"

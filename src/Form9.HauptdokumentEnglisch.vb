@@ -33,12 +33,7 @@ Partial Friend Class Form9
         ' drawing. With 1 the beam line runs from 680 to 9760; with 2 it runs from 340 to 4880.
         ' Val reads only the leading numeric part of the text and gives 0 for text that does not
         ' start with a number. The factor must be non-zero for the sketch to have a size.
-        vPrtSizeKorr = Val(TextBox1.Text)
-        If vPrtSizeKorr = 0 Then
-            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            TextBox1.Focus()
-            Exit Sub
-        End If
+        If Not DruckmassstabLesen() Then Exit Sub
 
         ' Only these four codes set a title. Any other vNorm leaves vpNorm as it was, and vpNorm
         ' is printed in the dimensions heading.

@@ -20,12 +20,7 @@ Partial Friend Class Form9
         ' Every drawn coordinate below is divided by this value, so a larger entry shrinks the
         ' diagrams. With 2, the beam runs from 340 to 4880 instead of 680 to 9760. Text placed by
         ' column offset and row index is not divided by it.
-        vPrtSizeKorr = Val(TextBox1.Text)
-        If vPrtSizeKorr = 0 Then
-            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            TextBox1.Focus()
-            Exit Sub
-        End If
+        If Not DruckmassstabLesen() Then Exit Sub
         ' If vNorm matches none of the four codes, vpNorm keeps whatever it held before, and that
         ' text appears in the heading of the section table.
         If vNorm = "SIA" Then vpNorm = "selon SIA 265:2021"

@@ -17,12 +17,7 @@ Partial Friend Class Form9
 
         ' Every page coordinate below is divided by this value, so it scales the whole drawing.
         ' Val returns 0 for blank or non-numeric text, and the value must be non-zero.
-        vPrtSizeKorr = Val(TextBox1.Text)
-        If vPrtSizeKorr = 0 Then
-            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            TextBox1.Focus()
-            Exit Sub
-        End If
+        If Not DruckmassstabLesen() Then Exit Sub
 
         ' An unrecognised vNorm leaves vpNorm with whatever value it already had.
         If vNorm = "SIA" Then

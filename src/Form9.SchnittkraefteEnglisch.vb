@@ -22,12 +22,7 @@ Partial Friend Class Form9
         ' Every drawing coordinate below is divided by this value, so a larger value shrinks the
         ' diagrams; e.g. 2 turns the 9080-unit axis into 4540. Val gives 0 for empty or
         ' non-numeric text, and the value must be non-zero.
-        vPrtSizeKorr = Val(TextBox1.Text)
-        If vPrtSizeKorr = 0 Then
-            MessageBox.Show(gRes.GetString("errNumeingabe"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            TextBox1.Focus()
-            Exit Sub
-        End If
+        If Not DruckmassstabLesen() Then Exit Sub
 
         ' Only these four keys set vpNorm; any other key leaves the text from an earlier print.
         If vNorm = "SIA" Then
