@@ -370,6 +370,7 @@ Partial Friend Class Form32
 
 		If b <> "J" Then
             MessageBox.Show(gRes.GetString("errMNEinwirkungsbreite"), gAppTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            antw = "N"
         End If
 		
         'testen ob Lastwerte ungleich 0

@@ -178,6 +178,13 @@ Public Class WallTests
         Assert.Equal({gRes.GetString("errVNElementhoehe")}, Meldungen(f32.Command1))
         Assert.Null(aLastMN(0, 0))
         Assert.True(f32.Visible)
+        ' The height given, an empty load width fails the same way, even with no load to refuse.
+        f32.Text1.Text = "3"
+        f32.Text4.Text = ""
+        f32.Check51.CheckState = CheckState.Unchecked
+        Assert.Equal({gRes.GetString("errMNEinwirkungsbreite")}, Meldungen(f32.Command1))
+        Assert.Null(aLastMN(0, 0))
+        Assert.True(f32.Visible)
         f32.Command2.PerformClick()
         Assert.True(f1.Visible)
     End Sub
