@@ -151,7 +151,7 @@ Partial Friend Class Form32
     End Sub
 
     ''' <summary>
-    ''' Activated fires every time the window regains focus. While aLastMN holds data, each
+    ''' Activated fires every time the window regains focus. While aLastMN holds data, the first
     ''' activation overwrites the fields with the saved values and recalculates.
     ''' </summary>
     Private Sub Form32_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
@@ -182,7 +182,8 @@ Partial Friend Class Form32
         ' Form32_Load then stay in place. Row 0 holds Text1 to Text4. Rows 1 to 6 hold the six
         ' loads, where column 0 = 1 means the load is checked, column 1 is its option state and
         ' column 2 = 1 checks its second box. Row 7 holds the summary labels.
-        If Not IsNothing(aLastMN(0, 0)) Then
+        If Not IsNothing(aLastMN(0, 0)) And Not bEingabenGeholt Then
+            bEingabenGeholt = True
             Text1.Text = aLastMN(0, 0).ToString
             Text2.Text = aLastMN(0, 1).ToString
             Text3.Text = aLastMN(0, 2).ToString

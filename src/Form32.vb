@@ -13,6 +13,10 @@ Partial Friend Class Form32
     ''' Starts as False. Code that checks it sees False unless something sets it first.
     ''' </summary>
     Dim IsInitializing As Boolean
+    ''' <summary>
+    ''' Set once Activated has put the saved entries back, so a later activation keeps the edits.
+    ''' </summary>
+    Dim bEingabenGeholt As Boolean
 #End Region
 
 #Region "Designer-Code"

@@ -29,6 +29,10 @@ Friend Class Form34
 	''' must set it back to 0.
 	''' </summary>
 	Dim vStartupForm As Integer
+	''' <summary>
+	''' Set once Activated has put the stored entries back, so a later activation keeps the edits.
+	''' </summary>
+	Dim bEingabenGeholt As Boolean
 	
 	Private Sub Check51_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check51.CheckStateChanged
 		If IsInitializing Then Exit Sub
@@ -338,8 +342,8 @@ Friend Class Form34
 	End Sub
 	
 	''' <summary>
-	''' Runs on every activation, not only the first. Whenever aLastVN holds stored entries, they
-	''' replace whatever the controls currently show.
+	''' Runs on every activation. On the first one, stored entries in aLastVN replace the defaults
+	''' from Load.
 	''' </summary>
 	Private Sub Form34_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 		If IsInitializing Then Exit Sub
@@ -365,7 +369,8 @@ Friend Class Form34
         End Select
 
         ' A set aLastVN(0, 0) marks a stored entry; without it, the defaults from Load stay.
-        If Not IsNothing(aLastVN(0, 0)) Then
+        If Not IsNothing(aLastVN(0, 0)) And Not bEingabenGeholt Then
+            bEingabenGeholt = True
             Text1.Text = aLastVN(0, 0).ToString
             Text3.Text = aLastVN(0, 2).ToString
             ' Check states come before the values, because the check handlers clear the fields of

@@ -28,6 +28,12 @@ Public Class ElementTests
         e = Global.Bemessen.My.MyProject.Forms.Form34
         Form1Tests.Aktivieren(e)
         Assert.Equal("3", e.Text1.Text)
+        ' An edit stays when the form is activated again after a refusal.
+        e.Text1.Text = "14"
+        Assert.Equal({gRes.GetString("errVNElementzuhoch")}, Meldungen(e.Command1))
+        Form1Tests.Aktivieren(e)
+        Assert.Equal("14", e.Text1.Text)
+        e.Text1.Text = "3"
         e.Command1.PerformClick()
         ' EN_D: dead load 0.9, wind leading 1.5, other load accompanying 1.5; wind gives KLED 4.
         Assert.Equal(New Object() {4.5, 3.0, 6.0, 4.5, 9.0, 4.0},

@@ -52,6 +52,16 @@ Public Class WallTests
         Assert.True(Global.Bemessen.My.MyProject.Forms.Form4.Visible)
         Global.Bemessen.My.MyProject.Forms.Form4.Close()
 
+        ' A second visit brings the entries back once; an edit stays when the form is activated again.
+        f32 = Global.Bemessen.My.MyProject.Forms.Form32
+        f32.Show()
+        Form1Tests.Aktivieren(f32)
+        Assert.Equal("3", f32.Text1.Text)
+        f32.Text1.Text = "14"
+        Form1Tests.Aktivieren(f32)
+        Assert.Equal("14", f32.Text1.Text)
+        f32.Close()
+
         ' Factors as Form4 sets them, then Form33 as Form4 opens it, with material 13 (GFP individuell).
         Beiwerte()
         Dim f As Form33 = Wand()
