@@ -106,7 +106,7 @@ Public Class SectionTests
         ' I = EI·w · Kriechfaktor / (E · l/300) in mm⁴
         Dim vI As Double = 5 * 6 * 5 ^ 4 / 384 * 1.6 / VGwE(1) / (5000 / 300) * 1.0E+12
         Assert.Equal(FormatNumber(vI, 0, , , TriState.False), f.Text2.Text)
-        Dim vText7 As String = "", vZul As String = ""
+        Dim vText7 As String = "", vZul As String = "", vZulTau As String = ""
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                t.Stop()
@@ -114,12 +114,14 @@ Public Class SectionTests
                                vText7 = g.Text7.Text
                                g.Command2.PerformClick()
                                vZul = g.Label16(1).Text
+                               vZulTau = g.Label11.Text
                                g.Command1.PerformClick()
                            End Sub
         t.Start()
         f.Command_04.PerformClick()
         Assert.Equal(f.Text2.Text, vText7)
         Assert.Equal(FormatNumber(VGwfmd(1) * EtaWF, 2, , , TriState.True), vZul)
+        Assert.Equal(FormatNumber(VGwfvd(1) * EtaWF, 2, , , TriState.True), vZulTau)
         ' Ein neuer Kriechfaktor verwirft die Resultate
         f.Text15.Text = "2"
         Assert.Equal(2.0, vKriechfaktor)
